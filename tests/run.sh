@@ -1,0 +1,8 @@
+#!/usr/bin/env bash
+# Builds everything and runs every test (the README's test command).
+set -u
+cd "$(dirname "$0")/.."
+if [ -f stubs/ttyshim.c ]; then
+  gcc -shared -fPIC -o stubs/libttyshim.so stubs/ttyshim.c -ldl || exit 1
+fi
+xvfb-run -a dotnet test PanelsPro.sln
