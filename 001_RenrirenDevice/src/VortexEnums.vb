@@ -108,6 +108,7 @@ Public Module VortexEnums
         FailFactorAbove220
         FailFactorBelow115
         FailFactorAbove141
+        InRange = Pass
     End Enum
 
     'Proper values matching v15 firmware manual
