@@ -456,6 +456,8 @@ Partial Public Class GasMonitor
             SectionEnd = &HFF
             EOL = &HF6
             ChannelData = &H10
+            LogPoints = ChannelData
+            EndSequence = SectionEnd
         End Enum
 
         ''' <summary> Gets the byte length of this object </summary>

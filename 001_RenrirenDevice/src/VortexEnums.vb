@@ -47,6 +47,12 @@ Public Module VortexEnums
         MainSupplyOKBatteryDisconnected
         MainSupplyFailBatteryLow
         NoCommsToPowerCard
+        Normal = OK
+        BatteryLow = MainSupplyOKBatteryLow
+        RechargeableFault = MainSupplyFailBatteryGood
+        RechargeableFaultLow = MainSupplyFailBatteryLow
+        RechargeableFaultCriticalLow = MainSupplyOKBatteryDisconnected
+        CommsFault = NoCommsToPowerCard
     End Enum
     ''' <summary>
     ''' Bit flags; only the top six bits carry meaning. Without a Flags attribute, ToString on a
@@ -109,6 +115,16 @@ Public Module VortexEnums
         FailFactorBelow115
         FailFactorAbove141
         InRange = Pass
+        mA1_Hi = FailAbove1mA
+        mA5_Hi = FailAbove5mA
+        mA0_Lo = FailBelow0mA
+        mA3_Lo = FailBelow3mA
+        mA7_2_Lo = FailBelow7Pt2mA
+        mA10_Lo = FailBelow10mA
+        Zero_GainHigh = FailFactorAbove220
+        Zero_UnstableHigh = FailFactorAbove141
+        Zero_GainLow = FailFactorBelow180
+        Zero_UnstableLow = FailFactorBelow115
     End Enum
 
     'Proper values matching v15 firmware manual
@@ -121,6 +137,11 @@ Public Module VortexEnums
         PPM
         Fire
         None
+        pcLEL = LEL
+        pcVol = VOL
+        pcPPM = PPM
+        pcNone = None
+        NotPresent = Fire
     End Enum
 #If DEBUG Then
     ''' <summary>
@@ -145,6 +166,23 @@ Public Module VortexEnums
         Max2500 = 23
         Max5000 = 24
         Max10000 = 25
+        primTo1Point000LEL = Max1
+        primTo2Point000LEL = Max2
+        primTo2Point500LEL = Max2Pt5
+        primTo5Point000LEL = Max5
+        primTo10Point00LEL = Max10
+        primTo20Point00LEL = Max20
+        primTo25Point00LEL = Max25
+        primTo50Point00LEL = Max50
+        primTo100Point0LEL = Max100
+        primTo200Point0LEL = Max200
+        primTo250Point0LEL = Max250
+        primTo500Point0LEL = Max500
+        primTo1000LEL = Max1000
+        primTo2000LEL = Max2000
+        primTo2500LEL = Max2500
+        primTo5000LEL = Max5000
+        primTo10000LEL = Max10000
     End Enum
 #Else
 	Enum VortexRangeType
@@ -165,6 +203,23 @@ Public Module VortexEnums
 		Max2500 = 23
 		Max5000 = 24
 		Max10000 = 25
+		primTo1Point000LEL = Max1
+		primTo2Point000LEL = Max2
+		primTo2Point500LEL = Max2Pt5
+		primTo5Point000LEL = Max5
+		primTo10Point00LEL = Max10
+		primTo20Point00LEL = Max20
+		primTo25Point00LEL = Max25
+		primTo50Point00LEL = Max50
+		primTo100Point0LEL = Max100
+		primTo200Point0LEL = Max200
+		primTo250Point0LEL = Max250
+		primTo500Point0LEL = Max500
+		primTo1000LEL = Max1000
+		primTo2000LEL = Max2000
+		primTo2500LEL = Max2500
+		primTo5000LEL = Max5000
+		primTo10000LEL = Max10000
 	End Enum
 #End If
 
@@ -178,6 +233,11 @@ Public Module VortexEnums
         QCM = 6
         DigitalLoopController = 7
         FireChannelOfQCM = 8
+        Gas = QCM
+        dtGas = QCM
+        CombustibleGas = QCM
+        VortexPE = QCM
+        Fire = FireChannelOfQCM
     End Enum
 
     ''' <summary>
@@ -218,6 +278,33 @@ Public Module VortexEnums
         SystemSounder = 100
         SystemFault
         GroupVote
+        Undefined = None
+        NULL = None
+        A1 = Alarm1
+        A2 = Alarm2
+        A3 = Alarm3
+        InfoHigh = HiInfo
+        InfoLow = LoInfo
+        INFOHI = HiInfo
+        INFOLO = LoInfo
+        Detector_Alarm1 = Alarm1
+        Detector_Alarm2 = Alarm2
+        Detector_Alarm3 = Alarm3
+        Detector_Inhibit = Inhibit
+        Detector_Fault = Fault
+        Detector_HiInfo = HiInfo
+        Detector_LoInfo = LoInfo
+        System_Sounder = SystemSounder
+        System_Fault = SystemFault
+        Audible = SystemSounder
+        GroupFault = GroupVote
+        Relay_FromGroup = GroupVote
+        ''' <summary> Link and tile kinds of the vote editor, never sent to a panel </summary>
+        Reset = 103
+        VOTE_OUTPUT = 200
+        VOTE_INPUT = 201
+        VOTE_INHIBIT = 202
+        ALARM_OFF = 203
     End Enum
 
     Enum VortexFaultType
@@ -285,6 +372,8 @@ Public Module VortexEnums
         Bank4Relay8
         GroupBlock = 128
         NullBlock = 255
+        Group0 = GroupBlock
+        Group126 = 254
     End Enum
 
     ''' <summary>
@@ -305,6 +394,18 @@ Public Module VortexEnums
         PowerSupplyEvent
         ServiceEvent
         EOL = &HFF
+        Alarm = AlarmState
+        Button = PeakHoldButton
+        DeviceReset = AcceptResetAction
+        StatusToggle = InhibitChannelAction
+        Startup = PowerSupplyEvent
+        Warmup = FireDetectorOnline
+        ''' <summary> Entries of the log view that no panel event maps to </summary>
+        GroupSeperator = 0
+        Info = 32
+        AlarmLimitDidNotLatch = 33
+        OutOfRange = 34
+        ZeroFail = 35
     End Enum
 
     ''' <summary>
