@@ -217,4 +217,19 @@ Public Class GasMonitorGasCard
         UpdateValues()
     End Sub
 
+    ''' <summary>
+    ''' Shows the panel's last reading, alarm levels, fault and inhibit for this card's channel.
+    ''' </summary>
+    Public Sub UpdateValues() Implements IGasMonitorCardControl.UpdateValues
+        Dim d As Device.GasMonitor = ActiveDevice
+
+        ' Value is indexed by channel number, the status bits from zero.
+        Level = d.GasMonitorOperational.Value(Index)
+        Alarm(1) = d.GasMonitorOperational.AlarmLevel1(Index - 1)
+        Alarm(2) = d.GasMonitorOperational.AlarmLevel2(Index - 1)
+        Alarm(3) = d.GasMonitorOperational.AlarmLevel3(Index - 1)
+        Fault = d.GasMonitorOperational.FaultPresent(Index - 1)
+        Inhibit = d.GasMonitorOperational.InhibitStatus(Index - 1)
+    End Sub
+
 End Class

@@ -18,7 +18,7 @@ Partial Public Class GasMonitorRelayClassic
 
     Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         For i As Integer = 1 To 16
-            DirectCast(Me(i, 0), CheckBox).Checked = True
+            radBtn(i, 0).Checked = True
         Next
         DirectCast(Me.chkOn, CheckBox).Checked = True
         Me.nudNum.Value = 1

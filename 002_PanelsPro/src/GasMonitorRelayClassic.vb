@@ -63,25 +63,4 @@ Partial Class GasMonitorRelayClassic
     Friend WithEvents Label1 As Renriren.Controls.Label
     Friend WithEvents nudRelay As Renriren.Controls.NumericUpDown
     Friend WithEvents btnClear As Renriren.Controls.Button
-
-    ''' <summary>
-    ''' This is Nothing until a value is assigned, so a paste that runs before any copy gets
-    ''' Nothing.
-    ''' </summary>
-    Private CopyRelay As Renriren.Device.GasMonitor.RelayData
-    ''' <summary>
-    ''' This is Nothing until an array is assigned, and any indexing into it must stay within the
-    ''' array's bounds.
-    ''' </summary>
-    Private Relays As Renriren.Device.GasMonitor.RelayData()
-    ''' <summary>
-    ''' Index is a public field, so code outside this class can change it at any time without any
-    ''' check.
-    ''' </summary>
-    Public Index As Integer
-    ''' <summary>
-    ''' The field's type is confGasMonitorRelayVoting, the same name as this file, even though the
-    ''' class declared here is GasMonitorRelayClassic.
-    ''' </summary>
-    Private ParentControl As confGasMonitorRelayVoting
 End Class

@@ -20,7 +20,7 @@ Public Class OctaRelayConfig
     ''' Only 1 to 8 map to a control; any other idx returns Nothing. Default lets Me(idx) stand for
     ''' this property. The other lookups below follow the same rule.
     ''' </summary>
-    Default Private ReadOnly Property lblRelay(idx As Integer) As Renriren.Controls.Label
+    Default Friend ReadOnly Property lblRelay(idx As Integer) As Renriren.Controls.Label
         Get
             Dim lbl As Renriren.Controls.Label = Nothing
             Select Case idx

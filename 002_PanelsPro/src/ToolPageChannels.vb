@@ -21,7 +21,7 @@ Public Class ToolPageChannels
         Next
     End Sub
 
-    Default Private ReadOnly Property Checkbox(idx As Integer) As Renriren.Controls.CheckBox
+    Default Friend ReadOnly Property Checkbox(idx As Integer) As Renriren.Controls.CheckBox
         Get
             Select Case idx
                 Case 1 : Return CheckBox1
@@ -48,19 +48,19 @@ Public Class ToolPageChannels
 
     Public Overrides Sub Init()
         MyBase.Init()
-        Dim gm As Device.GasMonitor
-        Dim vortex As Device.Vortex
+        Dim gm As Renriren.Device.GasMonitor
+        Dim vortex As Renriren.Device.Vortex
 
         Select Case ActiveDevice.Type
-            Case Device.DeviceType.GasMonitor
+            Case Renriren.Device.DeviceType.GasMonitor
                 gm = ActiveDevice
                 For i = 0 To 15
                     ' ChannelData is zero-based and the boxes are one-based, so channel i belongs
                     ' to box i + 1.
-                    Checkbox(i + 1).Enabled = gm.GasMonitorConfiguration.Data.ChannelData(i).Flag <> Device.GasMonitor.ChFlag.Disabled
+                    Checkbox(i + 1).Enabled = gm.GasMonitorConfiguration.Data.ChannelData(i).Flag <> Renriren.Device.GasMonitor.ChFlag.Disabled
                     Checkbox(i + 1).Text = (i + 1).ToString & ": " & gm.GasMonitorConfiguration.Data.ChannelData(i).Name & " (" & gm.GasMonitorConfiguration.Data.ChannelData(i).Unit & ")"
                 Next
-            Case Device.DeviceType.Orbit, Device.DeviceType.Vortex, Device.DeviceType.VortexV2, Device.DeviceType.ISense
+            Case Renriren.Device.DeviceType.Orbit, Renriren.Device.DeviceType.Vortex, Renriren.Device.DeviceType.VortexV2, Renriren.Device.DeviceType.ISense
                 vortex = ActiveDevice
                 For i = 1 To 16
                     ' AndAlso keeps DetectorData(i) from being read past NumberOfDetectors. Unused
@@ -103,11 +103,11 @@ Public Class ToolPageChannels
     End Sub
 
     Private Sub CheckLock()
-        Dim gm As Device.GasMonitor
+        Dim gm As Renriren.Device.GasMonitor
         Dim count As Integer
 
         Select Case ActiveDevice.Type
-            Case Device.DeviceType.GasMonitor
+            Case Renriren.Device.DeviceType.GasMonitor
                 gm = ActiveDevice
                 count = 0
                 ' Outside docking, ticks never change which boxes are enabled.
@@ -121,11 +121,11 @@ Public Class ToolPageChannels
                 Select Case count
                     Case 0 ' to start checkbox selection
                         For i = 1 To 16
-                            Checkbox(i).Enabled = gm.GasMonitorConfiguration.Data.ChannelData(i - 1).Flag <> Device.GasMonitor.ChFlag.Disabled
+                            Checkbox(i).Enabled = gm.GasMonitorConfiguration.Data.ChannelData(i - 1).Flag <> Renriren.Device.GasMonitor.ChFlag.Disabled
                         Next
                     Case 1
                         Dim activeIndex As Integer = 0
-                        Dim activeChannelData As Device.GasMonitor.ChData = Nothing
+                        Dim activeChannelData As Renriren.Device.GasMonitor.ChData = Nothing
                         For i = 1 To 16
                             If Checkbox(i).Checked Then
                                 activeIndex = i
@@ -146,7 +146,7 @@ Public Class ToolPageChannels
                         Next
 
                 End Select
-            Case Device.DeviceType.Orbit, Device.DeviceType.Vortex, Device.DeviceType.VortexV2, Device.DeviceType.ISense
+            Case Renriren.Device.DeviceType.Orbit, Renriren.Device.DeviceType.Vortex, Renriren.Device.DeviceType.VortexV2, Renriren.Device.DeviceType.ISense
                 Dim checkedCount As Integer = 0 'number of channel checked
                 If (Container.Type <> FeatureType.Docking) Then Return
 

@@ -13,7 +13,7 @@ Public Class ToolPageVortexResult
     ''' Maps channel 1 to 12 onto its label, laid out four per row in three rows; any other index
     ''' gives Nothing, so a member access on it throws.
     ''' </summary>
-    Default Private ReadOnly Property lblResult(idx As Integer) As Renriren.Controls.Label
+    Default Friend ReadOnly Property lblResult(idx As Integer) As Renriren.Controls.Label
         Get
             Dim lbl As Renriren.Controls.Label
             Select Case idx

@@ -105,8 +105,8 @@ Public Class VortexSelectedItem
         If Init Then Exit Sub
         Dim newItem = CType(cmbIdentifier.SelectedTag, ModelItem)
         With CType(Tile, LinkTile)
-            ' Upstream mode replaces the source end; any other mode replaces the target end.
-            If .DisplayMode = LinkTile.LinkDisplayMode.Upstream Then
+            ' Source mode replaces the source end; any other mode replaces the target end.
+            If .DisplayMode = LinkTile.DisplayModeType.Source Then
                 .SourceModelItem = newItem
             Else
                 .TargetModelItem = newItem

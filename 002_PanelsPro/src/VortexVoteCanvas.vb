@@ -423,7 +423,7 @@ Partial Public Class VortexVoteCanvas
                 Dim t As LinkTile = LinkTiles(link)
                 l.Add(t)
                 Me.ActiveModelLinks.Add(t, link)
-                t.DisplayMode = If(q = 1, LinkTile.DisplayModeType.ALink, LinkTile.DisplayModeType.BLink)
+                t.DisplayMode = If(q = 1, LinkTile.DisplayModeType.Target, LinkTile.DisplayModeType.Source)
             Next
         Next
 
@@ -553,7 +553,7 @@ Partial Public Class VortexVoteCanvas
         Dim e As New LinkModel(a, b, t)
         Dim l2 As New LinkTile(WorkingModel, e, Device, type)
         AddHandlers(l2)
-        l2.DisplayMode = If(l, LinkTile.DisplayModeType.ALink, LinkTile.DisplayModeType.BLink)
+        l2.DisplayMode = If(l, LinkTile.DisplayModeType.Target, LinkTile.DisplayModeType.Source)
         If (l) Then
             LinksFromSubject.Add(l2)
         Else

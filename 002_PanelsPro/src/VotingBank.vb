@@ -21,7 +21,7 @@ Public Class VotingBank
     End Property
     Private _Index As Int32
 
-    Private Default ReadOnly Property chanVote(idx As Integer) As VotingChannel
+    Friend Default ReadOnly Property chanVote(idx As Integer) As VotingChannel
         Get
             Select Case idx
                 Case 1 : Return chanVote1

@@ -70,7 +70,7 @@ Public Class VotingChannel
     ''' <summary>
     ''' Values outside Alarm1 to LoInfo give Nothing, so InitVote must be passed one of those seven.
     ''' </summary>
-    Private Default ReadOnly Property Checkbox(ByVal notify As VortexEnums.VortexAlarmNotify) As CheckBox
+    Friend Default ReadOnly Property Checkbox(ByVal notify As VortexEnums.VortexAlarmNotify) As CheckBox
         Get
             Select Case notify
                 Case VortexEnums.VortexAlarmNotify.Alarm1 : Return chkAlarm1

@@ -276,7 +276,7 @@ Partial Public Class confGasmasterChannel
             Dim c As GasmasterChannelData = GM.GasmasterConfiguration.ChannelData(i - 1)
 
 
-            Me(i).InitValue(c.GasName)
+            txtName(i).InitValue(c.GasName)
             cmbType(i).InitValue(c.Type)
             nudRange(i).InitValue(c.Range)
             cmbUnit(i).InitValue(c.Unit)
@@ -328,7 +328,7 @@ Partial Public Class confGasmasterChannel
         ' the selector is hidden.
         cmbType(i).Visible = b
 
-        Me(i).Visible = enable
+        txtName(i).Visible = enable
         txtLoc(i).Visible = enable
         cmbUnit(i).Visible = enable
         ' The unit is locked for fire because it is forced to Fire at the end of this method.
@@ -484,7 +484,7 @@ Partial Public Class confGasmasterChannel
         For i As Integer = 1 To 4
             ' Channel data is zero-based, and the controls run from 1 to 4.
             Dim c As GasmasterChannelData = vals.ChannelData(i - 1)
-            Me(i).Text = c.GasName
+            txtName(i).Text = c.GasName
             ' The stored value is used directly as a list position, so the order of items added in
             ' InitCombos must match the device's numbering. Inserting or reordering an entry there
             ' shifts every loaded selection. The unit, interpret-low, zero-suppression and alarm

@@ -17,7 +17,7 @@ Partial Public Class pgCalibrate
         For i As Integer = 1 To 16
             ProcessResult(i - 1) = -1
             ' The 16 channel checkboxes are wired here by index rather than with Handles clauses.
-            AddHandler DirectCast(Me(i), System.Windows.Forms.CheckBox).CheckedChanged, AddressOf chk_CheckedChanged
+            AddHandler DirectCast(chkChan(i), System.Windows.Forms.CheckBox).CheckedChanged, AddressOf chk_CheckedChanged
         Next
 
         First = False
@@ -186,7 +186,7 @@ Partial Public Class pgCalibrate
                 For idx As Integer = 1 To 16
                     GMAllChannelsView(idx - 1).Color = GraphColours(idx)
                     Me.colChan(idx).ForeColor = GraphColours(idx)
-                    Me(idx).Checked = True
+                    chkChan(idx).Checked = True
                 Next
             Case DeviceType.VORTEX
                 Dim vtx As Vortex = DirectCast(Device, Vortex)
@@ -204,10 +204,10 @@ Partial Public Class pgCalibrate
                         VtxAllChannelsView(idx - 1).Color = GraphColours(idx)
                         VtxAllChannelsView.SeriesRaw(idx - 1).Color = GraphColours(idx)
                         Me.colChan(idx).ForeColor = GraphColours(idx)
-                        Me(idx).Checked = True
+                        chkChan(idx).Checked = True
                     End If
                     Me.colChan(idx).Visible = display
-                    Me(idx).Visible = display
+                    chkChan(idx).Visible = display
                     Me.lblChan(idx).Visible = display
                     Me.lblValue(idx).Visible = display
                     Me.lblZeroVal(idx).Visible = display
@@ -233,10 +233,10 @@ Partial Public Class pgCalibrate
                         GMasAllChannelsView(idx - 1).Color = GraphColours(idx)
                         GMasAllChannelsView.SeriesRaw(idx - 1).Color = GraphColours(idx)
                         Me.colChan(idx).ForeColor = GraphColours(idx)
-                        Me(idx).Checked = True
+                        chkChan(idx).Checked = True
                     End If
                     Me.colChan(idx).Visible = display
-                    Me(idx).Visible = display
+                    chkChan(idx).Visible = display
                     Me.lblChan(idx).Visible = display
                     Me.lblValue(idx).Visible = display
                     ' Gasmaster rows have no zero or gain values, so those labels and their
@@ -351,7 +351,7 @@ Partial Public Class pgCalibrate
             Dim enabled As Boolean = GM.GasMonitorConfiguration.Data.ChannelData(idx - 1).Enabled And
                     (GM.GasMonitorConfiguration.Data.ChannelData(idx - 1).IsOxygen <> 2)
             Me.colChan(idx).Visible = enabled
-            Me(idx).Visible = enabled
+            chkChan(idx).Visible = enabled
             Me.lblChan(idx).Visible = enabled
             Me.lblValue(idx).Visible = enabled
             Me.lblZeroVal(idx).Visible = enabled
@@ -360,7 +360,7 @@ Partial Public Class pgCalibrate
             Me.lblSvcChan(idx).Visible = enabled And (LicenseManager.Type >= LicenseManager.LicenseType.ENGINEER)
             ' Clearing Checked raises chk_CheckedChanged, which makes the hidden channel's series
             ' transparent.
-            If Not enabled Then Me(idx).Checked = False
+            If Not enabled Then chkChan(idx).Checked = False
             Me.lblChan(idx).Text = idx.ToString & ": " & GM.GasMonitorConfiguration.Data.ChannelData(idx - 1).Name
             Me.lblValue(idx).Text = msg
             Me.lblZeroVal(idx).Text = GM.GasMonitorConfiguration.Cal.Zero(idx - 1).ToString
@@ -405,12 +405,12 @@ Partial Public Class pgCalibrate
                 ' Show/hide if enabled
                 Dim enabled As Boolean = vtx.VortexConfiguration.DetectorData(idx).Enabled
                 Me.colChan(idx).Visible = enabled
-                Me(idx).Visible = enabled
+                chkChan(idx).Visible = enabled
                 Me.lblChan(idx).Visible = enabled
                 Me.lblValue(idx).Visible = enabled
                 Me.lblZeroVal(idx).Visible = enabled
                 Me.lblGainVal(idx).Visible = enabled
-                If Not enabled Then Me(idx).Checked = False
+                If Not enabled Then chkChan(idx).Checked = False
 
                 ' Update Display
                 Me.lblChan(idx).Text = idx.ToString & ": " & vtx.VortexConfiguration.DetectorData(idx).Identity
@@ -447,10 +447,10 @@ Partial Public Class pgCalibrate
             Dim enabled As Boolean = ((idx = 1) Or (gmas.GasmasterConfiguration.SystemType <> GasmasterEnums.GasmasterSystemType.Small)) AndAlso
                     (gmas.GasmasterConfiguration.ChannelData(idx - 1).Type <> 0)
             Me.colChan(idx).Visible = enabled
-            Me(idx).Visible = enabled
+            chkChan(idx).Visible = enabled
             Me.lblChan(idx).Visible = enabled
             Me.lblValue(idx).Visible = enabled
-            If Not enabled Then Me(idx).Checked = False
+            If Not enabled Then chkChan(idx).Checked = False
             Me.lblChan(idx).Text = idx.ToString & ": " & gmas.GasmasterConfiguration.ChannelData(idx - 1).GasName
             Me.lblValue(idx).Text = msg
             chart.AddPoint(idx, chartTime, value)
@@ -492,7 +492,7 @@ Partial Public Class pgCalibrate
         ' This finds which of the 16 checkboxes fired. If the sender matches none of them, idx
         ' stays 0 and channel 1's series is recoloured.
         For i = 1 To 16
-            If sender Is Me(i) Then
+            If sender Is chkChan(i) Then
                 idx = i - 1
                 Exit For
             End If

@@ -124,7 +124,7 @@ Partial Public Class pgGasmasterLogging
         Logging.AddColumn("Data", 125)
 
         ' The Raw column is added only under a development licence.
-        If AppGlobalsModule.AppLicenseManager.Type = LicenseManager.LicenseType.Development Then
+        If AppGlobalsModule.LicenseManager.Type = LicenseManager.LicenseType.Development Then
             Logging.AddColumn("Raw", 100)
         End If
 

@@ -108,7 +108,7 @@ Public Class pgVortexLogging
         Logging.AddColumn("Data", 125)
 
         ' The Raw column appears only under a Vortex licence.
-        If AppGlobalsModule.AppLicenseManager.Type = LicenseManager.LicenseType.Vortex Then
+        If AppGlobalsModule.LicenseManager.Type = LicenseManager.LicenseType.Vortex Then
             Logging.AddColumn("Raw", 100)
         End If
 

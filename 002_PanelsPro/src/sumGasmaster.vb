@@ -36,7 +36,7 @@ Public Class sumGasmaster
     ''' This is the default property, so Me(idx) returns a channel number label. Indexes outside 1
     ''' to 4 return Nothing, as do the other indexed properties below.
     ''' </summary>
-    Default Private ReadOnly Property lblCh(idx As Integer) As Renriren.Controls.Label
+    Default Friend ReadOnly Property lblCh(idx As Integer) As Renriren.Controls.Label
         Get
             Select Case idx
                 Case 1

@@ -71,7 +71,7 @@ Partial Class sumVortex
     Friend WithEvents lblLastServiceValue As Renriren.Controls.Label
     Friend WithEvents btnService As Renriren.Controls.Button
 
-    Default Private ReadOnly Property lblCh(ByVal idx As Integer) As Renriren.Controls.Label
+    Default Friend ReadOnly Property lblCh(ByVal idx As Integer) As Renriren.Controls.Label
         Get
             Select Case idx
                 Case 1
