@@ -43,19 +43,32 @@ Public Class DeviceFactory
 
     ''' <summary>
     ''' The virtual device of the setup named name in the user database, with its configuration read
-    ''' from there; a new empty one when no setup has that name yet.
+    ''' from there. A name not yet saved is created: registered, with the default configuration.
     ''' </summary>
     Public Function GetDevice(Of T As {Device, New})(name As String) As T Implements IDeviceFactory.GetDevice
         Dim dev As New T()
         dev.Factory = Me
         dev.InitVirtual(name, DatabaseFactory)
-        If dev.DeviceKey <> 0 Then dev.GetIDData()
+        If dev.DeviceKey <> 0 Then
+            dev.GetIDData()
+        Else
+            SaveNewSetup(dev, name)
+        End If
         Return dev
     End Function
 
+    ''' <summary> Registers dev under name and inserts its configuration </summary>
+    Private Shared Function SaveNewSetup(dev As Device, name As String) As Boolean
+        Dim udb = TryCast(dev.DBComms, UserDatabaseComms)
+        If udb Is Nothing OrElse dev.Configuration Is Nothing Then Return False
+        dev.DeviceKey = udb.AddDevice(name, dev.Type)
+        If dev.DeviceKey = 0 Then Return False
+        Return dev.Configuration.WriteToDatabase(True)
+    End Function
+
     ''' <summary>
-    ''' A virtual copy of source named name: the configuration is carried over (through a temporary
-    ''' XML file), not the link.
+    ''' A virtual copy of source saved as the setup named name: the configuration is carried over
+    ''' (through a temporary XML file), not the link.
     ''' </summary>
     Public Function GetDevice(Of T As {Device, New})(name As String, source As Device) As T
         Dim dev As New T()
@@ -69,6 +82,11 @@ Public Class DeviceFactory
                 If File.Exists(tmp) Then File.Delete(tmp)
             End Try
         End If
+        If dev.DeviceKey <> 0 Then
+            dev.Configuration.WriteToDatabase(False)
+        Else
+            SaveNewSetup(dev, name)
+        End If
         Return dev
     End Function
 
@@ -77,11 +95,12 @@ Public Class DeviceFactory
         Return Nothing
     End Function
 
-    ''' <summary> A virtual T named after the file, its configuration read from xmlPath </summary>
+    ''' <summary> A virtual T named after the file, its configuration read from xmlPath (not saved) </summary>
     Public Function GetDevice(Of T As {Device, New})(xmlPath As FileInfo) As T
         Dim dev As New T()
         dev.Factory = Me
         dev.InitVirtual(Path.GetFileNameWithoutExtension(xmlPath.Name), DatabaseFactory)
+        dev.DeviceKey = 0
         If Not dev.Configuration.ReadFromXML(xmlPath.FullName) Then Return Nothing
         Return dev
     End Function

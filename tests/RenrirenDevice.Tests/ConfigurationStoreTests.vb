@@ -1,0 +1,103 @@
+Imports System.IO
+Imports Renriren.Device
+Imports Xunit
+
+''' <summary>
+''' Configurations kept in the user database and in XML copies, through the families' own
+''' WriteToDatabase/ReadFromDatabase and WriteToXML/ReadFromXML. Each test has its own database file.
+''' </summary>
+<Collection("User database")>
+Public Class ConfigurationStoreTests
+    Implements IDisposable
+
+    Private ReadOnly WorkDir As String = Path.Combine(Path.GetTempPath(), "rd-" & Guid.NewGuid().ToString("N"))
+
+    Public Sub New()
+        Directory.CreateDirectory(WorkDir)
+        UserDatabaseComms.UserDatabasePath = Path.Combine(WorkDir, "user.sqlite")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Directory.Delete(WorkDir, True)
+    End Sub
+
+    Private Shared Sub ChangeGasMonitor(gm As GasMonitor)
+        Dim data = gm.GasMonitorConfiguration.Data
+        data.SystemData.LogPeriod = 120
+        data.ChannelData(3).Name = "H2S"
+        data.ChannelData(3).Span = 42.5
+        data.ChannelData(3).Alarms.Level(1).Threshold = 12.25
+        data.SystemData.Relay(5).VoteNum = 3
+    End Sub
+
+    Private Shared Sub AssertGasMonitorChanged(gm As GasMonitor)
+        Dim data = gm.GasMonitorConfiguration.Data
+        Assert.Equal(120UI, data.SystemData.LogPeriod)
+        Assert.Equal("H2S", data.ChannelData(3).Name)
+        Assert.Equal(42.5F, data.ChannelData(3).Span)
+        Assert.Equal(12.25F, data.ChannelData(3).Alarms.Level(1).Threshold)
+        Assert.Equal(CByte(3), data.SystemData.Relay(5).VoteNum)
+    End Sub
+
+    <Fact>
+    Public Sub GasMonitorSetupSavedToTheDatabaseReadsBack()
+        Dim factory As New DeviceFactory()
+        Dim created = factory.GetDevice(Of GasMonitor)("Plant room")
+        Assert.NotEqual(0, created.DeviceKey)
+        ChangeGasMonitor(created)
+        Assert.True(created.Configuration.WriteToDatabase())
+
+        Dim reopened = factory.GetDevice(Of GasMonitor)("Plant room")
+        Assert.Equal(created.DeviceKey, reopened.DeviceKey)
+        AssertGasMonitorChanged(reopened)
+    End Sub
+
+    <Fact>
+    Public Sub GasMonitorConfigurationSavedToXmlReadsBack()
+        Dim file = Path.Combine(WorkDir, "gm.ppxml")
+        Dim source = New DeviceFactory().GetDevice(Of GasMonitor)("A")
+        ChangeGasMonitor(source)
+        Assert.True(source.Configuration.WriteToXML(file))
+
+        Dim copy = New DeviceFactory().GetDevice(Of GasMonitor)(New FileInfo(file))
+        AssertGasMonitorChanged(copy)
+    End Sub
+
+    Private Shared Sub ChangeVortex(vx As Vortex)
+        Dim cfg = vx.VortexConfiguration
+        cfg.NumberOfDetectors = 6
+        cfg.AlarmJumpEnabled = True
+        cfg.DetectorData(2).Alarm1Level = 321
+        cfg.DetectorData(2).Identity = "Boiler"
+        cfg.DetectorData(2).Alarm1Rising = False
+    End Sub
+
+    Private Shared Sub AssertVortexChanged(vx As Vortex)
+        Dim cfg = vx.VortexConfiguration
+        Assert.Equal(6, cfg.NumberOfDetectors)
+        Assert.True(cfg.AlarmJumpEnabled)
+        Assert.Equal(321S, cfg.DetectorData(2).Alarm1Level)
+        Assert.Equal("Boiler", cfg.DetectorData(2).Identity)
+        Assert.False(cfg.DetectorData(2).Alarm1Rising)
+    End Sub
+
+    <Fact>
+    Public Sub VortexSetupSavedToTheDatabaseReadsBack()
+        Dim factory As New DeviceFactory()
+        Dim created = factory.GetDevice(Of Vortex)("Boiler house")
+        ChangeVortex(created)
+        Assert.True(created.Configuration.WriteToDatabase())
+
+        AssertVortexChanged(factory.GetDevice(Of Vortex)("Boiler house"))
+    End Sub
+
+    <Fact>
+    Public Sub VortexConfigurationSavedToXmlReadsBack()
+        Dim file = Path.Combine(WorkDir, "vx.ppxml")
+        Dim source = New DeviceFactory().GetDevice(Of Vortex)("B")
+        ChangeVortex(source)
+        Assert.True(source.Configuration.WriteToXML(file))
+
+        AssertVortexChanged(New DeviceFactory().GetDevice(Of Vortex)(New FileInfo(file)))
+    End Sub
+End Class
