@@ -155,7 +155,7 @@ Public MustInherit Class Device
     Public Property Configuration As ConfigurationData
     Public Property Operational As OperationalData
     Public Property Logging As DeviceDataObject
-    Public Property Language As LanguageData
+    Public Overridable Property Language As LanguageData
 #End Region
 
     Protected Sub New()

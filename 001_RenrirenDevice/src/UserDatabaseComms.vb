@@ -49,7 +49,7 @@ Public Class UserDatabaseComms
     End Function
 
     ''' <summary> Registers a setup of that name and type and returns its new DeviceKey </summary>
-    Friend Function AddDevice(name As String, type As DeviceType) As Integer
+    Public Function AddDevice(name As String, type As DeviceType) As Integer
         Dim fields As New List(Of ReadWriteObject) From {
             New ReadWriteObject("Name", name, ReadWriteObject.FieldType.String),
             New ReadWriteObject("Type", CInt(type), ReadWriteObject.FieldType.Int)}
