@@ -14,9 +14,9 @@ Public Class GasMonitorScanner
     End Property
 
     Protected Overrides Sub ScanPort(port As String, addr As Integer, Optional rate As Integer = 9600)
-        ' The port name must be "COM" followed by digits; "COM7" gives progress 7. Any other name
-        ' fails to convert before the Try.
-        Dim progress As Integer = port.Replace("COM", "")
+        ' The progress is the number at the end of the port name: "COM7" and "/dev/ttyUSB7" give 7, a
+        ' name without one gives 0.
+        Dim progress As Integer = Val(Text.RegularExpressions.Regex.Match(port, "\d+$").Value)
         Dim result As Object = "No Data"
         Try
             Dim scannedGasMonitor = Factory.GetDevice(Of GasMonitor)(port, 0, rate)

@@ -18,9 +18,9 @@ Public Class VortexScanner
 
 
     Protected Overrides Sub ScanPort(port As String, addr As Integer, Optional rate As Integer = 9600)
-        ' Port names must be "COMn"; "COM7" reports progress 7. This conversion is outside the
-        ' Try, so any other name throws to the caller.
-        Dim progress As Integer = CInt(port.Replace("COM", ""))
+        ' The progress is the number at the end of the port name: "COM7" and "/dev/ttyUSB7" both
+        ' report 7, a name without one reports 0.
+        Dim progress As Integer = Val(Text.RegularExpressions.Regex.Match(port, "\d+$").Value)
         Dim result As Object = "No Data"
 
         Try
