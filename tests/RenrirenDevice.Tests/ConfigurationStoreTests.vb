@@ -100,4 +100,21 @@ Public Class ConfigurationStoreTests
 
         AssertVortexChanged(New DeviceFactory().GetDevice(Of Vortex)(New FileInfo(file)))
     End Sub
+    <Fact>
+    Public Sub InsertHandsBackTheNewRowKeyAndUpdateUsesIt()
+        Dim db As New UserDatabaseComms()
+        Dim first As Object = 0
+        Dim second As Object = 0
+        Dim row = Function(serial As String) New List(Of DatabaseComms.ReadWriteObject) From {
+            New DatabaseComms.ReadWriteObject("DeviceSerial", serial, DatabaseComms.ReadWriteObject.FieldType.String),
+            New DatabaseComms.ReadWriteObject("[Type]", 0, DatabaseComms.ReadWriteObject.FieldType.Int)}
+        Assert.Equal(DatabaseComms.DatabaseResult.Success, db.WriteValuesToTable("Logs", row("S1"), first, True, "ID"))
+        Assert.Equal(DatabaseComms.DatabaseResult.Success, db.WriteValuesToTable("Logs", row("S2"), second, True, "ID"))
+        Assert.True(CInt(first) > 0)
+        Assert.Equal(CInt(first) + 1, CInt(second))
+
+        Assert.Equal(DatabaseComms.DatabaseResult.Success, db.WriteValuesToTable("Logs", row("S3"), second, False, "ID"))
+        Assert.Equal(DatabaseComms.DatabaseResult.Success, db.GetValuesFromTable("Logs", second, "ID"))
+        Assert.Equal("S3", db.DataTable.Rows(0).Item("DeviceSerial"))
+    End Sub
 End Class
