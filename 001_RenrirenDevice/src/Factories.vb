@@ -29,15 +29,15 @@ Public Class DeviceFactory
     Public Property DatabaseFactory As IDatabaseConnectionFactory
 
     ''' <summary>
-    ''' A live device on port at address and rate: its comms are opened and it must answer
-    ''' (AreYouThere) and give its identity (GetIDData). Nothing when it does not.
+    ''' A live device on port at address and rate: its comms are opened, it must give its identity
+    ''' (GetIDData) and then answer as that device (AreYouThere). Nothing when it does not.
     ''' </summary>
     Public Function GetDevice(Of T As {Device, New})(port As String, addr As Integer, rate As Integer) As T Implements IDeviceFactory.GetDevice
         Dim dev As New T()
         dev.Factory = Me
         dev.InitLive(port, addr, rate, ConnectionFactory, DatabaseFactory)
-        If Not dev.AreYouThere() Then Return Nothing
         If Not dev.GetIDData() Then Return Nothing
+        If Not dev.AreYouThere() Then Return Nothing
         Return dev
     End Function
 
