@@ -1,0 +1,15 @@
+''' <summary>
+''' The base of the program's windows (the main window and the dialogs), drawn in the colour theme.
+''' </summary>
+Public Class Container
+    Inherits Form
+
+    Public Sub New()
+        Font = New Font("Segoe UI", 12.0F, FontStyle.Regular, GraphicsUnit.Pixel)
+        If AppGlobals.ActiveColourTheme IsNot Nothing Then
+            BackColor = AppGlobals.ActiveColourTheme.BackGround
+            ForeColor = AppGlobals.ActiveColourTheme.ForeGround
+        End If
+    End Sub
+
+End Class

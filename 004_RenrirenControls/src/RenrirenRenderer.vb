@@ -1,0 +1,77 @@
+''' <summary>
+''' Draws menus and context menus in the colours of the active colour theme.
+''' </summary>
+Public Class RenrirenRenderer
+    Inherits ToolStripProfessionalRenderer
+
+    Public Sub New()
+        MyBase.New(New ThemeColorTable())
+        RoundedEdges = False
+    End Sub
+
+    Protected Overrides Sub OnRenderItemText(e As ToolStripItemTextRenderEventArgs)
+        If AppGlobals.ActiveColourTheme IsNot Nothing Then
+            e.TextColor = If(e.Item.Enabled, AppGlobals.ActiveColourTheme.ForeGround, AppGlobals.ActiveColourTheme.Disabled)
+        End If
+        MyBase.OnRenderItemText(e)
+    End Sub
+
+    Private Class ThemeColorTable
+        Inherits ProfessionalColorTable
+
+        Private ReadOnly Property Theme As IColourTheme
+            Get
+                Return If(AppGlobals.ActiveColourTheme, New LightTheme())
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ToolStripDropDownBackground As Color
+            Get
+                Return Theme.BackGround
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ImageMarginGradientBegin As Color
+            Get
+                Return Theme.BackGround
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ImageMarginGradientMiddle As Color
+            Get
+                Return Theme.BackGround
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ImageMarginGradientEnd As Color
+            Get
+                Return Theme.BackGround
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuBorder As Color
+            Get
+                Return Theme.Border
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuItemBorder As Color
+            Get
+                Return Theme.Primary
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuItemSelected As Color
+            Get
+                Return Theme.Primary.Brighten(If(Theme.IsDark, 0.7F, 1.6F))
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property SeparatorDark As Color
+            Get
+                Return Theme.Border
+            End Get
+        End Property
+    End Class
+
+End Class
