@@ -12,8 +12,8 @@ Public Class MenuPanel
         [Default]
     End Enum
 
-    Private ReadOnly mnuMain As New MenuStrip With {.Dock = DockStyle.Left, .AutoSize = True, .Renderer = New RenrirenRenderer()}
-    Private ReadOnly lblDevice As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleRight,
+    Private ReadOnly mnuMain As New MenuStrip With {.Dock = DockStyle.Fill, .Renderer = New RenrirenRenderer()}
+    Private ReadOnly lblDevice As New Label With {.Dock = DockStyle.Right, .Width = 400, .TextAlign = ContentAlignment.MiddleRight,
                                                   .Padding = New Padding(0, 0, 10, 0), .AutoEllipsis = True}
 
     Friend Event NewClicked As EventHandler
@@ -29,8 +29,8 @@ Public Class MenuPanel
         mnuMain.Items.Add(New ToolStripMenuItem("Open", Sub(s, e) RaiseEvent OpenClicked(Me, e)) With {.Name = "mnuOpen", .MenuButtonType = MenuButtonType.Default})
         mnuMain.Items.Add(New ToolStripMenuItem("Scan", Sub(s, e) RaiseEvent ScanClicked(Me, e)) With {.Name = "mnuScan", .MenuButtonType = MenuButtonType.Default})
         mnuMain.Items.Add(New ToolStripMenuItem("Settings", Sub(s, e) RaiseEvent SettingsClicked(Me, e)) With {.Name = "mnuSettings", .MenuButtonType = MenuButtonType.Default})
-        Controls.Add(lblDevice)
         Controls.Add(mnuMain)
+        Controls.Add(lblDevice)
     End Sub
 
     ''' <summary>

@@ -90,7 +90,9 @@ Public Class NumericUpDown
 
     Protected Overrides Sub UpdateEditText()
         MyBase.UpdateEditText()
-        If _unit <> "" AndAlso Not MyBase.Text.EndsWith(" " & _unit) Then MyBase.Text = MyBase.Text & " " & _unit
+        ' The unit goes straight into the edit box: setting Text again would validate and update anew.
+        Dim edit = Controls.OfType(Of System.Windows.Forms.TextBox)().FirstOrDefault()
+        If edit IsNot Nothing AndAlso _unit <> "" AndAlso Not edit.Text.EndsWith(" " & _unit) Then edit.Text = edit.Text & " " & _unit
     End Sub
 
 End Class

@@ -168,6 +168,7 @@ Public Class SideBarButton
 
     Public Sub New()
         MenuStyle = True
+        If AppGlobals.ActiveColourTheme IsNot Nothing Then BackColor = AppGlobals.ActiveColourTheme.BackGround
         Dock = DockStyle.Top
         Height = 40
         TextAlign = ContentAlignment.MiddleLeft
