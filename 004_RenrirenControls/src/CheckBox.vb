@@ -21,6 +21,18 @@ Public Class CheckBox
     ''' </summary>
     Public Property IsChanged As Boolean
 
+    ''' <summary>
+    ''' False keeps the text on one line (cut short with an ellipsis when it does not fit).
+    ''' </summary>
+    Public Property WordWrap As Boolean
+        Get
+            Return Not AutoEllipsis
+        End Get
+        Set(value As Boolean)
+            AutoEllipsis = Not value
+        End Set
+    End Property
+
     Private ReadOnly Property TextId As String Implements ILocalised.TextId
         Get
             Return Identifier
