@@ -282,12 +282,12 @@ Partial Public Class Gasmaster
 
 #Region "File Methods"
         ''' <summary>
-        ''' Writes the configuration to path (replacing the file), root element = the device type's
-        ''' name: File/Section "Config", then System, Service, Language and Channel_1 to Channel_4.
+        ''' Writes the configuration to path (replacing the file), root element "GasmasterII" or
+        ''' "GasmasterIII": File/Section "Config", then System, Service, Language and Channel_1 to Channel_4.
         ''' </summary>
         Public Overrides Function WriteToXML(path As String) As Boolean
             If File.Exists(path) Then File.Delete(path)
-            Dim doc As New ConfigXmlDocument(path, Parent.Type.ToString, False)
+            Dim doc As New ConfigXmlDocument(path, CType(Parent, Gasmaster).TypeName, False)
 
             doc.SaveSetting("File", "Section", "Config")
             doc.SaveSetting("System", "ConfiguredSerial", ConfiguredSerial)
@@ -373,71 +373,51 @@ Partial Public Class Gasmaster
 
 #Region "Report"
         ''' <summary>
-        ''' The printed configuration report: a heading, then tables of the system settings and of
-        ''' each fitted channel (WPF; it cannot be built under Mono).
+        ''' The configuration report: the system settings, then each fitted channel, one "name: value"
+        ''' line each. The inherited WriteToDocument prints it as a FlowDocument; no WPF type is named
+        ''' here, as Mono cannot load a class that overrides a member with WPF types.
         ''' </summary>
-        Public Overrides Function WriteToDocument() As System.Windows.Documents.FlowDocument
-            Dim doc As New System.Windows.Documents.FlowDocument() With {.FontFamily = New System.Windows.Media.FontFamily("Segoe UI"), .FontSize = 12}
+        Public Overrides Function WriteToText() As String
+            Dim page As New Text.StringBuilder
+            Dim line = Sub(name As String, value As Object) page.AppendLine(If(name = "", "", name & ": ") & CStr(value))
 
-            Dim title As New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run("Configuration Report")) With {.FontSize = 20, .FontWeight = System.Windows.FontWeights.Bold}
-            doc.Blocks.Add(title)
-            doc.Blocks.Add(New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run(
-                "Generated at " & String.Format("{0:HH:mm:ss on dd MMM yyyy}", DateTime.Now) & " for " & SystemName)))
-
-            Dim sys As New List(Of String()) From {
-                New String() {"Panel", Parent.Type.ToString},
-                New String() {"Serial Number", ConfiguredSerial},
-                New String() {"System Type", SystemType.ToString},
-                New String() {"Modbus Address", ModbusAddress.ToString},
-                New String() {"Modbus Stop Bits", ModbusStopBits.ToString},
-                New String() {"Common Alarm Low Relay", CommonRelayLowType.ToString & ", " & CommonRelayLowEnergisation.ToString},
-                New String() {"Common Alarm High Relay", CommonRelayHighType.ToString & ", " & CommonRelayHighEnergisation.ToString},
-                New String() {"Common Fault Relay", CommonRelayFaultType.ToString & ", " & CommonRelayFaultEnergisation.ToString},
-                New String() {"Sounder Drive", SounderAVDriveType.ToString},
-                New String() {"Beacon Drive", BeaconAVDriveType.ToString},
-                New String() {"Mains Failure", MainsFailConfig.ToString},
-                New String() {"Display Contrast", MenuDisplayContrast.ToString & " (menu), " & ChannelDisplayContrast.ToString & " (channels)"},
-                New String() {"Language", If(Parent.Language?.Name, "")}
-            }
-            AddTable(doc, "System Configuration", sys)
+            line("Configuration Report", "Generated at " & String.Format("{0:HH:mm:ss on dd MMM yyyy}", DateTime.Now))
+            line("", "For " & SystemName)
+            page.AppendLine()
+            page.AppendLine("System Configuration")
+            line("Panel", CType(Parent, Gasmaster).TypeName)
+            line("Serial Number", ConfiguredSerial)
+            line("System Type", If(SystemType = GasmasterSystemType.FourChannel, "Four Channel", "One Channel"))
+            line("Modbus Address", ModbusAddress)
+            line("Modbus Stop Bits", ModbusStopBits.ToString)
+            line("Common Alarm Low Relay", CommonRelayLowType.ToString & ", " & CommonRelayLowEnergisation.ToString)
+            line("Common Alarm High Relay", CommonRelayHighType.ToString & ", " & CommonRelayHighEnergisation.ToString)
+            line("Common Fault Relay", CommonRelayFaultType.ToString & ", " & CommonRelayFaultEnergisation.ToString)
+            line("Sounder Drive", SounderAVDriveType.ToString)
+            line("Beacon Drive", BeaconAVDriveType.ToString)
+            line("Mains Failure", MainsFailConfig.ToString)
+            line("Display Contrast", MenuDisplayContrast.ToString & " (menu), " & ChannelDisplayContrast.ToString & " (channels)")
+            line("Language", If(Parent.Language?.Name, ""))
 
             For n As Integer = 1 To Channels
                 Dim c = ChannelData(n - 1)
                 If c.Type = GasmasterChannelType.Disabled Then Continue For
-                Dim rows As New List(Of String()) From {
-                    New String() {"Name", c.GasName},
-                    New String() {"Location", c.Location},
-                    New String() {"Type", c.Type.ToString},
-                    New String() {"Range", c.Range.ToString & " " & c.Unit.ToString},
-                    New String() {"Input Scale Limit", c.InputScaleLimit.ToString},
-                    New String() {"Interpret Low", c.InterpretLow.ToString},
-                    New String() {"Zero Suppression", c.ApplyZFS.ToString},
-                    New String() {"Reset Time", c.ResetTime.ToString & " s"},
-                    New String() {"Stabilisation Time", c.StabilisationTime.ToString & " s"},
-                    New String() {"Alarm 1", c.Alarm1On.ToString & " (off " & c.Alarm1Off.ToString & "), " & c.Alarm1Direction.ToString & ", " & c.Alarm1RelayType.ToString & ", " & c.Alarm1RelayEnergisation.ToString & ", " & c.Alarm1Silent.ToString},
-                    New String() {"Alarm 2", c.Alarm2On.ToString & ", " & c.Alarm2Direction.ToString & ", " & c.Alarm2RelayType.ToString & ", " & c.Alarm2RelayEnergisation.ToString}
-                }
-                AddTable(doc, "Channel " & n.ToString, rows)
+                page.AppendLine()
+                page.AppendLine("Channel " & n.ToString)
+                line("Name", c.GasName)
+                line("Location", c.Location)
+                line("Type", c.Type.ToString)
+                line("Range", c.Range.ToString & " " & c.Unit.ToString)
+                line("Input Scale Limit", c.InputScaleLimit)
+                line("Interpret Low", c.InterpretLow.ToString)
+                line("Zero Suppression", c.ApplyZFS.ToString)
+                line("Reset Time", c.ResetTime.ToString & " s")
+                line("Stabilisation Time", c.StabilisationTime.ToString & " s")
+                line("Alarm 1", c.Alarm1On.ToString & " (off " & c.Alarm1Off.ToString & "), " & c.Alarm1Direction.ToString & ", " & c.Alarm1RelayType.ToString & ", " & c.Alarm1RelayEnergisation.ToString & ", " & c.Alarm1Silent.ToString)
+                line("Alarm 2", c.Alarm2On.ToString & ", " & c.Alarm2Direction.ToString & ", " & c.Alarm2RelayType.ToString & ", " & c.Alarm2RelayEnergisation.ToString)
             Next
-            Return doc
+            Return page.ToString
         End Function
-
-        ''' <summary> A heading and a two-column table of name/value rows </summary>
-        Private Shared Sub AddTable(doc As System.Windows.Documents.FlowDocument, heading As String, rows As List(Of String()))
-            doc.Blocks.Add(New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run(heading)) With {.FontSize = 16, .FontWeight = System.Windows.FontWeights.Bold})
-            Dim table As New System.Windows.Documents.Table() With {.CellSpacing = 0}
-            table.Columns.Add(New System.Windows.Documents.TableColumn() With {.Width = New System.Windows.GridLength(200)})
-            table.Columns.Add(New System.Windows.Documents.TableColumn())
-            Dim group As New System.Windows.Documents.TableRowGroup()
-            For Each r In rows
-                Dim tr As New System.Windows.Documents.TableRow()
-                tr.Cells.Add(New System.Windows.Documents.TableCell(New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run(r(0)))))
-                tr.Cells.Add(New System.Windows.Documents.TableCell(New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run(r(1)))))
-                group.Rows.Add(tr)
-            Next
-            table.RowGroups.Add(group)
-            doc.Blocks.Add(table)
-        End Sub
 #End Region
 
     End Class
