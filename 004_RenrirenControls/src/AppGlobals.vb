@@ -124,6 +124,8 @@ Public NotInheritable Class AppGlobals
             End SyncLock
             msg.Attachments.Add(New Attachment(New MemoryStream(log), Path.GetFileName(SupportLogPath), "text/plain"))
             Using client As New SmtpClient()
+                ' A pickup folder (mail written as files) must exist before the message goes in.
+                If Not String.IsNullOrEmpty(client.PickupDirectoryLocation) Then Directory.CreateDirectory(client.PickupDirectoryLocation)
                 client.Send(msg)
             End Using
         End Using

@@ -131,6 +131,19 @@ Public Class ComboBox
         MyBase.OnSelectedIndexChanged(e)
     End Sub
 
+    ''' <summary>
+    ''' Draws an item when the designer made the list owner-drawn.
+    ''' </summary>
+    Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
+        e.DrawBackground()
+        If e.Index >= 0 AndAlso e.Index < Items.Count Then
+            TextRenderer.DrawText(e.Graphics, GetItemText(Items(e.Index)), e.Font, e.Bounds, e.ForeColor,
+                                  TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+        End If
+        e.DrawFocusRectangle()
+        MyBase.OnDrawItem(e)
+    End Sub
+
     Protected Overrides Sub OnTextUpdate(e As EventArgs)
         If Not Loading Then IsChanged = True
         MyBase.OnTextUpdate(e)
