@@ -15,40 +15,52 @@ Public Class GasDatabaseComms
 
     ''' <summary>
     ''' The languages for LanguageType, in ID order (English first). The position in this list is
-    ''' what the configuration's SelectedLanguage keeps.
+    ''' what the configuration's SelectedLanguage keeps. Empty, with LastError set, when the database
+    ''' cannot be read.
     ''' </summary>
     Public Function GetLanguages() As IEnumerable(Of LanguageInfo)
         Dim ret As New List(Of LanguageInfo)
-        Using conn = OpenConnection(), cmd = conn.CreateCommand()
-            cmd.CommandText = "SELECT ID, Name FROM GasmasterLanguage WHERE DeviceType = 0 OR DeviceType = @t ORDER BY ID"
-            AddParameter(cmd, "@t", CInt(LanguageType))
-            Using reader = cmd.ExecuteReader()
-                While reader.Read()
-                    ret.Add(New LanguageInfo(CInt(reader("ID")), CStr(reader("Name"))))
-                End While
+        Try
+            Using conn = OpenConnection(), cmd = conn.CreateCommand()
+                cmd.CommandText = "SELECT ID, Name FROM GasmasterLanguage WHERE DeviceType = 0 OR DeviceType = @t ORDER BY ID"
+                AddParameter(cmd, "@t", CInt(LanguageType))
+                Using reader = cmd.ExecuteReader()
+                    While reader.Read()
+                        ret.Add(New LanguageInfo(CInt(reader("ID")), CStr(reader("Name"))))
+                    End While
+                End Using
             End Using
-        End Using
+        Catch ex As Exception
+            LastError = ex.Message
+        End Try
         Return ret
     End Function
 
-    ''' <summary> The language with this ID and its strings, ready to be given to a panel; Nothing when absent </summary>
+    ''' <summary>
+    ''' The language with this ID and its strings, ready to be given to a panel; Nothing when absent
+    ''' (or, with LastError set, when the database cannot be read).
+    ''' </summary>
     Public Function GetLanguage(id As Object) As Device.LanguageData
-        Dim lang As Gasmaster.LanguageData = Nothing
-        Using conn = OpenConnection(), cmd = conn.CreateCommand()
-            cmd.CommandText = "SELECT Name FROM GasmasterLanguage WHERE ID = @id"
-            AddParameter(cmd, "@id", CInt(id))
-            Dim name = cmd.ExecuteScalar()
-            If name Is Nothing OrElse IsDBNull(name) Then Return Nothing
-            lang = New Gasmaster.LanguageData() With {.Name = CStr(name)}
+        Try
+            Using conn = OpenConnection(), cmd = conn.CreateCommand()
+                cmd.CommandText = "SELECT Name FROM GasmasterLanguage WHERE ID = @id"
+                AddParameter(cmd, "@id", CInt(id))
+                Dim name = cmd.ExecuteScalar()
+                If name Is Nothing OrElse IsDBNull(name) Then Return Nothing
+                Dim lang As New Gasmaster.LanguageData() With {.Name = CStr(name)}
 
-            cmd.CommandText = "SELECT StringID, [Text] FROM GasmasterLanguageString WHERE LanguageID = @id ORDER BY StringID"
-            Using reader = cmd.ExecuteReader()
-                While reader.Read()
-                    lang.AddString(CInt(reader("StringID")), If(IsDBNull(reader("Text")), "", CStr(reader("Text"))))
-                End While
+                cmd.CommandText = "SELECT StringID, [Text] FROM GasmasterLanguageString WHERE LanguageID = @id ORDER BY StringID"
+                Using reader = cmd.ExecuteReader()
+                    While reader.Read()
+                        lang.AddString(CInt(reader("StringID")), If(IsDBNull(reader("Text")), "", CStr(reader("Text"))))
+                    End While
+                End Using
+                Return lang
             End Using
-        End Using
-        Return lang
+        Catch ex As Exception
+            LastError = ex.Message
+            Return Nothing
+        End Try
     End Function
 
 End Class
