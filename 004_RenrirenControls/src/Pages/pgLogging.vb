@@ -1,5 +1,3 @@
-Imports System.Windows.Forms.DataVisualization.Charting
-
 ''' <summary>
 ''' The event log page. On the left, pnlDevicePage hosts the device's own logging page (made by
 ''' CreateDevicePage: its read, clear and abort controls) above the list of the device's logs saved
@@ -75,7 +73,7 @@ Public Class pgLogging
 
     Private lvwLog As New ListViewEx
     Private ReadOnly lvwSaved As New ListViewEx
-    Private ReadOnly chtLog As New Chart
+    Private ReadOnly chtLog As New LogChart
     Private ReadOnly pnlList As New Panel
     Private WithEvents cmbFilter As New ComboBox
     Private ReadOnly AllItems As New List(Of ListViewExItem)
@@ -84,7 +82,8 @@ Public Class pgLogging
 
     Public Sub New()
         SuspendLayout()
-        Dim split As New SplitContainer With {.Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1, .SplitterDistance = 300}
+        Size = New Size(900, 600)
+        Dim split As New SplitContainer With {.Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1}
 
         pnlDevicePage = New Panel With {.Name = "pnlDevicePage", .Dock = DockStyle.Top, .Height = 320}
         Dim lblSaved As New Label With {.Identifier = "SavedLogs", .Text = LoadText("SavedLogs"), .Dock = DockStyle.Top, .Height = 24,
@@ -103,18 +102,13 @@ Public Class pgLogging
         pnlList.Controls.Add(lvwLog)
         pnlList.Controls.Add(cmbFilter)
 
-        Dim area As New ChartArea("Log")
-        area.AxisX.LabelStyle.Format = "dd/MM HH:mm"
-        area.AxisX.IntervalAutoMode = IntervalAutoMode.VariableCount
-        area.AxisY2.Enabled = AxisEnabled.Auto
-        chtLog.ChartAreas.Add(area)
-        chtLog.Legends.Add(New Legend("Channels") With {.Docking = Docking.Bottom})
         chtLog.Dock = DockStyle.Fill
         chtLog.Visible = False
 
         split.Panel2.Controls.Add(pnlList)
         split.Panel2.Controls.Add(chtLog)
         Controls.Add(split)
+        split.SplitterDistance = 300
         ResumeLayout(False)
         ResetFilter()
     End Sub
@@ -194,7 +188,7 @@ Public Class pgLogging
         pnlList.Controls.Add(lvwLog)
         lvwLog.BringToFront()
         ResetFilter()
-        chtLog.Series.Clear()
+        chtLog.Section = Nothing
     End Sub
 
     ''' <summary> True shows the event list, False the chart of readings </summary>
@@ -226,24 +220,8 @@ Public Class pgLogging
 #Region "Chart"
     ''' <summary> Draws section's readings (and lists its events, if any) </summary>
     Public Sub SetSection(section As LogSection)
-        chtLog.Series.Clear()
-        If section Is Nothing Then Return
-        For Each gs In section.Series
-            Dim s As New Series(gs.Name & If(String.IsNullOrEmpty(gs.Unit), "", " (" & gs.Unit & ")")) With {
-                .ChartType = SeriesChartType.FastLine,
-                .XValueType = ChartValueType.DateTime,
-                .Color = gs.Colour,
-                .YAxisType = If(gs.LeftYAxis, AxisType.Primary, AxisType.Secondary)}
-            For Each p In gs.Points
-                s.Points.AddXY(p.Key, p.Value)
-            Next
-            chtLog.Series.Add(s)
-        Next
-        Dim area = chtLog.ChartAreas(0)
-        area.AxisX.Minimum = section.StartTime.ToOADate()
-        area.AxisX.Maximum = Math.Max(section.EndTime.ToOADate(), section.StartTime.AddMinutes(1).ToOADate())
-        area.RecalculateAxesScale()
-        If section.Events IsNot Nothing Then
+        chtLog.Section = section
+        If section IsNot Nothing AndAlso section.Events IsNot Nothing Then
             For Each ev In section.Events
                 AddEventType(ev.Category)
                 AddListViewItem(ev)
@@ -251,6 +229,89 @@ Public Class pgLogging
             RefreshLog()
         End If
     End Sub
+
+    ''' <summary>
+    ''' Draws a LogSection: time across, the left-axis series against the left scale and the others
+    ''' against the right scale, with a key of the series below. (Mono's charting library cannot add
+    ''' a chart area, so the chart is drawn here.)
+    ''' </summary>
+    Private Class LogChart
+        Inherits Control
+
+        Private _Section As LogSection
+
+        Public Sub New()
+            SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint, True)
+            BackColor = Color.White
+        End Sub
+
+        Public Property Section As LogSection
+            Get
+                Return _Section
+            End Get
+            Set(value As LogSection)
+                _Section = value
+                Invalidate()
+            End Set
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If _Section Is Nothing OrElse _Section.Series.Count = 0 Then Return
+            Dim g = e.Graphics
+            Dim lineH = CInt(Font.GetHeight(g)) + 2
+            Dim keyRows = (_Section.Series.Count + 3) \ 4
+            Dim plot As New Rectangle(60, 10, Math.Max(10, Width - 120), Math.Max(10, Height - 30 - lineH * (keyRows + 1)))
+            Dim t0 = _Section.StartTime.ToOADate()
+            Dim t1 = Math.Max(_Section.EndTime.ToOADate(), _Section.StartTime.AddMinutes(1).ToOADate())
+            Dim left = Range(True)
+            Dim right = Range(False)
+
+            g.DrawRectangle(Pens.Gray, plot)
+            TextRenderer.DrawText(g, _Section.StartTime.ToString("dd/MM HH:mm"), Font, New Point(plot.Left, plot.Bottom + 2), Color.Black)
+            Dim endText = Date.FromOADate(t1).ToString("dd/MM HH:mm")
+            TextRenderer.DrawText(g, endText, Font, New Point(plot.Right - TextRenderer.MeasureText(endText, Font).Width, plot.Bottom + 2), Color.Black)
+            If left IsNot Nothing Then
+                TextRenderer.DrawText(g, left.Item2.ToString("G4"), Font, New Rectangle(0, plot.Top, 58, lineH), Color.Black, TextFormatFlags.Right)
+                TextRenderer.DrawText(g, left.Item1.ToString("G4"), Font, New Rectangle(0, plot.Bottom - lineH, 58, lineH), Color.Black, TextFormatFlags.Right)
+            End If
+            If right IsNot Nothing Then
+                TextRenderer.DrawText(g, right.Item2.ToString("G4"), Font, New Point(plot.Right + 2, plot.Top), Color.Black)
+                TextRenderer.DrawText(g, right.Item1.ToString("G4"), Font, New Point(plot.Right + 2, plot.Bottom - lineH), Color.Black)
+            End If
+
+            Dim keyX = 10
+            Dim keyY = plot.Bottom + lineH + 4
+            For i = 0 To _Section.Series.Count - 1
+                Dim gs = _Section.Series(i)
+                Dim scale = If(gs.LeftYAxis, left, right)
+                Using p As New Pen(gs.Colour, 1.5F)
+                    If scale IsNot Nothing AndAlso gs.Points.Count > 1 Then
+                        Dim pts = gs.Points.Select(Function(pt) New PointF(
+                            CSng(plot.Left + (pt.Key.ToOADate() - t0) / (t1 - t0) * plot.Width),
+                            CSng(plot.Bottom - (pt.Value - scale.Item1) / (scale.Item2 - scale.Item1) * plot.Height))).ToArray()
+                        g.SetClip(plot)
+                        g.DrawLines(p, pts)
+                        g.ResetClip()
+                    End If
+                    Dim kx = keyX + (i Mod 4) * ((Width - 20) \ 4)
+                    Dim ky = keyY + (i \ 4) * lineH
+                    g.DrawLine(p, kx, ky + lineH \ 2, kx + 16, ky + lineH \ 2)
+                    TextRenderer.DrawText(g, gs.Name & If(String.IsNullOrEmpty(gs.Unit), "", " (" & gs.Unit & ")"), Font, New Point(kx + 20, ky), Color.Black)
+                End Using
+            Next
+        End Sub
+
+        ''' <summary> Lowest and highest value of the series on one side (never an empty span); Nothing when none </summary>
+        Private Function Range(leftAxis As Boolean) As Tuple(Of Single, Single)
+            Dim values = _Section.Series.Where(Function(s) s.LeftYAxis = leftAxis).SelectMany(Function(s) s.Points).Select(Function(p) p.Value).ToList()
+            If values.Count = 0 Then Return Nothing
+            Dim lo = Math.Min(0, values.Min())
+            Dim hi = values.Max()
+            If hi <= lo Then hi = lo + 1
+            Return Tuple.Create(lo, hi)
+        End Function
+    End Class
 #End Region
 
 #Region "Saved logs"
