@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The kinds of panel the library knows. The value is stored in the user database and written to the
-''' panels, so values are never renumbered. Each value has its canonical name declared first (ToString is
-''' written as the XML root name), then the other spellings the pages use as aliases.
+''' panels, so values are never renumbered. Each value has its canonical name declared first, then the
+''' other spellings the pages use as aliases. ToString of an aliased value may give any of its names
+''' (Mono picks by binary search), so files name a type through DeviceTypeName.
 ''' </summary>
 Public Enum DeviceType
     Unknown = 0
@@ -24,6 +25,21 @@ Public Enum DeviceType
     dtGasPointManager = GasmasterIII
     GMX4 = 18
 End Enum
+
+''' <summary> The canonical names of the device types, as saved files name them </summary>
+Public Module DeviceTypeNames
+    ''' <summary> "GasMonitor", "Vortex", "GasmasterII", "GasmasterIII", "GMX4" or "Unknown" </summary>
+    Public Function DeviceTypeName(type As DeviceType) As String
+        Select Case type
+            Case DeviceType.GasMonitor : Return "GasMonitor"
+            Case DeviceType.Vortex : Return "Vortex"
+            Case DeviceType.GasmasterII : Return "GasmasterII"
+            Case DeviceType.GasmasterIII : Return "GasmasterIII"
+            Case DeviceType.GMX4 : Return "GMX4"
+            Case Else : Return "Unknown"
+        End Select
+    End Function
+End Module
 
 ''' <summary>
 ''' The features a device may support, reachable as Renriren.Device.FeatureType from code that is not a

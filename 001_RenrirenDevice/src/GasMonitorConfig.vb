@@ -906,7 +906,7 @@ Partial Public Class GasMonitor
         ''' rather than 100. Relays are not reversed here, unlike in the byte layout.
         ''' </summary>
         Public Overrides Function ReadFromXML(ByVal path As String) As Boolean
-            Dim xomCfg As New ConfigXmlDocument(path, Parent.Type.ToString(), False)
+            Dim xomCfg As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
             Dim section As String
 
             Data.SystemData.Address = xomCfg.GetSetting("System", "Address", 0)
@@ -956,7 +956,7 @@ Partial Public Class GasMonitor
         End Function
 
         Public Overrides Function WriteToXML(ByVal path As String) As Boolean
-            Dim xomCfg As New ConfigXmlDocument(path, Parent.Type.ToString(), False)
+            Dim xomCfg As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
             Dim section As String
 
             xomCfg.SaveSetting("System", "Address", Data.SystemData.Address)

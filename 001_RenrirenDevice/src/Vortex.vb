@@ -2165,7 +2165,7 @@ Public Class Vortex
         Public Overrides Function ReadFromXML(ByVal path As String) As Boolean
             Dim doc As ConfigXmlDocument
 
-            doc = New ConfigXmlDocument(path, Parent.Type.ToString, False)
+            doc = New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
 
             _FileType = CType(doc.GetSetting("File", "Section", "UnknownXML"), String)
 
@@ -2305,7 +2305,7 @@ Public Class Vortex
             doc = New System.Xml.XmlDocument()
             doc.PreserveWhitespace = True
             doc.AppendChild(CreateXmlDeclaration())
-            rootNode = CreateElement(Parent.Type.ToString)
+            rootNode = CreateElement(DeviceTypeName(Parent.Type))
             doc.AppendChild(rootNode)
 
             fileNode = CreateElement("File")

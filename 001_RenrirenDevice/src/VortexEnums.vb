@@ -34,9 +34,8 @@ Public Module VortexEnums
             Case VortexRangeType.Max2 : Return "0 - 2.0"
             Case VortexRangeType.Max2Pt5 : Return "0 - 2.5"
             Case VortexRangeType.Max5 : Return "0 - 5.0"
-            ' Builds the text from the member name by dropping its first three characters, so
-            ' Max250 gives "0 - 250.0". Renaming a member changes the text shown.
-            Case Else : Return "0 - " + val.ToString().Substring(3) + ".0"
+            ' Builds the text from the range's full scale, so Max250 gives "0 - 250.0".
+            Case Else : Return "0 - " + Vortex.RangeToSingle(val).ToString("0.0", Globalization.CultureInfo.InvariantCulture)
         End Select
     End Function
 

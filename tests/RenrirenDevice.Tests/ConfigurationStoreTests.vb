@@ -98,6 +98,8 @@ Public Class ConfigurationStoreTests
         ChangeVortex(source)
         Assert.True(source.Configuration.WriteToXML(file))
 
+        ' The root names the type canonically (files are opened by their root name).
+        Assert.Equal("Vortex", New ConfigXmlDocument(New FileInfo(file)).GetRoot())
         AssertVortexChanged(New DeviceFactory().GetDevice(Of Vortex)(New FileInfo(file)))
     End Sub
     <Fact>
