@@ -56,7 +56,8 @@ Public Class ScrollBarEx
                 Case DockStyle.Top, DockStyle.Bottom
                     docked += c.Height
                 Case DockStyle.None
-                    bottom = Math.Max(bottom, c.Bottom - _Control.DisplayRectangle.Top)
+                    ' A control anchored to the bottom follows the height given, so it sets none.
+                    If (c.Anchor And AnchorStyles.Bottom) = 0 Then bottom = Math.Max(bottom, c.Bottom - _Control.DisplayRectangle.Top)
             End Select
         Next
         Return Math.Max(docked + _Control.Padding.Vertical, bottom)
