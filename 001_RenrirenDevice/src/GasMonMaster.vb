@@ -135,9 +135,9 @@ Public Class GasMonMaster
                     ReadBytes(retData, offset, Req.ResponseSize)
             End Select
         Else
-            ' No reply is read; a header of the function code followed by "*" is built instead.
+            ' No reply is read; a reply of "*" followed by the function code is built instead.
             offset = 2
-            AppGlobals.AddStringToArray(retData, 0, Text.Encoding.ASCII.GetString({Req.FunctionCode, Asc("*")}), False)
+            AppGlobals.AddStringToArray(retData, 0, Text.Encoding.ASCII.GetString({Asc("*"), Req.FunctionCode}), False)
         End If
 
         ' Trims the buffer to the bytes actually filled.
