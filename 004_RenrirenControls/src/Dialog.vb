@@ -36,12 +36,22 @@ Public Class Dialog
     Public Sub New()
         SuspendLayout()
         pnlDialog = New Panel With {.Name = "pnlDialog", .Dock = DockStyle.Fill}
-        pnlTitle = New Panel With {.Name = "pnlTitle", .Dock = DockStyle.Top, .Height = 29, .BorderBottom = True,
-                                   .BackgroundStyle = Panel.PanelBackgroundStyle.ThemePanel}
+        pnlTitle = New Panel With {.Name = "pnlTitle", .Dock = DockStyle.Top, .Height = 29,
+                                   .BorderBottom = True}
         picImage = New PictureBox With {.Dock = DockStyle.Left, .Width = 29, .SizeMode = PictureBoxSizeMode.CenterImage}
         lblTitle = New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleLeft, .AutoEllipsis = True}
         btnClose = New Button With {.Name = "btnClose", .Dock = DockStyle.Right, .Width = 29, .Text = "X",
                                     .MenuStyle = True, .DialogResult = DialogResult.Cancel, .TabStop = False}
+        ' The window's own ForeColor is the title's; the dialog's controls take the theme's colours.
+        Dim theme = AppGlobals.ActiveColourTheme
+        If theme IsNot Nothing Then
+            pnlDialog.BackColor = theme.BackGround
+            pnlDialog.ForeColor = theme.ForeGround
+            pnlTitle.BackColor = theme.Primary
+            lblTitle.ForeColor = Color.White
+            btnClose.BackColor = theme.Primary
+            btnClose.ForeColor = Color.White
+        End If
         pnlTitle.Controls.Add(lblTitle)
         pnlTitle.Controls.Add(picImage)
         pnlTitle.Controls.Add(btnClose)

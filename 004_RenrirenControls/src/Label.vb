@@ -1,6 +1,6 @@
 ''' <summary>
-''' A label whose text comes from the active language (Identifier between Prefix and Suffix). Unless
-''' OverrideColor is set it takes the colour theme's text colour when it is created.
+''' A label whose text comes from the active language (Identifier between Prefix and Suffix). With
+''' OverrideColor it takes the colour theme's text colour when it is created.
 ''' </summary>
 Public Class Label
     Inherits System.Windows.Forms.Label
@@ -13,7 +13,7 @@ Public Class Label
     Public Property LicenseType As LicenseManager.LicenseType
 
     ''' <summary>
-    ''' True keeps the colour set on the label; False gives it the theme's text colour.
+    ''' True gives the label the theme's text colour in place of its own; False keeps its own colour.
     ''' </summary>
     Public Property OverrideColor As Boolean
 
@@ -25,7 +25,7 @@ Public Class Label
 
     Protected Overrides Sub OnCreateControl()
         MyBase.OnCreateControl()
-        If Not OverrideColor AndAlso AppGlobals.ActiveColourTheme IsNot Nothing Then
+        If OverrideColor AndAlso AppGlobals.ActiveColourTheme IsNot Nothing Then
             ForeColor = AppGlobals.ActiveColourTheme.ForeGround
         End If
     End Sub
