@@ -1,0 +1,47 @@
+Imports Renriren.Device
+Imports Xunit
+
+''' <summary>
+''' The library's jobs against the panel stand-in: a panel found on its port, its identity,
+''' configuration and readings read, and a configuration written that reads back the same.
+''' </summary>
+<Collection("Serial")>
+Public Class LivePanelTests
+
+    <Fact>
+    Public Sub VortexIsFoundReadAndTakesAConfiguration()
+        Using panel As New SimulatedPanel("vortex 5 25")
+            Dim vx = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
+            Assert.NotNull(vx)
+            Assert.False(String.IsNullOrEmpty(vx.Identifier))
+            Assert.False(String.IsNullOrEmpty(vx.Serial))
+
+            Assert.True(vx.GetMainOutput())
+            Assert.NotEqual(0S, vx.VortexOperational.RawGas(1))
+
+            vx.VortexConfiguration.DetectorData(2).Alarm1Level = 321
+            Assert.True(vx.Configuration.WriteToDevice(New List(Of Integer) From {Vortex.ConfigurationData.SectionID.Detectors}))
+
+            Dim again = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
+            Assert.Equal(321S, again.VortexConfiguration.DetectorData(2).Alarm1Level)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GasMonitorIsFoundReadAndTakesAConfiguration()
+        Using panel As New SimulatedPanel("gasmonitor 12.5")
+            Dim gm = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
+            Assert.NotNull(gm)
+            Assert.True(gm.CommsSuccess)
+
+            Assert.True(gm.GetMainOutput())
+            Assert.Equal(12.5F, gm.GasMonitorOperational(1))
+
+            gm.GasMonitorConfiguration.Data.ChannelData(0).Name = "NH3"
+            Assert.True(gm.Configuration.WriteToDevice())
+
+            Dim again = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
+            Assert.Equal("NH3", again.GasMonitorConfiguration.Data.ChannelData(0).Name)
+        End Using
+    End Sub
+End Class
