@@ -14,6 +14,7 @@ Public Class ConfigPage
     Protected Sections As List(Of Integer)
 
     Private DrawingControl As Control
+    Private ReadOnly FailedSections As New HashSet(Of ConfigSection)
 
     ''' <summary> Raised when a section was edited or the changed state must be checked again </summary>
     Public Event SectionsChanged As EventHandler
@@ -98,8 +99,9 @@ Public Class ConfigPage
             section.Device = Device
             section.Init()
             section.IsChanged = False
-            section.Enabled = True
+            If FailedSections.Remove(section) Then section.Enabled = True
         Catch ex As Exception
+            FailedSections.Add(section)
             section.Enabled = False
             AppGlobals.OutMsg(section.Text & ": " & ex.Message, False)
         End Try
