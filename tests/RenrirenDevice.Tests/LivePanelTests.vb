@@ -44,4 +44,23 @@ Public Class LivePanelTests
             Assert.Equal("NH3", again.GasMonitorConfiguration.Data.ChannelData(0).Name)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ScannerFindsAModbusPanelByItsIdentity()
+        Using panel As New SimulatedPanel("vortex 5")
+            Dim connections As New PtyConnectionFactory(panel.Port)
+            Dim scanner As New PortScanner(panel.Factory(), connections) With {
+                .COMPorts = New List(Of String) From {panel.Port}, .MinModbusAddress = 4, .MaxModbusAddress = 5}
+            Dim found As Device = Nothing
+            Dim detected As New Threading.ManualResetEventSlim()
+            AddHandler scanner.DeviceDetected, Sub(sender, e)
+                                                   found = e.Device
+                                                   detected.Set()
+                                               End Sub
+            scanner.Scan()
+            Assert.True(detected.Wait(30000))
+            Assert.IsType(Of Vortex)(found)
+            Assert.Equal(5, found.ModbusAddress)
+        End Using
+    End Sub
 End Class
