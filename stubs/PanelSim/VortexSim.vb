@@ -12,8 +12,8 @@ Public Class VortexSim
 	''' <summary> Full scale of range codes 9 (0-1) to 25 (0-10000) </summary>
 	Private Shared ReadOnly FullScales As Single() = {1, 2, 2.5, 5, 10, 20, 25, 50, 100, 200, 250, 500, 1000, 2000, 2500, 5000, 10000}
 
-	' Event types and fault codes written into the event log
-	Private Const EventAlarm As Byte = 1, EventAcceptReset As Byte = 3, EventInhibit As Byte = 6, EventFault As Byte = 8
+	' Event types and fault codes written into the event log; a log begins with a separator record
+	Private Const EventSeparator As Byte = 0, EventAlarm As Byte = 1, EventAcceptReset As Byte = 3, EventInhibit As Byte = 6, EventFault As Byte = 8
 	Private Const EventConfiguration As Byte = 11, EventPowerSupply As Byte = 12, EventService As Byte = 13
 	Private Const FaultUnderRange As Byte = 1, FaultOverRange As Byte = 2
 
@@ -88,6 +88,7 @@ Public Class VortexSim
 		For g As Integer = 0 To 126
 			Stored(7002 + 10 * g) = 0
 		Next
+		Log(EventSeparator)
 		Log(EventPowerSupply, 0)
 		Evaluate()
 	End Sub
@@ -293,6 +294,7 @@ Public Class VortexSim
 					Events.Clear()
 					LogPointer = 0
 					ServiceDate = {b(1), b(0), b(3), 0}
+					Log(EventSeparator)
 					Log(EventService, b(1), b(0), b(3))
 				Else
 					If a = 32 AndAlso Settings(0) >= 1 AndAlso Settings(0) <= 247 Then Address = CByte(Settings(0))
@@ -313,6 +315,7 @@ Public Class VortexSim
 			Stored(b) = 0
 		Next
 		Array.Copy(Value, Peak, 12)
+		Log(EventSeparator)
 		Log(EventPowerSupply, 0)
 	End Sub
 
