@@ -22,6 +22,9 @@ Public Module Program
 			Case "vortex"
 				If args.Length < 2 Then Return Usage()
 				Call New VortexSim(CByte(args(1)), Levels(args, 2)).Serve(input, output)
+			Case "gasmaster2", "gasmaster3"
+				If args.Length < 2 Then Return Usage()
+				Call New GasmasterSim(CByte(args(1)), If(args(0).EndsWith("3"), 3, 2), Levels(args, 2)).Serve(input, output)
 			Case Else
 				Return Usage()
 		End Select
