@@ -199,13 +199,13 @@ Public Class DatabaseComms
 
     ''' <summary>
     ''' True when a download of this device (type and serial) starting at firstLog, of logType, is
-    ''' already stored with count entries.
+    ''' already stored with at least count entries.
     ''' </summary>
     Public Function LogsExist(type As DeviceType, serial As String, firstLog As Long, logType As Integer, count As Integer) As Boolean
         Try
             Using conn = OpenConnection(), cmd = conn.CreateCommand()
                 cmd.CommandText = "SELECT COUNT(*) FROM Logs WHERE DeviceType = @t AND DeviceSerial = @s AND FirstLog = @f AND [Type] = @lt " &
-                                  "AND (SELECT COUNT(*) FROM LogData WHERE LogData.LogKey = Logs.ID) = @c"
+                                  "AND (SELECT COUNT(*) FROM LogData WHERE LogData.LogKey = Logs.ID) >= @c"
                 AddParameter(cmd, "@t", CInt(type))
                 AddParameter(cmd, "@s", serial)
                 AddParameter(cmd, "@f", firstLog)

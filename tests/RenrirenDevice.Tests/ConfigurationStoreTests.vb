@@ -119,4 +119,23 @@ Public Class ConfigurationStoreTests
         Assert.Equal(DatabaseComms.DatabaseResult.Success, db.GetValuesFromTable("Logs", second, "ID"))
         Assert.Equal("S3", db.DataTable.Rows(0).Item("DeviceSerial"))
     End Sub
+
+    <Fact>
+    Public Sub LogsExistOnlyForTheSameDownloadWithItsEntries()
+        Dim db As New UserDatabaseComms()
+        Dim key As Object = 0
+        db.WriteValuesToTable("Logs", New List(Of DatabaseComms.ReadWriteObject) From {
+            New DatabaseComms.ReadWriteObject("DeviceType", 14, DatabaseComms.ReadWriteObject.FieldType.NumField),
+            New DatabaseComms.ReadWriteObject("DeviceSerial", "GM7", DatabaseComms.ReadWriteObject.FieldType.StringField),
+            New DatabaseComms.ReadWriteObject("[Type]", 1, DatabaseComms.ReadWriteObject.FieldType.NumField),
+            New DatabaseComms.ReadWriteObject("FirstLog", 1000UI, DatabaseComms.ReadWriteObject.FieldType.NumField)}, key, True, "ID")
+        db.WriteMultiValuesToTable("LogData", Enumerable.Range(1, 3).Select(Function(i) New List(Of DatabaseComms.ReadWriteObject) From {
+            New DatabaseComms.ReadWriteObject("LogKey", key, DatabaseComms.ReadWriteObject.FieldType.NumField),
+            New DatabaseComms.ReadWriteObject("Raw", i.ToString(), DatabaseComms.ReadWriteObject.FieldType.StringField)}).ToList())
+
+        Assert.True(db.LogsExist(DeviceType.GasMonitor, "GM7", 1000, 1, 3))
+        Assert.False(db.LogsExist(DeviceType.GasMonitor, "GM7", 1000, 1, 4))
+        Assert.False(db.LogsExist(DeviceType.GasMonitor, "GM7", 2000, 1, 3))
+        Assert.False(db.LogsExist(DeviceType.Vortex, "GM7", 1000, 1, 3))
+    End Sub
 End Class

@@ -63,4 +63,24 @@ Public Class LivePanelTests
             Assert.Equal(5, found.ModbusAddress)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GasMonitorLogsAreDownloadedIntoTheUserDatabase()
+        Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "logs-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        Try
+            UserDatabaseComms.UserDatabasePath = IO.Path.Combine(dir, "user.sqlite")
+            Using panel As New SimulatedPanel("gasmonitor 12.5")
+                Dim gm = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
+                gm.Logging.ReadFromDevice()
+
+                Dim db As New UserDatabaseComms()
+                Assert.Equal(DatabaseComms.DatabaseResult.Success, db.GetValuesFromTable("Logs", CInt(DeviceType.GasMonitor), "DeviceType"))
+                Assert.Equal(gm.Serial, db.DataTable.Rows(0).Item("DeviceSerial"))
+                Assert.Equal(DatabaseComms.DatabaseResult.Success, db.GetValuesFromTable("LogData", db.DataTable.Rows(0).Item("ID"), "LogKey"))
+            End Using
+        Finally
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
 End Class
