@@ -59,8 +59,7 @@ Public Class ConfigurationStoreTests
         ChangeGasMonitor(source)
         Assert.True(source.Configuration.WriteToXML(file))
 
-        Dim copy = New DeviceFactory().GetDevice(Of GasMonitor)(New FileInfo(file))
-        AssertGasMonitorChanged(copy)
+        AssertGasMonitorChanged(Assert.IsType(Of GasMonitor)(New PanelFactory().GetDevice(New FileInfo(file))))
     End Sub
 
     Private Shared Sub ChangeVortex(vx As Vortex)
@@ -98,9 +97,8 @@ Public Class ConfigurationStoreTests
         ChangeVortex(source)
         Assert.True(source.Configuration.WriteToXML(file))
 
-        ' The root names the type canonically (files are opened by their root name).
-        Assert.Equal("Vortex", New ConfigXmlDocument(New FileInfo(file)).GetRoot())
-        AssertVortexChanged(New DeviceFactory().GetDevice(Of Vortex)(New FileInfo(file)))
+        ' PanelFactory picks the family from the file's root name.
+        AssertVortexChanged(Assert.IsType(Of Vortex)(New PanelFactory().GetDevice(New FileInfo(file))))
     End Sub
     <Fact>
     Public Sub InsertHandsBackTheNewRowKeyAndUpdateUsesIt()
