@@ -104,16 +104,6 @@ Partial Public Class Gasmaster
         End Set
     End Property
 
-    ''' <summary>
-    ''' "GasmasterII" or "GasmasterIII": the panel's identifier and the root of XML copies. Spelt here,
-    ''' as under Mono the ToString of an aliased DeviceType value may give one of its aliases.
-    ''' </summary>
-    Friend ReadOnly Property TypeName As String
-        Get
-            Return If(Type = DeviceType.GasmasterIII, "GasmasterIII", "GasmasterII")
-        End Get
-    End Property
-
     Public Overrides ReadOnly Property AllowDBConfigurations As Boolean
         Get
             Return True
@@ -186,7 +176,7 @@ Partial Public Class Gasmaster
     ''' <summary> A Nothing factory falls back to a new DeviceFactory </summary>
     Public Sub New(devFactory As IDeviceFactory)
         Factory = If(devFactory, New DeviceFactory())
-        Identifier = TypeName
+        Identifier = DeviceTypeName(Type)
     End Sub
 
     ''' <summary> Runs from the base constructor, before this class's field initialisers </summary>

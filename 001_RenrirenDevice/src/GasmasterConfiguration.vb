@@ -287,7 +287,7 @@ Partial Public Class Gasmaster
         ''' </summary>
         Public Overrides Function WriteToXML(path As String) As Boolean
             If File.Exists(path) Then File.Delete(path)
-            Dim doc As New ConfigXmlDocument(path, CType(Parent, Gasmaster).TypeName, False)
+            Dim doc As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
 
             doc.SaveSetting("File", "Section", "Config")
             doc.SaveSetting("System", "ConfiguredSerial", ConfiguredSerial)
@@ -385,7 +385,7 @@ Partial Public Class Gasmaster
             line("", "For " & SystemName)
             page.AppendLine()
             page.AppendLine("System Configuration")
-            line("Panel", CType(Parent, Gasmaster).TypeName)
+            line("Panel", DeviceTypeName(Parent.Type))
             line("Serial Number", ConfiguredSerial)
             line("System Type", If(SystemType = GasmasterSystemType.FourChannel, "Four Channel", "One Channel"))
             line("Modbus Address", ModbusAddress)
