@@ -1,5 +1,5 @@
-''' Stand-in for the chart control (System.Windows.Forms.DataVisualization.Charting.Chart): plain
-''' GDI+ drawing of titles, axis boxes and line series; no 3D, legends or point labels.
+' Stand-in for the chart control (System.Windows.Forms.DataVisualization.Charting.Chart): plain
+' GDI+ drawing of titles, axis boxes and line series; no 3D, legends or point labels.
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
 
@@ -69,9 +69,9 @@ Public Class Chart
     Private Sub DrawArea(g As Graphics, area As ChartArea, r As Rectangle)
         Dim shown = Series.Where(Function(s) s.ChartArea = area.Name OrElse (s.ChartArea = "" AndAlso area Is ChartAreas(0))).ToList()
         Dim isTime = shown.Any(Function(s) s.XValueType = ChartValueType.Time)
-        Dim pts = shown.SelectMany(Function(s) s.Points).Where(Function(p) Not p.IsEmpty).ToList()
-        Dim xr = area.AxisX.GetRange(pts.Select(Function(p) p.XValue).ToList())
-        Dim yr = area.AxisY.GetRange(pts.Select(Function(p) p.YValues(0)).ToList())
+        Dim pts = shown.SelectMany(Function(s) s.Points).Where(Function(p) Not p.IsEmpty)
+        Dim xr = area.AxisX.GetRange(pts.Select(Function(p) p.XValue))
+        Dim yr = area.AxisY.GetRange(pts.Select(Function(p) p.YValues(0)))
         Dim xStep = area.AxisX.GetInterval(xr(0), xr(1), r.Width, 70, isTime)
         Dim yStep = area.AxisY.GetInterval(yr(0), yr(1), r.Height, 50, False)
         Dim xTicks = Axis.GetTicks(xr(0), xr(1), xStep)

@@ -1,5 +1,5 @@
-''' Stand-in for the chart control's plot area and axes
-''' (System.Windows.Forms.DataVisualization.Charting.ChartArea, Axis, LabelStyle, Grid, TickMark).
+' Stand-in for the chart control's plot area and axes
+' (System.Windows.Forms.DataVisualization.Charting.ChartArea, Axis, LabelStyle, Grid, TickMark).
 
 ''' <summary>
 ''' A plot box with an X axis below and a Y axis to the left; draws the series whose ChartArea
@@ -29,7 +29,7 @@ Public Class ChartArea
 End Class
 
 ''' <summary>
-''' One axis. Minimum and Maximum are NaN until set, and then follow the values plotted on the axis.
+''' One axis. While Minimum or Maximum is NaN (until set), that end follows the values plotted.
 ''' Labels, grid lines and tick marks are put at a round interval: about five of them, or with
 ''' IntervalAutoMode.VariableCount one per 50 pixels (70 along X); on a time axis the interval is
 ''' a round number of seconds, minutes or hours.
@@ -83,10 +83,10 @@ Public Class Axis
     ''' The drawn range: Minimum and Maximum where set, else the lowest and highest of values
     ''' (0 to 1 without any); widened by one when it would be empty or reversed.
     ''' </summary>
-    Friend Function GetRange(values As List(Of Double)) As Double()
+    Friend Function GetRange(values As IEnumerable(Of Double)) As Double()
         Dim min = Minimum, max = Maximum
-        If Double.IsNaN(min) Then min = If(values.Count > 0, values.Min(), If(Double.IsNaN(max), 0.0, max - 1))
-        If Double.IsNaN(max) Then max = If(values.Count > 0, values.Max(), min + 1)
+        If Double.IsNaN(min) Then min = If(values.Any(), values.Min(), If(Double.IsNaN(max), 0.0, max - 1))
+        If Double.IsNaN(max) Then max = If(values.Any(), values.Max(), min + 1)
         If max <= min Then max = min + 1
         Return {min, max}
     End Function

@@ -1,5 +1,5 @@
-''' Stand-in for the chart control's named elements, their collections, titles and option enums
-''' (System.Windows.Forms.DataVisualization.Charting), holding only what PanelsPro sets.
+' Stand-in for the chart control's named elements, their collections, titles and option enums
+' (System.Windows.Forms.DataVisualization.Charting), holding only what PanelsPro sets.
 Imports System.Collections.ObjectModel
 
 ''' <summary>

@@ -1,5 +1,5 @@
-''' Stand-in for the chart control's series and data points
-''' (System.Windows.Forms.DataVisualization.Charting.Series, DataPoint, DataPointCollection).
+' Stand-in for the chart control's series and data points
+' (System.Windows.Forms.DataVisualization.Charting.Series, DataPoint, DataPointCollection).
 Imports System.Collections.ObjectModel
 
 ''' <summary>
