@@ -71,7 +71,7 @@ Public Class dlgSettings
 
         'Initialise ComboBox
         cmbLanguage.Items.Clear()
-        Dim rootPath As String = Application.StartupPath + "\Languages"
+        Dim rootPath As String = System.IO.Path.Combine(Application.StartupPath, "Languages")
         Dim dirInfo As New System.IO.DirectoryInfo(rootPath)
         ' GetFiles throws if the Languages folder is missing.
         For Each fi As FileInfo In dirInfo.GetFiles("*.xml")
