@@ -2,8 +2,8 @@ Imports Renriren.Controls
 Imports Renriren.Device
 
 ''' <summary>
-''' The Reports page: the configuration report of the active panel, one group of lines per report
-''' section. A live panel's configuration is read first; a virtual one reports what it holds. Only
+''' The Reports page: the configuration report of the active panel, each report section under its
+''' name. A live panel's configuration is read first; a virtual one reports what it holds. Only
 ''' the GasMonitor has a report generator, so other panels show that they have none.
 ''' </summary>
 Public Class pgReports
@@ -26,7 +26,6 @@ Public Class pgReports
     Public Overrides Sub Init()
         MyBase.Init()
         lvwReport.Items.Clear()
-        lvwReport.Groups.Clear()
 
         Dim dev As Device = ActiveDevice
         If dev Is Nothing Then
@@ -68,10 +67,10 @@ Public Class pgReports
         lblTitle.Text = GetFriendlyName(dev.Type) & " " & dev.Serial
         lvwReport.BeginUpdate()
         For Each section As ConfigReportSection In New GasMonitorConfigReportGenerator().GetSections(dev.Type)
-            Dim grp As New ListViewGroup(section.Name, section.Name)
-            lvwReport.Groups.Add(grp)
+            ' A section starts with its name as a bold line.
+            lvwReport.Items.Add(New ListViewItem(section.Name) With {.Font = New Font(lvwReport.Font, FontStyle.Bold)})
             For Each item As ConfigReportItem In section.Items
-                lvwReport.Items.Add(New ListViewItem(New String() {item.Name, item.Value}, grp))
+                lvwReport.Items.Add(New ListViewItem(New String() {item.Name, item.Value}))
             Next
         Next
         lvwReport.EndUpdate()
