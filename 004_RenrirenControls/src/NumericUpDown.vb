@@ -5,11 +5,13 @@
 ''' </summary>
 Public Class NumericUpDown
     Inherits System.Windows.Forms.NumericUpDown
+    Implements System.ComponentModel.ISupportInitialize
 
     Private _unit As String = ""
     Private _inError As Boolean
     Private _normalBack As Color = Color.Empty
     Protected Loading As Boolean
+    Private Initialising As Boolean
 
     Public Property LicenseAction As LicenseManager.LicenseAction
     Public Property LicenseType As LicenseManager.LicenseType
@@ -87,6 +89,24 @@ Public Class NumericUpDown
             MyBase.Text = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' The designers set the box up between BeginInit and EndInit; Mono rewrites its text in EndInit, and
+    ''' no TextChanged goes out until the set-up is over (handlers read parents that are not set yet).
+    ''' </summary>
+    Public Shadows Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        Initialising = True
+        MyBase.BeginInit()
+    End Sub
+
+    Public Shadows Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        MyBase.EndInit()
+        Initialising = False
+    End Sub
+
+    Protected Overrides Sub OnTextChanged(e As EventArgs)
+        If Not Initialising Then MyBase.OnTextChanged(e)
+    End Sub
 
     Protected Overrides Sub UpdateEditText()
         MyBase.UpdateEditText()

@@ -16,6 +16,11 @@ Public Class ProgressBar
 
     Private _mode As ProgressBarMode = ProgressBarMode.Auto
 
+    Public Sub New()
+        ' The logging pages' designers give the bar a transparent background.
+        SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+    End Sub
+
     Public Property Identifier As String
     Public Property Prefix As String Implements ILocalised.Prefix
     Public Property Suffix As String Implements ILocalised.Suffix

@@ -99,6 +99,8 @@ Public Class SideBar
     ''' </summary>
     Public Sub SetActiveDevice()
         Dim active = AppGlobals.ActiveDevice
+        ' Voting is a Vortex page: its page throws for any other family.
+        btnVoting.Visible = active IsNot Nothing AndAlso active.Type = Renriren.Device.DeviceType.Vortex
         For i = 0 To lstDevices.Items.Count - 1
             lstDevices.Items(i) = lstDevices.Items(i)
         Next
