@@ -78,8 +78,12 @@ Public Class DeviceDataObject
         Return ""
     End Function
 
-    ''' <summary> A printable document of the data (WPF: not available under Mono) </summary>
-    Public Overridable Function WriteToDocument() As System.Windows.Documents.FlowDocument
+    ''' <summary>
+    ''' A printable document of the data: a WPF FlowDocument (not available under Mono). Declared As
+    ''' Object so that no signature names a WPF type: Mono cannot set up a class in another assembly
+    ''' that overrides Equals while a base signature fails to load.
+    ''' </summary>
+    Public Overridable Function WriteToDocument() As Object
         Dim doc As New System.Windows.Documents.FlowDocument()
         For Each line In WriteToText().Split({vbCrLf, vbLf}, StringSplitOptions.None)
             doc.Blocks.Add(New System.Windows.Documents.Paragraph(New System.Windows.Documents.Run(line)))
