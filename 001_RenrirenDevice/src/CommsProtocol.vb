@@ -12,7 +12,8 @@ Public MustInherit Class CommsProtocol
     ''' <summary> One mutex per port name, shared by every link on that port </summary>
     Private Shared ReadOnly PortMutexes As New ConcurrentDictionary(Of String, SemaphoreSlim)(StringComparer.OrdinalIgnoreCase)
 
-    Private _HoldsMutex As Boolean
+    ''' <summary> The thread holding the port's mutex through this link (a device's pages share its link) </summary>
+    Private _MutexOwner As Thread
 
     ''' <summary> Raised when the link's state changes (activity, sent, error) </summary>
     Public Event TxRxStateChanged(sender As Object, state As TxRxState)
@@ -82,9 +83,9 @@ Public MustInherit Class CommsProtocol
         HandShake()
         If COMPort Is Nothing Then Return False
         Dim sem = PortMutexes.GetOrAdd(COMPort.PortName, Function(n) New SemaphoreSlim(1, 1))
-        If Not _HoldsMutex Then
+        If _MutexOwner IsNot Thread.CurrentThread Then
             If Not sem.Wait(MutexWait) Then Return False
-            _HoldsMutex = True
+            _MutexOwner = Thread.CurrentThread
         End If
         Try
             If Not COMPort.IsOpen Then
@@ -104,8 +105,8 @@ Public MustInherit Class CommsProtocol
 
     ''' <summary> Gives the port's mutex back; does nothing when this link does not hold it </summary>
     Protected Sub CloseMutex()
-        If Not _HoldsMutex Then Return
-        _HoldsMutex = False
+        If _MutexOwner IsNot Thread.CurrentThread Then Return
+        _MutexOwner = Nothing
         Dim sem As SemaphoreSlim = Nothing
         If COMPort IsNot Nothing AndAlso PortMutexes.TryGetValue(COMPort.PortName, sem) Then sem.Release()
         If SleepAfterMutexRelease Then Thread.Sleep(50)
