@@ -2488,13 +2488,14 @@ Public Class Vortex
         End Sub
 
         ''' <summary>
-        ''' Revision(0) is always needed, Revision(1) when PersonalityModuleConfigured is set and
-        ''' Revision(3) when PowerMonitorModuleConfigured is set; a missing entry throws
-        ''' ArgumentOutOfRangeException. Detectors and relays are listed up to NumberOfDetectors and
+        ''' Revision(0) is shown always, Revision(1) when PersonalityModuleConfigured is set and
+        ''' Revision(3) when PowerMonitorModuleConfigured is set; a missing entry (a virtual setup
+        ''' has none) shows empty. Detectors and relays are listed up to NumberOfDetectors and
         ''' NumberOfRelays, and default records are created where none exist.
         ''' </summary>
         Public Overrides Function WriteToText() As String
             page = New StringBuilder
+            Dim revisionText = Function(i As Integer) If(i < HardwareRevision.Revision.Count, HardwareRevision.Revision(i), "")
 
             Me.WriteElement("Configuration Report", "Generated at " & String.Format("{0:HH:mm:ss on dd MMM yyyy}", DateTime.Now))
             Me.WriteElement("", "For " & SystemName)
@@ -2504,14 +2505,14 @@ Public Class Vortex
             Me.WriteElement("System Configuration")
             Me.WriteElement("Serial Number",CStr(ConfiguredSerial))
             Me.WriteElement("Modbus Address",CStr(ModbusAddress))
-            Me.WriteElement("Modules fitted", "Node Controller: " & HardwareRevision.Revision(0))
+            Me.WriteElement("Modules fitted", "Node Controller: " & revisionText(0))
             Me.WriteElement("", CStr(NumberOfDetectors) & " Quad Channel Modules")
             Me.WriteElement("", CStr(NumberOfRelays) & " Relay Modules")
             If PersonalityModuleConfigured Then
-                Me.WriteElement("", "Display Module: " & HardwareRevision.Revision(1))
+                Me.WriteElement("", "Display Module: " & revisionText(1))
             End If
             If PowerMonitorModuleConfigured Then
-                Me.WriteElement("", "Power Monitoring Module: " & HardwareRevision.Revision(3))
+                Me.WriteElement("", "Power Monitoring Module: " & revisionText(3))
             End If
             Me.WriteElement("Internal Sounder", CStr(IIf(SounderDisabled, "Disabled", "Enabled")))
             Me.WriteElement("Local Buttons", CStr(IIf(DisableButtons, "Disabled", "Enabled")))
@@ -2713,6 +2714,10 @@ Public Class Vortex
         ''' </summary>
         Private Function FlushLogs() As Boolean
             Dim ret As Boolean = False
+
+            ' A log already stored (this panel, same first event, at least as many events) is not
+            ' stored again, as with the GasMonitor's sections.
+            If DBComms.LogsExist(DeviceType.Vortex, Me.Parent.Serial, CalcSecs(Events.First.Time), 0, Events.Count) Then Return ret
 
             Dim sb As New StringBuilder
             Dim dbLines As New List(Of String)

@@ -32,6 +32,8 @@ Public Class dlgNewSetup
         MyBase.New()
         Me.ShowType = showType
         InitializeComponent()
+        ' A subclass's designer layout holds language ids, not texts.
+        InitStrings()
 
         If showType AndAlso cmbType.Items.Count = 0 Then
             For Each t In {DeviceType.GasMonitor, DeviceType.Vortex, DeviceType.GasmasterII, DeviceType.GasmasterIII}
