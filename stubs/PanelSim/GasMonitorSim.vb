@@ -22,7 +22,7 @@ Public Class GasMonitorSim
 	Private Const ChannelOff As Byte = &H20
 	Private Shared ReadOnly LogEpoch As New Date(1989, 1, 1)
 
-	Private ReadOnly GasLevels(15) As Single
+	Private ReadOnly GasLevels As Single()
 	Private Config As Byte() = DefaultConfig()
 	Private Cal As Byte() = DefaultCal()
 	Private ClockOffset As TimeSpan = TimeSpan.Zero
@@ -37,7 +37,7 @@ Public Class GasMonitorSim
 	Private Output As Stream
 
 	Public Sub New(levels As Single())
-		Array.Copy(levels, GasLevels, Math.Min(levels.Length, 16))
+		GasLevels = levels  ' kept, not copied: levels read from a file change while the panel runs
 	End Sub
 
 	''' <summary> Answers requests from input on output until input ends </summary>

@@ -42,7 +42,7 @@ Public Class GasmasterSim
 	Private Const CountsPerMilliamp = 200
 
 	Private ReadOnly Identifier As String
-	Private ReadOnly GasLevels(3) As Single
+	Private ReadOnly GasLevels As Single()
 	Private ReadOnly PowerUp As Date = Now.AddHours(-1)
 
 	''' <summary> The settings kept as registers: serial, system, service, channels, calibration </summary>
@@ -67,7 +67,7 @@ Public Class GasmasterSim
 	Public Sub New(address As Byte, mk As Integer, levels As Single())
 		Me.Address = address
 		Identifier = If(mk = 3, "GasmasterIII", "GasmasterII")
-		Array.Copy(levels, GasLevels, Math.Min(levels.Length, 4))
+		GasLevels = levels  ' kept, not copied: levels read from a file change while the panel runs
 
 		Put(RegSerial, ToWords("GM" & mk & "-" & address.ToString("0000"), 8))
 		Put(RegSystem, ToWords("Gasmaster", 8))

@@ -8,7 +8,9 @@ Imports System.Threading
 ''' reading requests on stdin and answering on stdout (socat puts it on a pseudo-terminal).
 ''' Usage: PanelSim gasmonitor [levels...] | vortex &lt;address&gt; [levels...] |
 ''' gasmaster2 &lt;address&gt; [levels...] | gasmaster3 &lt;address&gt; [levels...].
-''' The levels are the gas readings of channels 1, 2, ... in each channel's own unit.
+''' The levels are the gas readings of channels 1, 2, ... in each channel's own unit; a single
+''' "@file" takes them from that file instead (space separated), read again whenever the file
+''' changes while the panel runs, as when test gas is put on a detector.
 ''' </summary>
 Public Module Program
 
@@ -36,9 +38,40 @@ Public Module Program
 		Return 2
 	End Function
 
-	''' <summary> The channel levels from args(first) on </summary>
+	''' <summary>
+	''' The channel levels from args(first) on, or from the file args(first) names after "@": 16 of
+	''' them, the missing ones 0. The panel keeps this array, so a file's later levels reach it.
+	''' </summary>
 	Private Function Levels(args As String(), first As Integer) As Single()
-		Return args.Skip(first).Select(Function(s) Single.Parse(s, CultureInfo.InvariantCulture)).ToArray()
+		Dim result(15) As Single
+		If args.Length = first + 1 AndAlso args(first).StartsWith("@") Then
+			Dim file = args(first).Substring(1), stamp As Date
+			Dim follow = Sub()
+							 If IO.File.GetLastWriteTimeUtc(file) = stamp Then Return
+							 stamp = IO.File.GetLastWriteTimeUtc(file)
+							 Dim values = Parse(IO.File.ReadAllText(file).Split(CType(Nothing, Char()), StringSplitOptions.RemoveEmptyEntries))
+							 Array.Copy(values, result, Math.Min(values.Length, 16))
+						 End Sub
+			follow()
+			Call New Thread(Sub()
+								Do
+									Thread.Sleep(200)
+									Try
+										follow()
+									Catch ex As Exception When TypeOf ex Is IOException OrElse TypeOf ex Is FormatException
+										stamp = Nothing  ' half written: read it again
+									End Try
+								Loop
+							End Sub) With {.IsBackground = True}.Start()
+		Else
+			Dim values = Parse(args.Skip(first))
+			Array.Copy(values, result, Math.Min(values.Length, 16))
+		End If
+		Return result
+	End Function
+
+	Private Function Parse(items As IEnumerable(Of String)) As Single()
+		Return items.Select(Function(s) Single.Parse(s, CultureInfo.InvariantCulture)).ToArray()
 	End Function
 
 End Module

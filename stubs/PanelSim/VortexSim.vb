@@ -25,7 +25,7 @@ Public Class VortexSim
 		{32, {31, 0, 0}}, {102, {101, 100, 12}}, {4992, {4991, 4990, 12}}, {6902, {6901, 0, 0}},
 		{6992, {6991, 6990, 127}}, {8992, {8991, 8990, 32}}, {9992, {9991, 9990, 32}}, {14012, {0, 0, 0}}}
 
-	Private ReadOnly GasLevels(11) As Single
+	Private ReadOnly GasLevels As Single()
 	Private PowerUp As Date = Now
 	Private Serial As String = "VX0001"
 	Private SystemName As String = "Vortex"
@@ -56,7 +56,7 @@ Public Class VortexSim
 
 	Public Sub New(address As Byte, levels As Single())
 		Me.Address = address
-		Array.Copy(levels, GasLevels, Math.Min(levels.Length, 12))
+		GasLevels = levels  ' kept, not copied: levels read from a file change while the panel runs
 		Settings = {address, 12, 32, 0, 0, &HFFFF, 0, &HFFFF}
 		For k As Integer = 0 To 11
 			Detectors(k) = {&HFFFF, 6, 160, 200, 200, &HFFFF, 400, &HFFFF, 600, &HFFFF, 0, 0, 0, 17, 0, 0, 0, 0, 0, 0, &HFFFF}
