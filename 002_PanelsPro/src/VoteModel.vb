@@ -943,7 +943,7 @@ Public Class VoteModel
         doc.AppendChild(CreateXmlDeclaration)
 
         Dim model As DeviceType = Me.Parent.Type
-        Dim root As Xml.XmlElement = CreateElement(model.ToString)
+        Dim root As Xml.XmlElement = CreateElement(DeviceTypeName(model))
         doc.AppendChild(root)
 
         Dim file As Xml.XmlElement = CreateElement("File")
