@@ -76,7 +76,7 @@ Partial Public Class Gasmaster
         ''' <summary>
         ''' Reads the log from the oldest event on. Each event is reported through worker with
         ''' ProgressPercentage 0 and the GasmasterEvent as UserState; the end is reported with 100.
-        ''' A complete log is stored in the user database (Logs and LogData). Cancelling through
+        ''' A complete log is stored in the user database (Logs and LogData) unless already there. Cancelling through
         ''' ReadCancelFlag stops the read without storing it and gives False.
         ''' </summary>
         Public Function ReadFromDeviceThread(worker As BackgroundWorker) As Boolean
@@ -109,6 +109,8 @@ Partial Public Class Gasmaster
         ''' comma-separated decimals); Verify is the CRC of those strings joined.
         ''' </summary>
         Private Function FlushLogs() As Boolean
+            ' A log already stored (this panel, same first event, at least as many events) is not stored again.
+            If DBComms.LogsExist(Parent.Type, Parent.Serial, CalcSecs(Events.First.CorrectedTime), 0, Events.Count) Then Return True
             Dim data As New List(Of DatabaseComms.ReadWriteObject)
             AddToDBList(data, "DeviceType", CInt(Parent.Type), DatabaseComms.ReadWriteObject.FieldType.Unknown)
             AddToDBList(data, "DeviceSerial", Parent.Serial, DatabaseComms.ReadWriteObject.FieldType.String)

@@ -52,6 +52,16 @@ Public Class GroupBox
         Return TextRenderer.MeasureText("Ag", Font).Height
     End Function
 
+    ''' <summary>
+    ''' An auto-sized box holding a Fill-docked child is as tall as the child wants plus the frame.
+    ''' (Mono measures such a child by its present bounds, so each layout would grow the box.)
+    ''' </summary>
+    Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+        Dim fill = Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.Dock = DockStyle.Fill)
+        If fill Is Nothing OrElse Not AutoSize Then Return MyBase.GetPreferredSize(proposedSize)
+        Return New Size(Width, fill.GetPreferredSize(New Size(fill.Width, 0)).Height + Height - fill.Height)
+    End Function
+
     Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
         MyBase.OnMouseClick(e)
         If Collapsable AndAlso e.Y <= CaptionHeight() Then Collapsed = Not Collapsed

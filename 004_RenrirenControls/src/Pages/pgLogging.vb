@@ -83,7 +83,8 @@ Public Class pgLogging
     Public Sub New()
         SuspendLayout()
         Size = New Size(900, 600)
-        Dim split As New SplitContainer With {.Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1}
+        ' Sized as the page before the splitter is placed, which a default-sized container would clamp.
+        Dim split As New SplitContainer With {.Size = Size, .Dock = DockStyle.Fill, .FixedPanel = FixedPanel.Panel1}
 
         pnlDevicePage = New Panel With {.Name = "pnlDevicePage", .Dock = DockStyle.Top, .Height = 320}
         Dim lblSaved As New Label With {.Identifier = "SavedLogs", .Text = LoadText("SavedLogs"), .Dock = DockStyle.Top, .Height = 24,
