@@ -111,8 +111,12 @@ Public Class NumericUpDown
     Protected Overrides Sub UpdateEditText()
         MyBase.UpdateEditText()
         ' The unit goes straight into the edit box: setting Text again would validate and update anew.
+        ' The box takes that for typing (UserEdit), which would parse the old text over the next Value set.
         Dim edit = Controls.OfType(Of System.Windows.Forms.TextBox)().FirstOrDefault()
-        If edit IsNot Nothing AndAlso _unit <> "" AndAlso Not edit.Text.EndsWith(" " & _unit) Then edit.Text = edit.Text & " " & _unit
+        If edit IsNot Nothing AndAlso _unit <> "" AndAlso Not edit.Text.EndsWith(" " & _unit) Then
+            edit.Text = edit.Text & " " & _unit
+            UserEdit = False
+        End If
     End Sub
 
 End Class
