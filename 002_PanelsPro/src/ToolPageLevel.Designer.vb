@@ -108,7 +108,6 @@ Partial Class ToolPageLevel
         Me.btnNext.MinimumAutosizeWidth = 20
         Me.btnNext.Name = "btnNext"
         Me.btnNext.PadAutosizeWidth = 5
-        Me.btnNext.Padding = New System.Windows.Forms.Padding(20)
         Me.btnNext.Prefix = Nothing
         Me.btnNext.Selected = False
         Me.btnNext.Size = New System.Drawing.Size(145, 34)

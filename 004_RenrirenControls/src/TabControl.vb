@@ -31,7 +31,14 @@ Public Class TabControl
         If Not _order.Contains(page) Then _order.Add(page)
         If visible = TabPages.Contains(page) Then Exit Sub
         If Not visible Then
+            Dim wasSelected = page Is SelectedTab
             TabPages.Remove(page)
+            ' Mono leaves hidden the page that takes a removed selected page's place: select it afresh
+            If wasSelected AndAlso SelectedIndex >= 0 Then
+                Dim sel = SelectedIndex
+                SelectedIndex = -1
+                SelectedIndex = sel
+            End If
             Exit Sub
         End If
         Dim idx = 0
