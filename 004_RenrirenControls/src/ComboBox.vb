@@ -69,7 +69,8 @@ Public Class ComboBox
     End Function
 
     ''' <summary>
-    ''' Selects the item tagged value (or, for a list without that tag, the item at that index);
+    ''' Selects the item tagged value (or, for a list without that tag, the item showing that text or
+    ''' the item at that index);
     ''' defaultValue is used the same way when value matches nothing. Clears IsChanged.
     ''' </summary>
     Public Sub InitValue(value As Object, Optional defaultValue As Object = Nothing)
@@ -87,6 +88,7 @@ Public Class ComboBox
     Private Function FindValue(value As Object) As Integer
         If value Is Nothing Then Return -1
         Dim idx = IndexOfTag(value)
+        If idx < 0 AndAlso TypeOf value Is String Then idx = FindStringExact(CStr(value))
         If idx < 0 AndAlso IsWholeNumber(value) Then
             Dim n = Convert.ToInt64(value)
             If n >= 0 AndAlso n < Items.Count Then idx = CInt(n)
