@@ -99,6 +99,16 @@ Public Class Dialog
     End Sub
 
     ''' <summary>
+    ''' Close closes a dialog that has disabled itself while it works (as on Windows): Mono ignores
+    ''' the close message of a disabled window, so the dialog is enabled again first.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        Const WM_CLOSE As Integer = &H10
+        If m.Msg = WM_CLOSE AndAlso Not Enabled Then Enabled = True
+        MyBase.WndProc(m)
+    End Sub
+
+    ''' <summary>
     ''' Sets the texts of the dialog and of its controls from the active language.
     ''' </summary>
     Public Overridable Sub InitStrings()
