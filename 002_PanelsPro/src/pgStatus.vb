@@ -34,6 +34,9 @@ Public Class pgStatus
                 ProcessStateDataItem = (item.Bit + 1).ToString & ": " & GetGasmasterStatusText(StatusData.StatusCategory.PanelRelays1, item.Bit)
             Case StatusData.StatusCategory.PanelRelays33
                 ProcessStateDataItem = (item.Bit + 33).ToString & ": " & GetGasmasterStatusText(StatusData.StatusCategory.PanelRelays33, item.Bit)
+            Case StatusData.StatusCategory.GasmasterWarning1, StatusData.StatusCategory.GasmasterWarning2,
+                 StatusData.StatusCategory.GasmasterFault1, StatusData.StatusCategory.GasmasterFault2
+                ProcessStateDataItem = GetGasmasterStatusText(item.Category, item.Bit)
             Case StatusData.StatusCategory.Gasmaster20ModemPanelAlarmAll
                 ' Bits 0 to 3 are Alarm 1 for channels 1 to 4, and bits 4 to 7 are Alarm 2.
                 Select Case item.Bit
