@@ -291,8 +291,9 @@ Partial Public Class sumGasMonitor
         ' UpdateControls.
         MyBase.Deinit()
 
-        ' Stop our update timer
+        ' Stop our update timers: a hidden page's flashing would keep the UI thread busy.
         Me.tmrRefresh.Stop()
+        Me.tmrFlash.Stop()
     End Sub
 
 #End Region
