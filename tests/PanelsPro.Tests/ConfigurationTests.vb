@@ -163,19 +163,29 @@ Friend Module ConfigPageDriver
 
     ''' <summary>
     ''' Runs body while each modal window it opens is passed to answer, again and again until answer
-    ''' returns True (it has closed the window).
+    ''' returns True (it has closed the window). A window answer throws at is closed, and the
+    ''' exception is thrown once body has returned.
     ''' </summary>
     Friend Sub WithModals(body As Action, answer As Func(Of Form, Boolean))
         Dim done As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Using timer As New Windows.Forms.Timer With {.Interval = 50}
             AddHandler timer.Tick, Sub()
                                        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.Modal AndAlso f.Visible AndAlso Not done.Contains(f) AndAlso answer(f) Then done.Add(f)
+                                           If Not f.Modal OrElse Not f.Visible OrElse done.Contains(f) Then Continue For
+                                           Try
+                                               If answer(f) Then done.Add(f)
+                                           Catch ex As Exception
+                                               failure = If(failure, ex)
+                                               done.Add(f)
+                                               f.Close()
+                                           End Try
                                        Next
                                    End Sub
             timer.Start()
             body()
         End Using
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
     ''' <summary> Writes the page through WriteToActive; the progress dialog's last line once it may be closed </summary>
