@@ -67,7 +67,7 @@ Public Class RelayBank
         chkRelay(idx).Checked = True
     End Sub
 
-    Public Sub ItemClicked(ByVal sender As Object, ByVal e As RelaySelectedEventArgs)
+    Public Sub ItemClicked(ByVal sender As Object, ByVal e As EventArgs)
         If Updating Then Exit Sub
         Updating = True
         Dim chk As CheckButton = CType(sender, CheckButton)

@@ -95,9 +95,9 @@ Public Class SingleVotingLogic
 
         UpdateCount()
 
-        ' UpdateCount must run first, because the vote range it sets has to contain the stored
-        ' value before it is assigned.
-        nudVoteCount.Value = TargetModel.RequiredVotes
+        ' UpdateCount must run first: it sets the vote range. A relay with fewer links than its
+        ' stored votes (none at all, say) shows the value held to that range; the model keeps it.
+        nudVoteCount.Value = Math.Max(nudVoteCount.Minimum, Math.Min(nudVoteCount.Maximum, TargetModel.RequiredVotes))
         CheckLinkCount()
 
         Updating = False
