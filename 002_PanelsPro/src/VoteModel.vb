@@ -179,11 +179,12 @@ Public Class VoteModel
             End If
         Next
 
-        ' Fault and sounder each have eight slots, imported as Fault and Audible links.
+        ' Fault and sounder each have eight slots, imported as System_Fault and Audible links (the
+        ' types the canvas, the simulation and classic mode give system links).
         For i = 1 To 8
 
             Dim faultBlk As VortexEnums.VortexVoteBlock = Device.VortexConfiguration.FaultVotes.VoteBlock(i - 1)
-            Me.ImportLink(faultBlk, VortexEnums.VortexAlarmNotify.Fault, Fault)
+            Me.ImportLink(faultBlk, VortexEnums.VortexAlarmNotify.System_Fault, Fault)
 
             Dim sndrBlk As VortexEnums.VortexVoteBlock = Device.VortexConfiguration.SounderVotes.VoteBlock(i - 1)
             Me.ImportLink(sndrBlk, VortexEnums.VortexAlarmNotify.Audible, Sounder)
@@ -1105,8 +1106,12 @@ Public Class VoteModel
         Dim spaceString As New String(" "c, spaces)
         page.AppendLine(String.Format("{0}{1}{2}", text1, spaceString, val2))
     End Sub
+    ''' <summary>
+    ''' A hardware revision the device does not hold (a virtual setup has none) prints empty.
+    ''' </summary>
     Public Overrides Function WriteToText() As String
         Dim info As Vortex.ConfigurationData = CType(Device.Configuration, Vortex.ConfigurationData)
+        Dim revision = Function(i As Integer) If(i < info.HardwareRevision.Revision.Count, info.HardwareRevision.Revision(i), "")
         page = New System.Text.StringBuilder
 
         WriteElement("Voting Report", String.Format("Generated at {0:HH:mm:ss on dd MMM yyyy}", DateTime.Now))
@@ -1114,12 +1119,12 @@ Public Class VoteModel
         WriteElement("System Configuration")
         WriteElement("Serial Number", String.Format("{0}", info.ConfiguredSerial))
         WriteElement("Modbus Address", String.Format("{0}", info.ModbusAddress))
-        WriteElement("Modules fitted", String.Format("Node Controller: {0}", info.HardwareRevision.Revision(0)))
+        WriteElement("Modules fitted", String.Format("Node Controller: {0}", revision(0)))
         WriteElement("", String.Format("{0} Quad Channel Modules", info.NumberOfDetectors))
         WriteElement("", String.Format("{0} Relay Modules", info.NumberOfRelays))
 
-        If info.PersonalityModuleConfigured Then WriteElement("", String.Format("Display Module: {0}", info.HardwareRevision.Revision(1)))
-        If info.PowerMonitorModuleConfigured Then WriteElement("", String.Format("Power Monitoring Module: {0}", info.HardwareRevision.Revision(3)))
+        If info.PersonalityModuleConfigured Then WriteElement("", String.Format("Display Module: {0}", revision(1)))
+        If info.PowerMonitorModuleConfigured Then WriteElement("", String.Format("Power Monitoring Module: {0}", revision(3)))
 
         WriteElement("Internal Sounder", If(info.SounderDisabled, "Disabled", "Enabled"))
         WriteElement("Local Buttons", If(info.DisableButtons, "Enabled", "Disabled"))
