@@ -110,6 +110,7 @@ Public Class dlgSettings
         AppSettings.StopScanOnFirst = chkStopScan.Checked
 
         'Standard settings
+        AppSettings.AutoSaveLogsFolder = txtOutput.Text
         AppSettings.Language = cmbLanguage.Text
         AppSettings.AutoAcceptFirst = chkAutoFirst.Checked
         AppSettings.DisableTransitions = chkDisableTransitions.Checked

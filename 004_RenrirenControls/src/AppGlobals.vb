@@ -124,6 +124,12 @@ Public NotInheritable Class AppGlobals
             End SyncLock
             msg.Attachments.Add(New Attachment(New MemoryStream(log), Path.GetFileName(SupportLogPath), "text/plain"))
             Using client As New SmtpClient()
+                ' Mono's client takes no delivery method or pickup folder from the configuration file, so they are set from it here.
+                Dim config = TryCast(Configuration.ConfigurationManager.GetSection("system.net/mailSettings/smtp"), Net.Configuration.SmtpSection)
+                If config IsNot Nothing AndAlso config.DeliveryMethod = SmtpDeliveryMethod.SpecifiedPickupDirectory Then
+                    client.DeliveryMethod = config.DeliveryMethod
+                    client.PickupDirectoryLocation = config.SpecifiedPickupDirectory.PickupDirectoryLocation
+                End If
                 ' A pickup folder (mail written as files) must exist before the message goes in.
                 If Not String.IsNullOrEmpty(client.PickupDirectoryLocation) Then Directory.CreateDirectory(client.PickupDirectoryLocation)
                 client.Send(msg)

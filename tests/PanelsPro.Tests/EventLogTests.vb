@@ -30,7 +30,10 @@ Public Class EventLogTests
 
     ''' <summary> Shows the Event Logging page for dev and gives the family's page it hosts </summary>
     Private Function Open(dev As Device) As Control
+        ' The page's workers report back through this thread's message loop, pumped by Click.
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         AppGlobals.ActiveDevice = dev
+        AppGlobals.MainForm = Nothing
         Logging = New PanelsPro.pgLogging With {.Dock = DockStyle.Fill}
         Host.Controls.Add(Logging)
         Host.Show()
