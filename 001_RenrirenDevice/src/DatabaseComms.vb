@@ -199,12 +199,13 @@ Public Class DatabaseComms
 
     ''' <summary>
     ''' True when a download of this device (type and serial) starting at firstLog, of logType, is
-    ''' already stored with at least count entries.
+    ''' already stored with at least count entries. The start may differ by 2 s: panels that time
+    ''' their log from power-up (Vortex, Gasmaster) give it to the second only, twice rounded for a Vortex.
     ''' </summary>
     Public Function LogsExist(type As DeviceType, serial As String, firstLog As Long, logType As Integer, count As Integer) As Boolean
         Try
             Using conn = OpenConnection(), cmd = conn.CreateCommand()
-                cmd.CommandText = "SELECT COUNT(*) FROM Logs WHERE DeviceType = @t AND DeviceSerial = @s AND FirstLog = @f AND [Type] = @lt " &
+                cmd.CommandText = "SELECT COUNT(*) FROM Logs WHERE DeviceType = @t AND DeviceSerial = @s AND ABS(FirstLog - @f) <= 2 AND [Type] = @lt " &
                                   "AND (SELECT COUNT(*) FROM LogData WHERE LogData.LogKey = Logs.ID) >= @c"
                 AddParameter(cmd, "@t", CInt(type))
                 AddParameter(cmd, "@s", serial)

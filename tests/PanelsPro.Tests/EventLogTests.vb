@@ -102,6 +102,9 @@ Public Class EventLogTests
             Dim detectorEvents = Listed().Select(Function(s) s.Split("|"c)).Where(Function(c) c(2).StartsWith("Detector")).Select(Function(c) c(1) & ", " & c(2))
             Assert.Equal({"Alarm 1 Set, Detector 1", "Fault Set, Detector 3", "Alarm 1 Cleared, Detector 1", "Inhibit Set, Detector 1"}, detectorEvents)
             Assert.Equal(1, StoredLogs(DeviceType.Vortex))
+            ' Read again (its times, counted from power-up, may come out a second apart): not stored twice.
+            Click(page, "btnRead")
+            Assert.Equal(1, StoredLogs(DeviceType.Vortex))
 
             Click(page, "btnClear")
             Click(page, "btnRead")
