@@ -21,6 +21,10 @@ Public Class TabJumpTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         AppGlobals.ActiveDevice = Nothing
+        AppGlobals.MainForm = Nothing
+        ' The tabs' shared unsaved-changes flags go back to clear for the tests that follow.
+        PanelsPro.pgConfiguration.VotingSaved()
+        pgVoting.ConfigurationSaved()
         Directory.Delete(WorkDir, True)
     End Sub
 

@@ -26,6 +26,9 @@ Public Class VotingTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Host.Dispose()
         AppGlobals.ActiveDevice = Nothing
+        ' The tabs' shared unsaved-changes flags go back to clear for the tests that follow.
+        PanelsPro.pgConfiguration.VotingSaved()
+        pgVoting.ConfigurationSaved()
         Directory.Delete(WorkDir, True)
     End Sub
 
