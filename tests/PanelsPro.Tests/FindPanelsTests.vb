@@ -28,6 +28,7 @@ Public Class FindPanelsTests
         Window.Close()
         Window.Dispose()
         AppGlobals.ActiveDevice = Nothing
+        AppGlobals.MainForm = Nothing
         Saved.BaudRates = DirectCast(Keep(0), List(Of String))
         Saved.COMPorts = DirectCast(Keep(1), List(Of String))
         Saved.MinModbusAddress = CInt(Keep(2))
@@ -64,7 +65,7 @@ Public Class FindPanelsTests
                    End Sub,
                    Function(f)
                        If f.GetType().Name <> "MessageDialog" Then Return False
-                       Messages.Add(String.Join(" ", FindAll(Of Windows.Forms.Label)(f).Select(Function(l) l.Text)).Trim())
+                       Messages.Add(String.Join(" ", FindAll(Of Windows.Forms.Label)(f).Where(Function(l) l.Text <> f.Text).Select(Function(l) l.Text)).Trim())
                        f.DialogResult = DialogResult.Yes
                        Return True
                    End Function)

@@ -26,6 +26,7 @@ Public Class StartTests
             Assert.IsType(Of PanelsPro.pgReports)(bar.btnReports.Page)
             main.Close()
         End Using
+        AppGlobals.MainForm = Nothing
     End Sub
 
     <Theory>
