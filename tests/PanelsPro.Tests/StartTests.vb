@@ -24,6 +24,11 @@ Public Class StartTests
             Assert.IsType(Of PanelsPro.pgLogging)(bar.btnEventLogging.Page)
             Assert.IsType(Of PanelsPro.pgServicing)(bar.btnService.Page)
             Assert.IsType(Of PanelsPro.pgReports)(bar.btnReports.Page)
+
+            ' A page given to a side-bar button is shown when the button is clicked.
+            bar.btnService.PerformClick()
+            Assert.True(bar.btnService.Page.Visible AndAlso bar.btnService.Page.Parent IsNot Nothing)
+            Assert.True(bar.btnService.Selected)
             main.Close()
         End Using
         AppGlobals.MainForm = Nothing
