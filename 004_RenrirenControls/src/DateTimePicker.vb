@@ -22,4 +22,15 @@ Public Class DateTimePicker
         MyBase.OnValueChanged(e)
     End Sub
 
+    ''' <summary>
+    ''' A value stepped with the keys past MinDate or MaxDate stays at that limit (Mono's picker throws there).
+    ''' </summary>
+    Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
+        Try
+            MyBase.OnKeyDown(e)
+        Catch ex As ArgumentOutOfRangeException
+            Value = If(e.KeyCode = Keys.Up OrElse e.KeyCode = Keys.Add, MaxDate, MinDate)
+        End Try
+    End Sub
+
 End Class

@@ -176,4 +176,24 @@ Public Class LiveViewTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ServiceDueDateSteppedWithTheKeysStaysWithinTheDialogsLimits()
+        Using dlg As New PanelsPro.dlgGasmasterService(New GasmasterII())
+            dlg.Show()
+            Dim picker = Find(Of Renriren.Controls.DateTimePicker)(dlg, "dtpNextDue")
+            Dim press = Sub(keys As Keys())
+                            For Each key In keys
+                                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(picker, {New KeyEventArgs(key)})
+                            Next
+                        End Sub
+            ' Six months ahead: the month stepped down seven times meets the lower limit (today) and stays there.
+            press({Keys.Right, Keys.Right, Keys.Right})
+            press(Enumerable.Repeat(Keys.Down, 7).ToArray())
+            Assert.Equal(picker.MinDate, picker.Value)
+            ' Stepped up 25 months it meets the upper limit (two years ahead) and stays there.
+            press(Enumerable.Repeat(Keys.Up, 25).ToArray())
+            Assert.Equal(picker.MaxDate, picker.Value)
+        End Using
+    End Sub
+
 End Class

@@ -54,6 +54,9 @@ Namespace My
                 ' Must handle any exceptions since throwing one here will terminate the app (without tidying up).
             End Try
 
+            ' The program ends after the handler (under Mono the application framework leaves the process running).
+            Environment.Exit(1)
+
         End Sub
 
     End Class
