@@ -7,7 +7,7 @@ Public Class RadioButton
     Inherits CheckBox
 
     ''' <summary>
-    ''' How far the group reaches: the same parent, the enclosing user control or group box, or the form.
+    ''' How far the group reaches: the same parent, the parent's parent, or the form.
     ''' </summary>
     Public Enum Level
         Base
@@ -40,11 +40,7 @@ Public Class RadioButton
             Case Level.Form
                 Return If(CType(FindForm(), Control), TopLevelParent())
             Case Level.GroupLevel
-                Dim c = Parent
-                While c IsNot Nothing AndAlso Not (TypeOf c Is System.Windows.Forms.GroupBox OrElse TypeOf c Is UserControl)
-                    c = c.Parent
-                End While
-                Return If(c, Parent)
+                Return If(Parent?.Parent, Parent)
             Case Else
                 Return Parent
         End Select
