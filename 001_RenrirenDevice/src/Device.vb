@@ -10,19 +10,16 @@ Public MustInherit Class Device
 #Region "Nested types"
     ''' <summary>
     ''' The features a device may support. Members and values match the module-level FeatureType.
+    ''' The other spellings of an operation follow its canonical name as aliases.
     ''' </summary>
     Public Enum FeatureType
         Undefined = 0
-        ProcessState = 1
-        ProcessValue = 2
         Zero = 3
         Calibration = 4
         Inhibit = 5
         SounderInhibit = 6
         Reset = 7
         Docking = 8
-        Auto_Zero = 9
-        Cal_Atm = 10
         OutputCal = 11
         Output = 12
         Restore = 13
@@ -35,6 +32,10 @@ Public MustInherit Class Device
         SensorCalibrate = Calibration
         DetectorInhibit = Inhibit
         AlarmReset = Reset
+        Auto_Zero = Zero
+        ProcessState = Zero
+        Cal_Atm = Calibration
+        ProcessValue = Calibration
     End Enum
 
     ''' <summary> The configuration of a device; each family subclasses it </summary>

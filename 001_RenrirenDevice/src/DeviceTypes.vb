@@ -48,16 +48,12 @@ End Module
 Public Module FeatureTypes
     Public Enum FeatureType
         Undefined = 0
-        ProcessState = 1
-        ProcessValue = 2
         Zero = 3
         Calibration = 4
         Inhibit = 5
         SounderInhibit = 6
         Reset = 7
         Docking = 8
-        Auto_Zero = 9
-        Cal_Atm = 10
         OutputCal = 11
         Output = 12
         Restore = 13
@@ -70,6 +66,10 @@ Public Module FeatureTypes
         SensorCalibrate = Calibration
         DetectorInhibit = Inhibit
         AlarmReset = Reset
+        Auto_Zero = Zero
+        ProcessState = Zero
+        Cal_Atm = Calibration
+        ProcessValue = Calibration
     End Enum
 End Module
 

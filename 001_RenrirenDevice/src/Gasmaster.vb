@@ -116,7 +116,7 @@ Partial Public Class Gasmaster
     ''' </summary>
     Public Overrides Function SupportsFeature(feature As FeatureType) As Boolean
         Select Case feature
-            Case FeatureType.ProcessState, FeatureType.ProcessValue, FeatureType.OutputCal, FeatureType.Output,
+            Case FeatureType.OutputCal, FeatureType.Output,
                  FeatureType.Restore, FeatureType.Gasmaster_AOut, FeatureType.FeatureGasmasterChannelWarning,
                  FeatureType.FeatureGasmasterControl
                 Return True

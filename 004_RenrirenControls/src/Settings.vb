@@ -27,7 +27,7 @@ Public Class Settings
     Public Property AutoAcceptFirst As Boolean = True
     Public Property AutoSaveLogsFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
     ''' <summary>Seconds of history the live charts show.</summary>
-    Public Property ChartHistory As Integer = 60
+    Public Property ChartHistory As Integer = 15
     Public Property CheckForUpdates As Boolean
     Public Property DarkTheme As Boolean
     Public Property DisableTransitions As Boolean
