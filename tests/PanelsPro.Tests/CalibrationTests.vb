@@ -76,18 +76,20 @@ Public Class CalibrationTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary> Runs the zero (no level) or calibrate wizard on channel 2; gives the result shown </summary>
-    Private Function RunOnChannel2(tab As Windows.Forms.TabPage, level As Decimal?) As String
+    ''' <summary> Runs the zero (no level) or calibrate wizard on the channels; gives the result shown for the first, if the last page lists one </summary>
+    Private Function RunOn(tab As Windows.Forms.TabPage, level As Decimal?, ParamArray channels As Integer()) As String
         Page.Tabs.SelectedTab = tab
         Click(tab, "Start")
-        Shown(tab).OfType(Of Renriren.Controls.CheckBox)().Single(Function(c) c.Name = "CheckBox2").Checked = True
+        For Each ch In channels
+            Shown(tab).OfType(Of Renriren.Controls.CheckBox)().Single(Function(c) c.Name = "CheckBox" & ch).Checked = True
+        Next
         Click(tab, "Next")
         If level.HasValue Then
             Shown(tab).OfType(Of Renriren.Controls.NumericUpDown)().Single().Value = level.Value
             Click(tab, "Next")
         End If
-        WaitFor(Function() Shown(tab).Any(Function(c) c.Name = "lblResult2"), "the result page")
-        Dim result = Shown(tab).Single(Function(c) c.Name = "lblResult2").Text
+        WaitFor(Function() Shown(tab).Any(Function(c) c.Text = "Finish"), "the last page")
+        Dim result = Shown(tab).FirstOrDefault(Function(c) c.Name = "lblResult" & channels(0))?.Text
         Click(tab, "Finish")
         Return result
     End Function
@@ -124,17 +126,33 @@ Public Class CalibrationTests
         Using panel As New SimulatedPanel("vortex 5 @" & levels)
             Dim vx = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
             Open(vx)
-            Assert.Equal("2: Passed", RunOnChannel2(Page.Tabs.TabPages(0), Nothing))
+            Assert.Equal("2: Passed", RunOn(Page.Tabs.TabPages(0), Nothing, 2))
 
             ' Test gas on channel 2: the page's live reading takes it up before the span is set.
             File.WriteAllText(levels, "0 50")
             WaitFor(Function() vx.VortexOperational.RawGas(2) = 480, "the test gas reading")
-            Assert.Equal("2: Passed", RunOnChannel2(Page.Tabs.TabPages(1), 50D))
+            Assert.Equal("2: Passed", RunOn(Page.Tabs.TabPages(1), 50D, 2))
 
             Dim cal = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600).VortexConfiguration.Cal
             Assert.True(cal.ReadFromDevice())
             Assert.Equal({160S, 173S}, {cal.ZeroLevel(1), cal.ZeroLevel(2)})
             Assert.Equal({200S, 208S}, {cal.ScaleFactor(1), cal.ScaleFactor(2)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GasMonitorZeroesTwoChannelsThenCalibratesOneAt50()
+        Dim levels = Path.Combine(WorkDir, "levels")
+        File.WriteAllText(levels, "0 5 40 0 8")
+        Using panel As New SimulatedPanel("gasmonitor @" & levels)
+            Open(panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600))
+            Assert.Equal({"Zero", "Calibrate", "Restore"}, Page.Tabs.TabPages.Cast(Of Windows.Forms.TabPage)().Select(Function(t) t.Text))
+            RunOn(Page.Tabs.TabPages(0), Nothing, 2, 5)
+            RunOn(Page.Tabs.TabPages(1), 50D, 3)
+
+            Dim gm = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
+            Assert.True(gm.GetMainOutput())
+            Assert.Equal({0F, 50F, 0F}, {gm.Operational.Value(2), gm.Operational.Value(3), gm.Operational.Value(5)})
         End Using
     End Sub
 
