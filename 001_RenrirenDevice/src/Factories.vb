@@ -95,13 +95,13 @@ Public Class DeviceFactory
         Return Nothing
     End Function
 
-    ''' <summary> A virtual T named after the file, its configuration read from xmlPath (not saved) </summary>
+    ''' <summary> A virtual T named after the file, its configuration read from xmlPath; a name not yet saved is registered </summary>
     Public Function GetDevice(Of T As {Device, New})(xmlPath As FileInfo) As T
         Dim dev As New T()
         dev.Factory = Me
         dev.InitVirtual(Path.GetFileNameWithoutExtension(xmlPath.Name), DatabaseFactory)
-        dev.DeviceKey = 0
         If Not dev.Configuration.ReadFromXML(xmlPath.FullName) Then Return Nothing
+        If dev.DeviceKey = 0 Then SaveNewSetup(dev, dev.Serial)
         Return dev
     End Function
 
