@@ -111,10 +111,18 @@ Public Class SetupTests
                        End Function)
             fromDatabase = dlg.Device
         End Using
-        For Each copy In {fromDatabase, New PanelFactory().GetDevice(New FileInfo(file))}
+        Dim fromFile = New PanelFactory().GetDevice(New FileInfo(file))
+        For Each copy In {fromDatabase, fromFile}
             Assert.IsType(deviceClass, copy)
             Assert.Equal("Boiler", FirstName(copy))
         Next
+
+        ' Written, the setup opened from the file is stored under the file's name
+        Dim filePage = FindAll(Of ConfigPage)(Open(Of PanelsPro.pgConfiguration)(fromFile)).Single()
+        FindAll(Of Windows.Forms.TextBox)(filePage).First(Function(t) t.Text = "Boiler").Text = "Tank"
+        Assert.Equal("Completed", WriteThrough(filePage))
+        WaitFor(Function() filePage.Enabled)
+        Assert.Equal("Tank", FirstName(DirectCast(factory.MakeGenericMethod(deviceClass).Invoke(New DeviceFactory(), {"copy"}), Device)))
     End Sub
 
     ''' <summary> Loads as the page's Open button does </summary>
