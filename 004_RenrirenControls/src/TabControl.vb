@@ -58,7 +58,8 @@ Public Class TabControl
         MyBase.OnDrawItem(e)
         If e.Index < 0 OrElse e.Index >= TabPages.Count Then Exit Sub
         Using sf As New StringFormat With {.Alignment = _align, .LineAlignment = StringAlignment.Center}
-            Using b As New SolidBrush(ForeColor)
+            Using b As New SolidBrush(ForeColor), bg As New SolidBrush(TabPages(e.Index).BackColor)
+                e.Graphics.FillRectangle(bg, e.Bounds)
                 e.Graphics.DrawString(TabPages(e.Index).Text, Font, b, e.Bounds, sf)
             End Using
         End Using

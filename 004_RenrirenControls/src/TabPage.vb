@@ -11,6 +11,10 @@ Public Class TabPage
     Public Property Prefix As String Implements ILocalised.Prefix
     Public Property Suffix As String Implements ILocalised.Suffix
 
+    Public Sub New()
+        If AppGlobals.ActiveColourTheme IsNot Nothing Then BackColor = AppGlobals.ActiveColourTheme.BackGround
+    End Sub
+
     Private ReadOnly Property TextId As String Implements ILocalised.TextId
         Get
             Return TxtIdentifier
