@@ -116,9 +116,13 @@ Public Class SideBar
         End Get
     End Property
 
+    ''' <summary>
+    ''' The entry of dev, or of the same panel found again (family, port and Modbus address).
+    ''' </summary>
     Private Function FindEntry(dev As Renriren.Device.Device) As DeviceEntry
         For Each entry As DeviceEntry In lstDevices.Items
-            If entry.Device Is dev Then Return entry
+            If entry.Device Is dev OrElse (Not dev.IsVirtual AndAlso entry.Device.Type = dev.Type AndAlso
+                entry.Device.COMPort = dev.COMPort AndAlso entry.Device.ModbusAddress = dev.ModbusAddress) Then Return entry
         Next
         Return Nothing
     End Function
