@@ -46,6 +46,13 @@ Public Class pgConfiguration
 
         pnlSections = New Panel With {.Name = "pnlSections", .Dock = DockStyle.Fill}
         scrVertical = New ScrollBarEx With {.Name = "scrVertical", .Dock = DockStyle.Right}
+        ' Print is offered only for a page that prints something of its own: the base ConfigPage.PrintConfig
+        ' prints the configuration's text, which only the families whose pages override it write.
+        AddHandler pnlSections.ControlAdded, Sub(s, e)
+                                                  Dim prints = e.Control.GetType().GetMethod("PrintConfig").DeclaringType IsNot GetType(ConfigPage)
+                                                  btnPrint.Visible = prints
+                                                  lblPrint.Visible = prints
+                                              End Sub
 
         Controls.Add(pnlSections)
         Controls.Add(scrVertical)
