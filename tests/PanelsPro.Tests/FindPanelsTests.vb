@@ -91,6 +91,10 @@ Public Class FindPanelsTests
             ' The clock check runs and, the clocks agreeing, asks nothing.
             WaitFor(Function() Not Window.CheckingClock)
             Assert.Empty(Messages)
+
+            ' Found again, the panel keeps its one entry.
+            Assert.Single(Scan(family, panel.Port, panel.Factory(), 4, 5))
+            Assert.Single(Window.Listed())
         End Using
     End Sub
 
