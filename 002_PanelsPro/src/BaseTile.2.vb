@@ -364,7 +364,7 @@ Partial Public MustInherit Class BaseTile
     End Sub
 
 
-    Protected Sub PerformChanged()
+    Protected Friend Sub PerformChanged()
 
         RaiseEvent Changed(Me, New EventArgs)
 

@@ -99,6 +99,7 @@ Public Class VortexSelectedItem
         End Select
 
         Tile.Refresh()
+        Tile.PerformChanged()
     End Sub
 
     Private Sub cmbIdentifier_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbIdentifier.SelectedIndexChanged
