@@ -86,6 +86,7 @@ Public Class pgVortexVoteWizard
 
         Me.SuspendDrawing
 
+        voteCanvas.Mode = VortexVoteCanvas.CanvasMode.Loading
         ' Only the first Init after construction passes True.
         voteCanvas.Init(FirstInit)
         FirstInit = False
