@@ -1127,7 +1127,7 @@ Public Class VoteModel
         If info.PowerMonitorModuleConfigured Then WriteElement("", String.Format("Power Monitoring Module: {0}", revision(3)))
 
         WriteElement("Internal Sounder", If(info.SounderDisabled, "Disabled", "Enabled"))
-        WriteElement("Local Buttons", If(info.DisableButtons, "Enabled", "Disabled"))
+        WriteElement("Local Buttons", If(info.DisableButtons, "Disabled", "Enabled"))
         WriteElement("Alarm Jump", If(info.AlarmJumpEnabled, "Enabled", "Disabled"))
         WriteLine()
 
