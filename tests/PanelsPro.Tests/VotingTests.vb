@@ -75,6 +75,22 @@ Public Class VotingTests
     End Sub
 
     <Fact>
+    Public Sub RequiredVotesChangedAloneEnableWriteAndReachThePanel()
+        Using panel As New SimulatedPanel("vortex 5")
+            Dim page = Open(panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600))
+            Click(page.Wizard, "btnConfigure")
+            Dim tree = Find(Of TreeView)(page.Wizard, "tvwView")
+            tree.SelectedNode = tree.Nodes(3).Nodes(0)
+            Find(Of WF.NumericUpDown)(page.Wizard, "nudVotes").Value = 2
+            Assert.True(FindAll(Of Renriren.Controls.Button)(page).Single(Function(b) b.Identifier = "Write").Enabled)
+            Assert.Equal("Completed", Answering(AddressOf page.Write).Last())
+            Dim again = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
+            Assert.True(again.VortexConfiguration.ReadArrayData())
+            Assert.Equal(2, New VoteModel(again).Relays(0).RequiredVotes)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub VotesSavedAsCopiesLoadAgainPrintAsTextAndAConfigurationFileIsRefused()
         Dim source = New DeviceFactory().GetDevice(Of Vortex)("Source")
         Dim voteFile = Path.Combine(WorkDir, "votes.ppxml"), configFile = Path.Combine(WorkDir, "config.ppxml")
