@@ -199,19 +199,20 @@ Public Class DatabaseComms
 
     ''' <summary>
     ''' True when a download of this device (type and serial) starting at firstLog, of logType, is
-    ''' already stored with at least count entries. The start may differ by 2 s: panels that time
-    ''' their log from power-up (Vortex, Gasmaster) give it to the second only, twice rounded for a Vortex.
+    ''' already stored with at least count entries (and, when verify is given, that check value). The start
+    ''' may differ by 2 s: panels that time their log from power-up (Vortex, Gasmaster) give it to the second only.
     ''' </summary>
-    Public Function LogsExist(type As DeviceType, serial As String, firstLog As Long, logType As Integer, count As Integer) As Boolean
+    Public Function LogsExist(type As DeviceType, serial As String, firstLog As Long, logType As Integer, count As Integer, Optional verify As Integer = -1) As Boolean
         Try
             Using conn = OpenConnection(), cmd = conn.CreateCommand()
                 cmd.CommandText = "SELECT COUNT(*) FROM Logs WHERE DeviceType = @t AND DeviceSerial = @s AND ABS(FirstLog - @f) <= 2 AND [Type] = @lt " &
-                                  "AND (SELECT COUNT(*) FROM LogData WHERE LogData.LogKey = Logs.ID) >= @c"
+                                  "AND (SELECT COUNT(*) FROM LogData WHERE LogData.LogKey = Logs.ID) >= @c AND (@v < 0 OR Verify = @v)"
                 AddParameter(cmd, "@t", CInt(type))
                 AddParameter(cmd, "@s", serial)
                 AddParameter(cmd, "@f", firstLog)
                 AddParameter(cmd, "@lt", logType)
                 AddParameter(cmd, "@c", count)
+                AddParameter(cmd, "@v", verify)
                 Return CLng(cmd.ExecuteScalar()) > 0
             End Using
         Catch ex As Exception

@@ -357,9 +357,9 @@ Partial Public Class GasMonitor
                     rawEntries.Add(String.Join(Of Byte)(",", rawLog.RawBytes))
                 Next rawLog
 
-                ' A section already stored for this serial, start time and count is not written
-                ' again, so repeated downloads do not duplicate it.
-                If DBComms.LogsExist(DeviceType.GasMonitor, Parent.Serial, CalcSecs(section.Earliest), 1, section.RawLogs.Count()) = True Then
+                ' A section already stored for this serial, start time and entries (header and points) is
+                ' not written again, so repeated downloads do not duplicate it.
+                If DBComms.LogsExist(DeviceType.GasMonitor, Parent.Serial, CalcSecs(section.Earliest), 1, rawEntries.Count) = True Then
                 Else
                     CreateNewLogEntry()
 

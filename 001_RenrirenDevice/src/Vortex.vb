@@ -2688,7 +2688,7 @@ Public Class Vortex
                     AddUInt32ToArray(bytes, 0, CalcSecs(BaseTime), False)
                 End If
 
-                Dim evt As New VortexEvent(bytes, BaseTime)
+                Dim evt As New VortexEvent(bytes, If(newLog, CalcDate(0), BaseTime))
                 sendEOL = evt.EOL
 
                 If Not sendEOL Then
@@ -2715,9 +2715,13 @@ Public Class Vortex
         Private Function FlushLogs() As Boolean
             Dim ret As Boolean = False
 
-            ' A log already stored (this panel, same first event, at least as many events) is not
-            ' stored again, as with the GasMonitor's sections.
-            If DBComms.LogsExist(DeviceType.Vortex, Me.Parent.Serial, CalcSecs(Events.First.Time), 0, Events.Count) Then Return ret
+            ' A log already stored (this panel, same events and check value) is not stored again. Its first
+            ' event, the power-up separator, is the same after a Clear, so the check value tells the logs apart;
+            ' a power-up given to the second may shift all times of a log read again by up to 2 s.
+            For shift As Integer = -2 To 2
+                Dim crc = GetCRC(ASCIIEncoding.ASCII.GetBytes(String.Concat(Events.Select(Function(e, i) New VortexEvent(e.Raw, If(i = 0, CalcDate(0), Events.First.Time).AddSeconds(shift)).GetDBString()))))
+                If DBComms.LogsExist(DeviceType.Vortex, Me.Parent.Serial, CalcSecs(Events.First.Time) + shift, 0, Events.Count, crc) Then Return ret
+            Next
 
             Dim sb As New StringBuilder
             Dim dbLines As New List(Of String)
