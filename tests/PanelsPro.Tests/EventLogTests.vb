@@ -65,7 +65,8 @@ Public Class EventLogTests
     <Fact>
     Public Sub GasMonitorSectionIsChartedAndStoredOnceAndClearingDropsIt()
         Using panel As New SimulatedPanel("gasmonitor 12.5")
-            Dim page = Open(panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600))
+            Dim gm = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
+            Dim page = Open(gm)
             Dim sections = DirectCast(page.Controls.Find("lvwSections", True)(0), ListViewEx)
 
             Dim chart = GetType(Renriren.Controls.pgLogging).GetField("chtLog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Logging)
@@ -81,19 +82,28 @@ Public Class EventLogTests
             Click(page, "btnRead")
             Assert.Equal(1, StoredLogs(DeviceType.GasMonitor))
 
-            ' Cleared, the panel logs afresh: the section read before is gone.
+            ' Cleared, the panel logs afresh (now every second): the section read before is gone.
+            gm.GasMonitorConfiguration.Data.SystemData.LogPeriod = 1
+            Assert.True(gm.Configuration.WriteToDevice())
             Click(page, "btnClear")
             Click(page, "btnRead")
             Dim after = DirectCast(Assert.Single(sections.Items).Tag, PanelsPro.pgGasMonitorLogging.GasMonLogSection)
             Assert.True(after.StartTime > first.StartTime)
             Assert.NotNull(drawn())
+            Assert.Equal(2, StoredLogs(DeviceType.GasMonitor))
+            ' Read again after a few more points (fewer than its header entries), the section is stored again.
+            Threading.Thread.Sleep(2500)
+            Click(page, "btnRead")
+            Assert.Equal(3, StoredLogs(DeviceType.GasMonitor))
         End Using
     End Sub
 
     <Fact>
     Public Sub VortexEventsAreListedWithTheirTextsStoredAndCleared()
+        Dim started = Date.Now
         Using panel As New SimulatedPanel("vortex 5 25 0 -50")
             Dim vx = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
+            Dim found = Date.Now
             ' Detector 1 is in alarm, detector 3 under range; inhibiting detector 1 clears its alarm.
             Assert.True(vx.SetProcessState(FeatureType.Inhibit, 1, 1))
             Dim page = Open(vx)
@@ -109,6 +119,16 @@ Public Class EventLogTests
             Click(page, "btnClear")
             Click(page, "btnRead")
             Assert.DoesNotContain(Listed(), Function(s) s.Contains("Detector"))
+            ' The log begun by the Clear (same power-up separator, fewer events) is stored, and once only.
+            Assert.Equal(2, StoredLogs(DeviceType.Vortex))
+            Click(page, "btnRead")
+            Assert.Equal(2, StoredLogs(DeviceType.Vortex))
+            ' Both logs' first entry is the panel's power-up.
+            Dim db As New UserDatabaseComms()
+            db.GetValuesFromTable("Logs", CInt(DeviceType.Vortex), "DeviceType")
+            For Each r As Data.DataRow In db.DataTable.Rows
+                Assert.InRange(Renriren.Device.AppGlobals.CalcDate(CUInt(r("FirstLog"))), started.AddSeconds(-2), found.AddSeconds(2))
+            Next
         End Using
     End Sub
 
