@@ -109,11 +109,13 @@ Public Class ComboBox
     End Function
 
     ''' <summary>
-    ''' Equal objects, equal numbers (an enum equals its value) or equal texts.
+    ''' Equal objects, equal numbers (an enum equals its value) or equal texts; an object that is no
+    ''' plain value (a model, say) equals only what its Equals says.
     ''' </summary>
     Friend Shared Function TagEquals(a As Object, b As Object) As Boolean
         If a Is Nothing OrElse b Is Nothing Then Return a Is Nothing AndAlso b Is Nothing
         If a.Equals(b) Then Return True
+        If Type.GetTypeCode(a.GetType()) = TypeCode.Object OrElse Type.GetTypeCode(b.GetType()) = TypeCode.Object Then Return False
         If IsWholeNumber(a) AndAlso IsWholeNumber(b) Then Return Convert.ToInt64(a) = Convert.ToInt64(b)
         Return String.Equals(a.ToString(), b.ToString())
     End Function
