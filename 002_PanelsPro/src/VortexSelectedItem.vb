@@ -116,15 +116,17 @@ Public Class VortexSelectedItem
             .ClearIcon()
             .Refresh()
         End With
+        Tile.PerformChanged()
     End Sub
 
     Private Sub cmbTrigger_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbTrigger.SelectedIndexChanged
-        ' This handler has no Init check, so the constructor's selection at load writes back the
-        ' Type it just read.
+        ' The write-back has no Init check, so the constructor's selection at load writes back the
+        ' Type it just read; only a later choice counts as a change.
         CType(Tile.ModelItem, LinkModel).Type = cmbTrigger.SelectedIndex
         CType(Tile, LinkTile).LinkType = cmbTrigger.SelectedIndex
 
         Tile.Refresh()
+        If Not Init Then Tile.PerformChanged()
     End Sub
 
     Private Sub cmbIdentifier_DropDown(sender As Object, e As EventArgs) Handles cmbIdentifier.DropDown
