@@ -140,6 +140,10 @@ Public Class ConfigSection
         ElseIf TypeOf ctrl Is TextBoxBase Then
             RemoveHandler ctrl.TextChanged, AddressOf ChildItemChanged
             AddHandler ctrl.TextChanged, AddressOf ChildItemChanged
+        ElseIf TypeOf ctrl Is DataGridView Then
+            ' A grid's edit box changes its text before the cell's value is committed.
+            RemoveHandler DirectCast(ctrl, DataGridView).CellValueChanged, AddressOf ChildItemChanged
+            AddHandler DirectCast(ctrl, DataGridView).CellValueChanged, AddressOf ChildItemChanged
         End If
         RemoveHandler ctrl.ControlAdded, AddressOf Inner_ControlAdded
         AddHandler ctrl.ControlAdded, AddressOf Inner_ControlAdded
