@@ -26,14 +26,19 @@ Public Class RelayVotingTests
     <Fact>
     Public Sub GasMonitorRelayVotesFromTheClassicEditorAndTheGridAreWrittenWithTheConfiguration()
         Using panel As New SimulatedPanel("gasmonitor")
-            Dim page = FindAll(Of ConfigPage)(ShowPage(Of PanelsPro.pgConfiguration)(Host, panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600))).Single()
+            Dim outer = ShowPage(Of PanelsPro.pgConfiguration)(Host, panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600))
+            Dim page = FindAll(Of ConfigPage)(outer).Single()
+            ' One committed grid edit alone enables Write.
+            Find(Of Windows.Forms.CheckBox)(page, "radOverview").Checked = True
+            Dim grid = Find(Of DataGridView)(page, "dgvRelays")
+            grid.Rows(1).Cells(1).Value = "2"
+            Assert.True(FindAll(Of Renriren.Controls.Button)(outer).Single(Function(b) b.Identifier = "Write").Enabled)
+            Find(Of Windows.Forms.CheckBox)(page, "radClassic").Checked = True
             Find(Of Windows.Forms.CheckBox)(page, "rad1_1").Checked = True
             Find(Of Windows.Forms.CheckBox)(page, "rad9_2").Checked = True
             Assert.True(Find(Of Windows.Forms.CheckBox)(page, "rad1_1").Checked)
             Find(Of Windows.Forms.CheckBox)(page, "radOverview").Checked = True
-            Dim grid = Find(Of DataGridView)(page, "dgvRelays")
             Assert.Equal({1, 2}, {CInt(grid.Rows(0).Cells(0).Value), CInt(grid.Rows(8).Cells(0).Value)})
-            grid.Rows(1).Cells(1).Value = "2"
 
             Assert.Equal("Completed", WriteThrough(page))
             Dim relays = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600).GasMonitorConfiguration.Data.SystemData.Relay

@@ -71,6 +71,30 @@ Public Class VotingTests
             Assert.True(again.VortexConfiguration.ReadArrayData())
             Dim read = Assert.Single(New VoteModel(again).Links)
             Assert.Equal({1, 2, Alarm1}, {read.Source.Index, read.Target.Index, read.Type})
+
+            ' The page reads the panel again; the link's trigger, then its detector, changed alone each enable Write.
+            WaitFor(Function() page.Wizard.Enabled)
+            Click(page.Wizard, "btnConfigure")
+            Dim tree = Find(Of TreeView)(page.Wizard, "tvwView")
+            tree.SelectedNode = tree.Nodes(3).Nodes.Cast(Of TreeNode)().Single(Function(n) DirectCast(n.Tag, ModelItem).Index = 2)
+            Dim tile = FindAll(Of LinkTile)(canvas).Single()
+            GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tile, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+            Dim writeEnabled = Function() FindAll(Of Renriren.Controls.Button)(page).Single(Function(b) b.Identifier = "Write").Enabled
+            Dim trigger = Find(Of Renriren.Controls.ComboBox)(page.Wizard, "cmbTrigger")
+            Dim identifier = Find(Of Renriren.Controls.ComboBox)(page.Wizard, "cmbIdentifier")
+            trigger.SelectedIndex = Alarm2
+            Assert.True(writeEnabled())
+            trigger.SelectedIndex = Alarm1
+            Assert.False(writeEnabled())
+            GetType(WF.ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(identifier, {EventArgs.Empty})
+            Assert.Equal(Enumerable.Range(1, 12), identifier.Items.Cast(Of Renriren.Controls.ComboBox.ComboBoxItem)().Skip(1).Select(Function(i) DirectCast(i.Tag, ModelItem).Index))
+            identifier.SelectedTag = canvas.WorkingModel.Detectors(4)
+            Assert.True(writeEnabled())
+            trigger.SelectedIndex = Alarm2
+            Assert.Equal("Completed", Answering(AddressOf page.Write).Last())
+            Assert.True(again.VortexConfiguration.ReadArrayData())
+            read = Assert.Single(New VoteModel(again).Links)
+            Assert.Equal({4, 2, Alarm2}, {read.Source.Index, read.Target.Index, read.Type})
         End Using
     End Sub
 
