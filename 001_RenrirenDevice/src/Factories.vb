@@ -58,7 +58,7 @@ Public Class DeviceFactory
     End Function
 
     ''' <summary> Registers dev under name and inserts its configuration </summary>
-    Private Shared Function SaveNewSetup(dev As Device, name As String) As Boolean
+    Public Shared Function SaveNewSetup(dev As Device, name As String) As Boolean
         Dim udb = TryCast(dev.DBComms, UserDatabaseComms)
         If udb Is Nothing OrElse dev.Configuration Is Nothing Then Return False
         dev.DeviceKey = udb.AddDevice(name, dev.Type)
@@ -95,13 +95,12 @@ Public Class DeviceFactory
         Return Nothing
     End Function
 
-    ''' <summary> A virtual T named after the file, its configuration read from xmlPath; a name not yet saved is registered </summary>
+    ''' <summary> A virtual T named after the file (its record, when that name is saved), its configuration read from xmlPath </summary>
     Public Function GetDevice(Of T As {Device, New})(xmlPath As FileInfo) As T
         Dim dev As New T()
         dev.Factory = Me
         dev.InitVirtual(Path.GetFileNameWithoutExtension(xmlPath.Name), DatabaseFactory)
         If Not dev.Configuration.ReadFromXML(xmlPath.FullName) Then Return Nothing
-        If dev.DeviceKey = 0 Then SaveNewSetup(dev, dev.Serial)
         Return dev
     End Function
 

@@ -126,11 +126,15 @@ Public Class dlgOpenSetup
         Return Finish()
     End Function
 
-    ''' <summary> Opens the setup saved in the file path through Factory; closes with OK when a device was made </summary>
+    ''' <summary>
+    ''' Opens the setup saved in the file path through Factory; closes with OK when a device was made.
+    ''' Opened as a setup (the dialog of every type), a file whose name is not saved yet is registered.
+    ''' </summary>
     Friend Function OpenFile(path As String) As Boolean
         Dim fileFactory = TryCast(Factory, DeviceFactory)
         Try
             Device = If(fileFactory Is Nothing, Nothing, fileFactory.GetDevice(New FileInfo(path)))
+            If FilterType = DeviceType.Unknown AndAlso Device IsNot Nothing AndAlso Device.DeviceKey = 0 Then DeviceFactory.SaveNewSetup(Device, Device.Serial)
         Catch ex As Exception
             Device = Nothing
             AppGlobals.OutMsg(path & ": " & ex.Message, False)
