@@ -143,10 +143,11 @@ Public Class SideBar
     End Sub
 
     ''' <summary>
-    ''' How a device is named on screen: its identifier, then its port and address (a setup: its type).
+    ''' How a device is named on screen: its identifier, then its port and address (a setup: its own
+    ''' name, kept in Serial, then its type).
     ''' </summary>
     Friend Shared Function DeviceText(dev As Renriren.Device.Device) As String
-        If dev.IsVirtual Then Return dev.Identifier & " (" & GetFriendlyName(dev.Type) & ")"
+        If dev.IsVirtual Then Return dev.Serial & " (" & GetFriendlyName(dev.Type) & ")"
         Return dev.Identifier & " (" & dev.COMPort & ", " & dev.ModbusAddress & ")"
     End Function
 
