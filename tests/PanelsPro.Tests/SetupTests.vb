@@ -111,7 +111,11 @@ Public Class SetupTests
                        End Function)
             fromDatabase = dlg.Device
         End Using
-        Dim fromFile = New PanelFactory().GetDevice(New FileInfo(file))
+        Dim fromFile As Device = Nothing
+        Using dlg As New dlgOpenSetup() With {.Factory = New PanelFactory()}
+            GetType(dlgOpenSetup).GetMethod("OpenFile", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dlg, {file})
+            fromFile = dlg.Device
+        End Using
         For Each copy In {fromDatabase, fromFile}
             Assert.IsType(deviceClass, copy)
             Assert.Equal("Boiler", FirstName(copy))
@@ -162,6 +166,9 @@ Public Class SetupTests
         Next
         Assert.Equal("Loaded", name.Text)
         Assert.True(FindAll(Of ConfigPage)(page).Single().IsChanged)
+        ' A file loaded into a page is not made a setup.
+        Assert.False(New UserDatabaseComms().ExistsInDatabase("config", DeviceType.Vortex, 0))
+        Assert.False(New UserDatabaseComms().ExistsInDatabase("votes", DeviceType.Vortex, 0))
     End Sub
 
     <Fact>
