@@ -210,6 +210,7 @@ Partial Class dlgSettings
         '
         'chkDontShow
         '
+        Me.chkDontShow.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkDontShow.Identifier = "DontShowInfo"
         Me.chkDontShow.IsChanged = False
         Me.chkDontShow.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.None
@@ -228,6 +229,7 @@ Partial Class dlgSettings
         '
         'chkDisableTransitions
         '
+        Me.chkDisableTransitions.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkDisableTransitions.Identifier = "DisableTransitionsInfo"
         Me.chkDisableTransitions.IsChanged = False
         Me.chkDisableTransitions.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.None
@@ -320,6 +322,7 @@ Partial Class dlgSettings
         '
         'chkUpdate
         '
+        Me.chkUpdate.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkUpdate.Identifier = "CheckForUpdatesOption"
         Me.chkUpdate.IsChanged = False
         Me.chkUpdate.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.None
@@ -390,6 +393,7 @@ Partial Class dlgSettings
         '
         'chkKeepAlive
         '
+        Me.chkKeepAlive.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkKeepAlive.Identifier = "KeepAliveInfo"
         Me.chkKeepAlive.IsChanged = False
         Me.chkKeepAlive.LicenseAction = Renriren.Controls.LicenseManager.LicenseAction.Show
@@ -510,6 +514,7 @@ Partial Class dlgSettings
         '
         'chkScanOnStartup
         '
+        Me.chkScanOnStartup.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkScanOnStartup.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chkScanOnStartup.Identifier = "StartupScanInfo"
         Me.chkScanOnStartup.IsChanged = False
@@ -529,6 +534,7 @@ Partial Class dlgSettings
         '
         'chkAutoFirst
         '
+        Me.chkAutoFirst.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkAutoFirst.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chkAutoFirst.Identifier = "AutoFirstInfo"
         Me.chkAutoFirst.IsChanged = False
@@ -548,6 +554,7 @@ Partial Class dlgSettings
         '
         'chkStopScan
         '
+        Me.chkStopScan.BackColor = System.Drawing.Color.WhiteSmoke
         Me.chkStopScan.Dock = System.Windows.Forms.DockStyle.Fill
         Me.chkStopScan.Identifier = "StopScanInfo"
         Me.chkStopScan.IsChanged = False

@@ -27,6 +27,17 @@ Public Module AppGlobalsModule
     End Function
 
     ''' <summary>
+    ''' In a dark theme, a colour that c was given for the light theme (the designers' dark text or
+    ''' light background) gives way to the theme's colours that c's container passes on. A light
+    ''' theme keeps every colour.
+    ''' </summary>
+    Friend Sub TakeDarkThemeColours(c As Control)
+        If AppGlobals.ActiveColourTheme Is Nothing OrElse Not AppGlobals.ActiveColourTheme.IsDark Then Exit Sub
+        If c.ForeColor.GetBrightness() < 0.5F Then c.ForeColor = Color.Empty
+        If c.BackColor.A = 255 AndAlso c.BackColor.GetBrightness() > 0.5F Then c.BackColor = Color.Empty
+    End Sub
+
+    ''' <summary>
     ''' Multiplies the red, green and blue of c by factor (above 1 lighter, below 1 darker), capped
     ''' at 255; alpha is kept.
     ''' </summary>

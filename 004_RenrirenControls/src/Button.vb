@@ -153,6 +153,11 @@ Public Class Button
         ApplyLook()
     End Sub
 
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        TakeDarkThemeColours(Me)
+    End Sub
+
     Protected Overrides Sub OnTextChanged(e As EventArgs)
         MyBase.OnTextChanged(e)
         SizeToText()

@@ -67,6 +67,11 @@ Public Class CheckBox
         IsChanged = False
     End Sub
 
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        TakeDarkThemeColours(Me)
+    End Sub
+
     Protected Overrides Sub OnCheckedChanged(e As EventArgs)
         If Not Loading AndAlso IsHandleCreated Then IsChanged = True
         MyBase.OnCheckedChanged(e)

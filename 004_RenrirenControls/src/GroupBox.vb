@@ -62,6 +62,11 @@ Public Class GroupBox
         Return New Size(Width, fill.GetPreferredSize(New Size(fill.Width, 0)).Height + Height - fill.Height)
     End Function
 
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        TakeDarkThemeColours(Me)
+    End Sub
+
     Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
         MyBase.OnMouseClick(e)
         If Collapsable AndAlso e.Y <= CaptionHeight() Then Collapsed = Not Collapsed
