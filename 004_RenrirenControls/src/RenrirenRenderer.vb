@@ -25,6 +25,31 @@ Public Class RenrirenRenderer
             End Get
         End Property
 
+        ''' <summary> The menu bar and its pressed item: the theme's colours in a dark theme, the system's in a light one </summary>
+        Public Overrides ReadOnly Property MenuStripGradientBegin As Color
+            Get
+                Return If(Theme.IsDark, Theme.BackGround, MyBase.MenuStripGradientBegin)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuStripGradientEnd As Color
+            Get
+                Return If(Theme.IsDark, Theme.BackGround, MyBase.MenuStripGradientEnd)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuItemPressedGradientBegin As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.MenuItemPressedGradientBegin)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property MenuItemPressedGradientEnd As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.MenuItemPressedGradientEnd)
+            End Get
+        End Property
+
         Public Overrides ReadOnly Property ToolStripDropDownBackground As Color
             Get
                 Return Theme.BackGround
