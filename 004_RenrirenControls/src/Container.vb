@@ -12,4 +12,11 @@ Public Class Container
         End If
     End Sub
 
+    ''' <summary>
+    ''' A window keeps the size its designer gave it: a designer's font that measures larger than the
+    ''' window's would otherwise shrink it until its last rows have no room.
+    ''' </summary>
+    Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+    End Sub
+
 End Class
