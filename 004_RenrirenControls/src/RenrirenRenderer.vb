@@ -11,7 +11,9 @@ Public Class RenrirenRenderer
 
     Protected Overrides Sub OnRenderItemText(e As ToolStripItemTextRenderEventArgs)
         If AppGlobals.ActiveColourTheme IsNot Nothing Then
-            e.TextColor = If(e.Item.Enabled, AppGlobals.ActiveColourTheme.ForeGround, AppGlobals.ActiveColourTheme.Disabled)
+            ' Mono greys the menu bar while a dialog is open; in a dark theme the pressed item that opened it stays light
+            Dim light = e.Item.Enabled OrElse (e.Item.Pressed AndAlso AppGlobals.ActiveColourTheme.IsDark)
+            e.TextColor = If(light, AppGlobals.ActiveColourTheme.ForeGround, AppGlobals.ActiveColourTheme.Disabled)
         End If
         MyBase.OnRenderItemText(e)
     End Sub
@@ -47,6 +49,31 @@ Public Class RenrirenRenderer
         Public Overrides ReadOnly Property MenuItemPressedGradientEnd As Color
             Get
                 Return If(Theme.IsDark, MenuItemSelected, MyBase.MenuItemPressedGradientEnd)
+            End Get
+        End Property
+
+        ''' <summary> Mono paints the menu bar's pressed item with the tool strip gradient and its hovered item with the button one </summary>
+        Public Overrides ReadOnly Property ToolStripGradientBegin As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.ToolStripGradientBegin)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ToolStripGradientEnd As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.ToolStripGradientEnd)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ButtonSelectedGradientBegin As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.ButtonSelectedGradientBegin)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property ButtonSelectedGradientEnd As Color
+            Get
+                Return If(Theme.IsDark, MenuItemSelected, MyBase.ButtonSelectedGradientEnd)
             End Get
         End Property
 

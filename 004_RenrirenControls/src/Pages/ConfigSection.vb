@@ -191,6 +191,11 @@ Public Class ConfigSection
 #End Region
 
 #Region "Drawing and size"
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        TakeDarkThemeColours(Me)
+    End Sub
+
     Protected Overrides Sub OnTextChanged(e As EventArgs)
         MyBase.OnTextChanged(e)
         Invalidate()
