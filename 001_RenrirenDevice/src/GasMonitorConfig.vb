@@ -735,6 +735,7 @@ Partial Public Class GasMonitor
 
                 If sections IsNot Nothing AndAlso sections.Contains(SectionID.Calibration) Then
                     SaveResult = ResultCode.CalibrationPrepFailure
+                    success = False
                     ' The pauses around the prep command are part of the write sequence. The
                     ' calibration bytes are only sent if the prep command succeeds.
                     System.Threading.Thread.Sleep(250)
