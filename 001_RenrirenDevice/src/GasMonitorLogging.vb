@@ -59,7 +59,7 @@ Partial Public Class GasMonitor
                 Enabled = If(bits(0) = "0", False, True)
                 Name = bits(1)
                 Unit = bits(2)
-                Gain = Single.Parse(bits(3))
+                Gain = Single.Parse(bits(3), Globalization.CultureInfo.InvariantCulture)
                 Zero = Integer.Parse(bits(4))
             End Sub
 
@@ -341,7 +341,7 @@ Partial Public Class GasMonitor
         End Function
 
         Private Function FlushLogs() As Boolean
-            Dim retVal As Boolean = False
+            Dim retVal As Boolean = True
             For Each section As GasMonLogSection In Sections
                 ' Empty sections are skipped before Earliest is read, because Earliest throws on
                 ' them.
