@@ -121,11 +121,11 @@ Partial Public Class GasMonitor
                 ' must fit in a UInt16.
                 Dim bits() As String = RawString.Split(Environment.NewLine)
 
-                Me.Value = Single.Parse(bits(0).Replace("cordata=", "").Trim())
+                Me.Value = Single.Parse(bits(0).Replace("cordata=", "").Trim(), System.Globalization.CultureInfo.InvariantCulture)
                 Me.ADC = UInt16.Parse(bits(1).Replace("rawdata=", "").Trim())
                 Me.Zero = UInt16.Parse(bits(2).Replace("zero=", "").Trim())
-                Me.Gain = Single.Parse(bits(3).Replace("gain=", "").Trim())
-                Me.Span = Single.Parse(bits(4).Replace("span=", "").Trim())
+                Me.Gain = Single.Parse(bits(3).Replace("gain=", "").Trim(), System.Globalization.CultureInfo.InvariantCulture)
+                Me.Span = Single.Parse(bits(4).Replace("span=", "").Trim(), System.Globalization.CultureInfo.InvariantCulture)
             End Sub
 
             Public RawString As String
