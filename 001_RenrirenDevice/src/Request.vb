@@ -75,14 +75,12 @@ Public Class Request
 				Case IMessage.Command.SpecialCalData,
 					 IMessage.Command.SpecialConfigData,
 					 IMessage.Command.SpecialTimeData
-					' The data is sent raw, with no header or terminator. _Data is cleared so
-					' the block is not appended again below. A second read of Bytes then fails
-					' validation and throws.
+					' The data is sent raw, with no header or terminator. A
+					' blnWantPrependChar of 0 keeps the block from being appended again below.
 					Data.CopyTo(strRequest, 0)
 					' This is Length - 1 because the crop adds one, so 7 time bytes give a
 					' 7-byte frame.
 					nRequestLength = Data.Length - 1
-					_Data = Nothing
 					blnWantPrependChar = 0
 				Case Else
 					strRequest(0) = IMessage.Header.Request
@@ -92,7 +90,7 @@ Public Class Request
 					nRequestLength = 2
 			End Select
 
-			If Me.Data IsNot Nothing Then
+			If Me.Data IsNot Nothing AndAlso blnWantPrependChar <> 0 Then
 				AddByteToArray(strRequest, nRequestLength, blnWantPrependChar)
 				Me.Data.CopyTo(strRequest, nRequestLength + 1)
 				nRequestLength += 1 + Me.Data.Length
