@@ -2506,8 +2506,8 @@ Public Class Vortex
             Me.WriteElement("Serial Number",CStr(ConfiguredSerial))
             Me.WriteElement("Modbus Address",CStr(ModbusAddress))
             Me.WriteElement("Modules fitted", "Node Controller: " & revisionText(0))
-            Me.WriteElement("", CStr(NumberOfDetectors) & " Quad Channel Modules")
-            Me.WriteElement("", CStr(NumberOfRelays) & " Relay Modules")
+            Me.WriteElement("", CStr(NumberOfInputModules) & " Quad Channel Modules")
+            Me.WriteElement("", CStr(NumberOfOutputModules) & " Relay Modules")
             If PersonalityModuleConfigured Then
                 Me.WriteElement("", "Display Module: " & revisionText(1))
             End If
@@ -2743,7 +2743,7 @@ Public Class Vortex
             Next
 
 
-            DBComms.WriteMultiValuesToTable("LogData", writeObj)
+            If DBComms.WriteMultiValuesToTable("LogData", writeObj) <> DatabaseComms.DatabaseResult.Success Then Return False
 
             ' Update the log entry
             Dim blob As Byte() = ASCIIEncoding.ASCII.GetBytes(sb.ToString)
@@ -2751,7 +2751,7 @@ Public Class Vortex
             data.Add(New DatabaseComms.ReadWriteObject("Verify", GetCRC(blob), DatabaseComms.ReadWriteObject.FieldType.Unknown))
             data.Add(New DatabaseComms.ReadWriteObject("FirstLog", CalcSecs(Events.First.Time), DatabaseComms.ReadWriteObject.FieldType.Unknown))
 
-            DBComms.WriteValuesToTable("Logs", data, DBKey, False, "ID")
+            ret = (DBComms.WriteValuesToTable("Logs", data, DBKey, False, "ID") = DatabaseComms.DatabaseResult.Success)
 
             Return ret
         End Function
