@@ -183,8 +183,9 @@ Public Class GroupTile
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         MyBase.OnPaint(e)
 
-        Dim flagImg As Image = DarkImage(My.Resources.ic_flag)
-        DrawFooter(e.Graphics, RequiredVotes.ToString, flagImg)
+        Using srcImg As Image = My.Resources.ic_flag, flagImg As Image = DarkImage(srcImg)
+            DrawFooter(e.Graphics, RequiredVotes.ToString, flagImg)
+        End Using
 
     End Sub
 
@@ -356,8 +357,9 @@ Public Class RelayTile
         ' The vote count footer is left out in small mode because the tile is too small for
         ' it.
         If Not SmallMode Then
-            Dim flagImg As Image = DarkImage(My.Resources.ic_flag)
-            DrawFooter(e.Graphics, RequiredVotes.ToString, flagImg)
+            Using srcImg As Image = My.Resources.ic_flag, flagImg As Image = DarkImage(srcImg)
+                DrawFooter(e.Graphics, RequiredVotes.ToString, flagImg)
+            End Using
         End If
 
     End Sub
