@@ -80,7 +80,7 @@ Public Class GasMonitorCardInhibit
         If ActiveColourTheme IsNot Nothing Then
             SilverBorderColor = System.Drawing.Color.FromArgb(150, ActiveColourTheme.Border)
         End If
-        Using P As New Pen(New SolidBrush(SilverBorderColor))
+        Using P As New Pen(SilverBorderColor)
             e.Graphics.DrawEllipse(P, RectMustard)
         End Using
     End Sub
