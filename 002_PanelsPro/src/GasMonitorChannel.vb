@@ -274,10 +274,10 @@ Public Class GasMonitorChannel
 
         ' The enabled states above are still applied while a channel loads, so its type layout is
         ' right. Only the write-back is skipped.
-        If bInit Then Return
-        Channels(Index - 1).IsOxygen = cmbType.SelectedIndex
         ' Re-hides controls according to the enabled states that were just changed.
         PostInit()
+        If bInit Then Return
+        Channels(Index - 1).IsOxygen = cmbType.SelectedIndex
     End Sub
 
     Private Sub txtName_TextChanged(sender As Object, e As EventArgs) Handles txtName.TextChanged
