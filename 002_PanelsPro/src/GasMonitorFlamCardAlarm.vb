@@ -145,7 +145,7 @@ Partial Public Class GasMonitorFlamCardAlarm
                 .FillEllipse(bb, FaceRec2)
             End Using
 
-            Using lb As New Pen(New SolidBrush(clr2))
+            Using lb As New Pen(clr2)
                 .DrawEllipse(lb, FaceRec1)
                 .DrawEllipse(lb, FaceRec2)
             End Using
