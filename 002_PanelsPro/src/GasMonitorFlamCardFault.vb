@@ -124,7 +124,7 @@ Partial Public Class GasMonitorFlamCardFault
             ' The border is Silver until a theme is active, then the theme border at alpha 150.
             If AppGlobalsModule.ActiveColourTheme IsNot Nothing Then clr2 = Color.FromArgb(150, AppGlobalsModule.ActiveColourTheme.Border)
 
-            Using lb As New Pen(New SolidBrush(clr2))
+            Using lb As New Pen(clr2)
                 .DrawEllipse(lb, FaceRec)
             End Using
         End With
