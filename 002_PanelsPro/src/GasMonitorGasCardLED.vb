@@ -42,7 +42,7 @@ Public Class GasMonitorGasCardLED
             e.Graphics.FillRectangle(Br, R)
         End Using
 
-        Using P As New Pen(New SolidBrush(SilverBorderColor))
+        Using P As New Pen(SilverBorderColor)
             e.Graphics.DrawRectangle(P, R)
         End Using
     End Sub
