@@ -118,7 +118,10 @@ Public Class GasmasterAllChannels
             p.IsEmpty = True
             p.XValue = CurrentTime
             chrtGas.Series(i).Points.Add(p)
-            chrtRaw.Series(i).Points.Add(p)
+            Dim pRaw As New DataPoint
+            pRaw.IsEmpty = True
+            pRaw.XValue = CurrentTime
+            chrtRaw.Series(i).Points.Add(pRaw)
         Next
     End Sub
 
