@@ -399,9 +399,9 @@ Partial Public Class QuadChannelConfig
             nudAlarmThree(i).InitValue(det.Alarm3LevelF, 0.0F)
             cmbAlarmThree(i).InitValue(If(det.Alarm3Rising, 1, 0), 0)
             If Not bIsFire Then
-                ' Stored units of 3 or more load as the first item, %LEL. That includes the fourth
-                ' item, None. Fire channels keep whatever unit selection they already had.
-                cmbUnit(i).InitValue(If(det.Unit < 3, det.Unit, 0), 0)
+                ' A stored fire unit (NotPresent) loads as the first item, %LEL, and the others, None
+                ' included, load as themselves. Fire channels keep whatever unit selection they already had.
+                cmbUnit(i).InitValue(If(det.Unit <> VortexUnitType.NotPresent, det.Unit, 0), 0)
             End If
 
             ' Reset and stabilisation times are limited to 0 to 255 seconds, with no decimal
@@ -466,10 +466,10 @@ Partial Public Class QuadChannelConfig
                 Case VortexUnitType.pcNone
                     unit = ""
                 Case Else
-                    ' When the selected tag matches no known unit, the method exits here and the
-                    ' alarm unit strings stay as they were.
-                    cmbUnit(idx).SelectedTag = LoadStr("%LEL")
-                    Exit Sub
+                    ' When the selected tag matches no known unit, %LEL is selected and used for
+                    ' the alarm unit strings.
+                    cmbUnit(idx).SelectedTag = VortexUnitType.pcLEL
+                    unit = LoadStr("%LEL")
             End Select
         Else
             ' A non-gas (fire) channel always shows its alarm levels in milliamps, whatever the
@@ -660,8 +660,8 @@ Partial Public Class QuadChannelConfig
                 nudAlarmThree(i).Value = CDec(det.Alarm3LevelF)
                 cmbAlarmThree(i).SelectedIndex = If(det.Alarm3Rising, 1, 0)
                 ' Unlike Init, this sets the unit for fire channels too, using the same fallback
-                ' to index 0 for values of 3 or more.
-                cmbUnit(i).SelectedIndex = If(det.Unit < 3, det.Unit, 0)
+                ' to %LEL for a stored fire unit.
+                cmbUnit(i).SelectedTag = If(det.Unit <> VortexUnitType.NotPresent, det.Unit, VortexUnitType.pcLEL)
 
             Next
         End If
