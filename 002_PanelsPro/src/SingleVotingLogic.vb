@@ -145,7 +145,7 @@ Public Class SingleVotingLogic
 
                 Dim LinkEv As VotingChannel.LinkChangedEventArgs = e
 
-                If full And IsChecked And det.Index = LinkEv.ChannelIndex Then
+                If full And IsChecked And Not Updating And det.Index = LinkEv.ChannelIndex Then
                     LnkBox.Checked = False
                     AppGlobalsModule.RenrirenMessageBox("A maximum of 8 events on any single channel are allowed in Classic Mode " & _
                                                        Environment.NewLine & "If your scenario requires more than this then please use the Groups option in the Configuration Mode Tab.", "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
