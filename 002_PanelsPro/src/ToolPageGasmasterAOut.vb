@@ -67,6 +67,7 @@ Public Class ToolPageGasmasterAOut
                     DirectCast(ActiveDevice, Device).SetProcessState(FeatureType.Gasmaster_AOut, GasmasterAoutMode.Zero, Data.Channel)
                     CurrentMode = GasmasterAoutMode.Zero
                 Case GasmasterAoutMode.Zero, GasmasterAoutMode.Fail
+                    CurrentMode = GasmasterAoutMode.Zero
                 Case GasmasterAoutMode.Cal
                     CurrentMode = GasmasterAoutMode.Cal
             End Select
@@ -126,6 +127,7 @@ Public Class ToolPageGasmasterAOut
     End Sub
 
     Protected Overrides Sub bgwData_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then CurrentMode = GasmasterAoutMode.Fail
         Select Case CurrentMode
             Case GasmasterAoutMode.Idle, GasmasterAoutMode.Cal
                 OnNextPage()
