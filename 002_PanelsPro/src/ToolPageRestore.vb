@@ -212,7 +212,7 @@ Public Class ToolPageRestore
     End Sub
 
     Private Sub bgwPerform_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwPerform.RunWorkerCompleted
-        Dim result As Boolean = e.Result
+        Dim result As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
 
         ' A backup writes the file only after the panel read succeeds, so a failed read never
         ' overwrites the chosen file. ToFile runs here on the UI thread, after the worker has
