@@ -48,7 +48,7 @@ Public Class VortexLED
         'outline
         Dim colOutline As Color = Color.Silver
         If (ActiveColourTheme IsNot Nothing) Then colOutline = Color.FromArgb(150, ActiveColourTheme.Border)
-        Using pen As New Pen(New SolidBrush(colOutline))
+        Using pen As New Pen(colOutline)
             e.Graphics.DrawEllipse(pen, rEllipse)
         End Using
     End Sub
