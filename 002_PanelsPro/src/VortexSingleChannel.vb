@@ -124,10 +124,10 @@ Public Class VortexSingleChannel
         End Using
         ' draw header
         Using sb As New SolidBrush(VortexHdrColour)
-            e.Graphics.Clip = New Region(rTop)
+            e.Graphics.SetClip(rTop)
             e.Graphics.FillEllipse(sb, HDRCircle)
             ' The clip is reset so the filler and text are not cut to the header half.
-            e.Graphics.Clip = New Region(ClientRectangle)
+            e.Graphics.SetClip(ClientRectangle)
             e.Graphics.FillRectangle(sb, HDRFiller)
         End Using
         ' text
