@@ -443,7 +443,7 @@ Partial Public Class VortexVoteCanvas
                         End If
                     Next
                     If (Not ctrl Is Subject) Then
-                        If (Not l.Contains(ctrl)) Then
+                        If (Not LinksFromSubject.Contains(ctrl)) And (Not LinksToSubject.Contains(ctrl)) Then
                             RemoveControl(ctrl)
                         End If
                     End If
@@ -792,6 +792,14 @@ Partial Public Class VortexVoteCanvas
             ' a resize, so any toggled alarm states are lost.
             Case CanvasMode.Simulate
                 Controls.Clear()
+                For Each oldTile As SimulateTile In SimulateTiles.Values
+                    RemoveHandler oldTile.Changed, AddressOf SimulateUpdate
+                    oldTile.Dispose()
+                Next
+                If SystemSimulateTile IsNot Nothing Then
+                    RemoveHandler SystemSimulateTile.Changed, AddressOf SimulateUpdate
+                    SystemSimulateTile.Dispose()
+                End If
                 SimulateTiles.Clear()
                 For Each dt As DetectorTile In DetectorTiles.Values
                     Dim t As New SimulateTile(dt, Device)
@@ -1242,6 +1250,7 @@ Partial Public Class VortexVoteCanvas
                 If (ActiveModelLinks.ContainsKey(sender)) Then
                     Dim n As LinkModel = ActiveModelLinks(sender)
                     ActiveModelLinks.Remove(sender)
+                    LinkTiles.Remove(n)
                     WorkingModel.Links.Remove(n)
                 End If
                 'Remove the tile from the controls collection
@@ -1270,6 +1279,7 @@ Partial Public Class VortexVoteCanvas
                     If ActiveModelLinks.ContainsKey(lnk) Then
                         Dim n = ActiveModelLinks(lnk)
                         ActiveModelLinks.Remove(lnk)
+                        LinkTiles.Remove(n)
                         WorkingModel.Links.Remove(n)
                     End If
                     RemoveControl(lnk)
@@ -1411,7 +1421,7 @@ Partial Public Class VortexVoteCanvas
             e.Graphics.FillRectangle(b, Me.DisplayRectangle)
         End Using
         'Draw bounds
-        Using p As New Pen(New SolidBrush(ActiveColourTheme.Border))
+        Using p As New Pen(ActiveColourTheme.Border)
             Dim r As Rectangle = New Rectangle(0, 0, Width - 1, Height - 1)
             e.Graphics.DrawRectangle(p, r)
         End Using
@@ -1610,7 +1620,7 @@ Partial Public Class VortexVoteCanvas
         ' pass.
         Do
             r = True
-            For Each ctrl In Controls
+            For Each ctrl As Control In CType(Invoke(New Func(Of List(Of Control))(AddressOf SnapshotControls)), List(Of Control))
                 If (ctrl Is prcControl) Then Continue For
                 If ctrl.GetType.IsSubclassOf(GetType(BaseTile)) Then
                     Dim b = CType(ctrl, BaseTile)
@@ -1629,6 +1639,14 @@ Partial Public Class VortexVoteCanvas
         Loop Until r
 
     End Sub
+
+    Private Function SnapshotControls() As List(Of Control)
+        Dim l As New List(Of Control)
+        For Each ctrl As Control In Controls
+            l.Add(ctrl)
+        Next
+        Return l
+    End Function
 
     ''' <summary>
     ''' Raised on the thread that started the worker, so tiles are moved here rather than in
