@@ -91,9 +91,7 @@ Public Class VotingChannel
 
     Public Sub SetLinkLimit(b As Boolean)
         For n = VortexEnums.VortexAlarmNotify.Alarm1 To VortexEnums.VortexAlarmNotify.LoInfo
-            If Me(n).Checked Then
-                Me(n).Enabled = True
-            End If
+            Me(n).Enabled = Me(n).Checked OrElse Not b
         Next
     End Sub
 
