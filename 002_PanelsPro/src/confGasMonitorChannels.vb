@@ -95,9 +95,11 @@ Partial Public Class confGasMonitorChannels
             ' Span is always derived from full scale, never copied: for example, 100 / 820 gives
             ' about 0.122.
             ChD.Span = ChD.FullScale / 820.0F
+            Channels(i).Span = ChD.Span
             ' ZeroValue is fixed at 20.9 when IsOxygen is 1 and 0 otherwise, whatever the panel
             ' held.
             ChD.ZeroValue = If(ChD.IsOxygen = 1, 20.9F, 0.0F)
+            Channels(i).ZeroValue = ChD.ZeroValue
             ChD.FaultRelaySense = Channels(i).FaultRelaySense
             For a = 0 To 2
                 ChD.Alarms.Level(a).IsLatching = Channels(i).Alarms.Level(a).IsLatching
