@@ -88,7 +88,7 @@ Public Class confGasMonitorPassword
 
     Public Overrides Sub ToDataStructure()
 
-        DirectCast(Device, GasMonitor).GasMonitorConfiguration.Data.SystemData.Password = Code
+        DirectCast(Device, GasMonitor).GasMonitorConfiguration.Data.SystemData.Password = DirectCast(Code.Clone(), Byte())
 
     End Sub
 
