@@ -408,7 +408,7 @@ Partial Public Class confGasmasterChannel
             cmbType(i).AddItem("ESU 4-20 Sink", GasmasterChannelType.ESUSink)
             ' The pellistor entry exists only on GMX4 devices. On other devices the list stops at
             ' position 6.
-            If Device.Type = DeviceType.GMX4 Then
+            If Device IsNot Nothing AndAlso Device.Type = DeviceType.GMX4 Then
                 cmbType(i).AddItem("mV Pellistor", GasmasterChannelType.Pellistor)
             End If
 
