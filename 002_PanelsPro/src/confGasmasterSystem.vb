@@ -211,7 +211,7 @@ Public Class confGasmasterSystem
       ' was.
       Dim section = XDocument.Load(dlgOEM.FileName).Element("GasmasterOEM")
       Dim devname = Renriren.Controls.AppGlobalsModule.GetFriendlyName(Device.Type)
-      If CStr(section.Attribute("Version")) <> devname Then
+      If CStr(section?.Attribute("Version")) <> devname Then
         RenrirenMessageBox("These OEM strings are for " & devname & " and are not compatible with this device.", "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
       Else
         Dim oemlang As New Gasmaster.LanguageData
