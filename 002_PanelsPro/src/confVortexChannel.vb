@@ -28,10 +28,13 @@ Public Class confVortexChannel
     End Sub
 
     Public Overrides Sub ToDataStructure()
-        ' Only visible panels write back, so unfitted modules leave their settings untouched.
-        If pnlModule1.Visible Then pnlModule1.ToDataStructure()
-        If pnlModule2.Visible Then pnlModule2.ToDataStructure()
-        If pnlModule3.Visible Then pnlModule3.ToDataStructure()
+        ' Only panels for fitted input modules write back, so unfitted modules leave their settings untouched.
+        If (Device IsNot Nothing) Then
+            Dim config = Vortex.VortexConfiguration
+            If config.NumberOfInputModules >= 1 Then pnlModule1.ToDataStructure()
+            If config.NumberOfInputModules >= 2 Then pnlModule2.ToDataStructure()
+            If config.NumberOfInputModules >= 3 Then pnlModule3.ToDataStructure()
+        End If
     End Sub
 
     Public Sub CompleteInit()
