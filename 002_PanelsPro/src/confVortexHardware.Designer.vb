@@ -188,7 +188,7 @@ Partial Class confVortexHardware
         Me.lblPowerModule.Size = New System.Drawing.Size(94, 31)
         Me.lblPowerModule.Suffix = Nothing
         Me.lblPowerModule.TabIndex = 3
-        Me.lblPowerModule.Text = "Bus Module"
+        Me.lblPowerModule.Text = "Power Module"
         Me.lblPowerModule.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblBusModule
@@ -205,7 +205,7 @@ Partial Class confVortexHardware
         Me.lblBusModule.Size = New System.Drawing.Size(94, 29)
         Me.lblBusModule.Suffix = Nothing
         Me.lblBusModule.TabIndex = 2
-        Me.lblBusModule.Text = "Power Module"
+        Me.lblBusModule.Text = "Bus Module"
         Me.lblBusModule.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'lblDisplayModule
