@@ -42,7 +42,7 @@ Public Class dlgGasmasterService
     End Sub
 
     Private Sub bgwSerial_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
-        If e.Result Then
+        If e.Error Is Nothing AndAlso e.Result Then
             Me.Close()
         Else
             AppGlobalsModule.RenrirenMessageBox("Failed", "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
