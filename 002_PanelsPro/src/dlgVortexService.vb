@@ -37,7 +37,7 @@ Public Class dlgVortexService
         e.Result = Logging.Clear(LastDate)
     End Sub
     Private Sub bgwSerial_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
-        If e.Result Then
+        If e.Error Is Nothing AndAlso e.Result Then
             Close()
         Else
             RenrirenMessageBox("Failed", "DEFAULT", MessageBoxButtons.OK, Nothing, False, "")
