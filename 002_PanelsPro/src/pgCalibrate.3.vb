@@ -162,7 +162,7 @@ Partial Public Class pgCalibrate
         lPages.Add(New ToolPageGasmasterAOut("AOutCalInfo"))
         lPages.Add(completePage)
 
-        Me.AOutContainer = New ToolContainer(Me, FeatureType.Output, Me.tcTools, Me.tpAoutCal, lPages, Nothing)
+        Me.AOutContainer = New ToolContainer(Me, FeatureType.OutputCal, Me.tcTools, Me.tpAoutCal, lPages, Nothing)
         Me.AOutContainer.DataContainers = New Collections.ObjectModel.Collection(Of ToolDataContainer)
         Me.AOutContainer.DataContainers.Add(New AoutDataContainer())
     End Sub
