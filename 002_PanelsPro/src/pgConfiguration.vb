@@ -122,9 +122,12 @@ Public Class pgConfiguration
 
                     copyTask.Start()
                     busy.Show()
-                    copyTask.Wait()
-                    busy.Close()
-                    busy.Dispose()
+                    Try
+                        copyTask.Wait()
+                    Finally
+                        busy.Close()
+                        busy.Dispose()
+                    End Try
                     copyTask.Dispose()
                 Else
                     ' A database copy runs directly, with no busy dialog.
