@@ -44,7 +44,7 @@ Public Class pgGasMonitorLogging
         ''' line between.
         ''' </summary>
         Public Sub DuplicateReading()
-            If Count <= 1 Then
+            If Count = 1 Then
                 For i As Integer = 0 To 15
                     Series(i).Add(Series(i)(0))
                 Next
@@ -209,9 +209,11 @@ Public Class pgGasMonitorLogging
                 Case Renriren.Device.GasMonitor.LogData.LogType.EndSequence
                     ' The end marker closes the section and opens the next one with the same
                     ' header.
-                    WorkingSection.EndTime = pkt.DateTime
-                    AddSection()
-                    WorkingSection = New GasMonLogSection(WorkingHeader)
+                    If Not WorkingSection Is Nothing Then
+                        WorkingSection.EndTime = pkt.DateTime
+                        AddSection()
+                        WorkingSection = New GasMonLogSection(WorkingHeader)
+                    End If
             End Select
         Next
     End Sub
@@ -238,6 +240,9 @@ Public Class pgGasMonitorLogging
         CType(Device, Renriren.Device.GasMonitor).GasMonitorLogging.RemoveLock()
 
         LockUI(False)
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Reading")
+        End If
         Logging.RefreshDatabaseList()
     End Sub
 
@@ -248,14 +253,19 @@ Public Class pgGasMonitorLogging
 
     Private Sub bgwClear_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwClear.RunWorkerCompleted
         LockUI(False)
+        If e.Error IsNot Nothing Then
+            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Clearing")
+        ElseIf TypeOf e.Result Is Boolean AndAlso Not CBool(e.Result) Then
+            System.Windows.Forms.MessageBox.Show("The device log could not be cleared.", "Clearing")
+        End If
     End Sub
 
     Private Sub lvwSections_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwSections.SelectedItemChanged
         If Not lvwSections.SelectedItem Is Nothing Then
             Dim Sec As GasMonLogSection = lvwSections.SelectedItem.Tag
             Dim ns As New Renriren.Controls.pgLogging.LogSection
-            ' Every section is drawn with the last header read, not the one it was created with.
-            ns.Serial = WorkingHeader.Name
+            ' Every section is drawn with the header it was created with.
+            ns.Serial = Sec.Header.Name
             ns.Type = Renriren.Device.DeviceType.GasMonitor
             ns.Events = Nothing
             Dim GM As Renriren.Device.GasMonitor = Device
@@ -264,7 +274,7 @@ Public Class pgGasMonitorLogging
                 ' Sections dated before 1970 skip every channel, so they show no series.
                 If d < #1/1/1970# Then Continue For
                 ' Channel number i is 1 to 16 on screen and i - 1 in the header and in Series.
-                Dim Ch As LoggingData.LogChannelHeader = WorkingHeader.Channel(i - 1)
+                Dim Ch As LoggingData.LogChannelHeader = Sec.Header.Channel(i - 1)
                 With Ch
                     If Not .Enabled Then Continue For
 
@@ -283,7 +293,7 @@ Public Class pgGasMonitorLogging
                         Dim dPoint As Single = (point - Zero) * Gain
                         ns2.AddPoint(d, dPoint)
                         ' Each point is one header interval after the one before it.
-                        d = d.AddSeconds(WorkingHeader.Interval)
+                        d = d.AddSeconds(Sec.Header.Interval)
                     Next
 
                 End With
