@@ -153,7 +153,8 @@ Public Class pgGasmasterConfiguration
 
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
         Dim result As String = ""
-        If e.Result Then result = "Completed" Else result = "Failed"
-        Progress.SetResult(result, e.Result)
+        Dim ok As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
+        If ok Then result = "Completed" Else result = "Failed"
+        Progress.SetResult(result, ok)
     End Sub
 End Class
