@@ -367,6 +367,10 @@ Partial Public Class pgGasmasterLogging
         ' RunWorkerCompleted fires on every ending of the worker, so the UI is always released
         ' here.
         LockUI(False)
+        If e.Error IsNot Nothing Then
+            lblState.Text = "Read failed"
+            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Read failed", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+        End If
         Logging.RefreshDatabaseList()
     End Sub
 
