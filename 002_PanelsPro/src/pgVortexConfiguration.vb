@@ -113,7 +113,7 @@ Public Class pgVortexConfiguration
             ' The next Init then refills the sections without a background read.
             First = True
         Catch ex As Exception
-
+            Return False
         End Try
         Return True
     End Function
@@ -169,8 +169,12 @@ Public Class pgVortexConfiguration
         Else
             ' The handler is attached only for this write, then removed.
             AddHandler Device.Configuration.Progress, AddressOf Device_Configuration_Progress
-            Dim success As Boolean = Device.Configuration.WriteToDevice(Sections, bgwWrite)
-            RemoveHandler Device.Configuration.Progress, AddressOf Device_Configuration_Progress
+            Dim success As Boolean
+            Try
+                success = Device.Configuration.WriteToDevice(Sections, bgwWrite)
+            Finally
+                RemoveHandler Device.Configuration.Progress, AddressOf Device_Configuration_Progress
+            End Try
             If Not success Then Exit Sub
         End If
         e.Result = True
@@ -194,13 +198,14 @@ Public Class pgVortexConfiguration
 
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
         Dim Result As String = ""
-        If CBool(e.Result) Then
+        Dim ok As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
+        If ok Then
             Result = "Completed"
         Else
             Result = "Failed"
         End If
 
-        Progress.SetResult(Result, CBool(e.Result))
+        Progress.SetResult(Result, ok)
     End Sub
 
     Private Sub tmrShow_Tick(sender As Object, e As EventArgs) Handles tmrShow.Tick
