@@ -209,6 +209,9 @@ Public Class pgVortexLogging
     Private Sub bgwRead_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRead.RunWorkerCompleted
         LockUI(False)
         Logging.RefreshDatabaseList()
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Reading the log did not finish: " & e.Error.Message, "Logging", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
     Private Sub bgwClear_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwClear.DoWork
@@ -217,6 +220,11 @@ Public Class pgVortexLogging
 
     Private Sub bgwClear_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwClear.RunWorkerCompleted
         LockUI(False)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Clearing the log failed: " & e.Error.Message, "Logging", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf TypeOf e.Result Is Boolean AndAlso Not CBool(e.Result) Then
+            MessageBox.Show("Clearing the log failed.", "Logging", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
     End Sub
 
 
