@@ -19,6 +19,7 @@ Public Class pgVortexVoteWizard
     Private First As Boolean = True
     Private FirstInit As Boolean = True
     Private Updating As Boolean = False
+    Private WriteSucceeded As Boolean = False
 
     Public Overrides Sub Init()
 
@@ -180,10 +181,12 @@ Public Class pgVortexVoteWizard
             Progress = New dlgProgress
             Enabled = False
             Progress.InitProgress(1, LoadStr("WritingToDevice"))
+            WriteSucceeded = False
             bgwWrite.RunWorkerAsync()
             ' ShowDialog blocks until the progress dialog closes. bgwWrite_RunWorkerCompleted sets
             ' its result.
             Progress.ShowDialog()
+            ok = WriteSucceeded
 
             ' RunWorkerAsync throws if the worker is already busy.
             If Not bgwInit.IsBusy Then
@@ -191,7 +194,9 @@ Public Class pgVortexVoteWizard
             End If
 
 
-            TemporaryAdditionMade = False
+            If ok Then
+                TemporaryAdditionMade = False
+            End If
         End If
 
         Return ok
@@ -211,10 +216,11 @@ Public Class pgVortexVoteWizard
     Public Overrides Function ResetDevice() As Boolean
         Try
             ' Resetting First makes the next Init read the configuration again instead of copying
-            ' DeviceModel. Exceptions are swallowed and True is always returned.
+            ' DeviceModel. False is returned if the reset command fails.
             Device.Write(&H10, {3, 0})
             First = True
         Catch ex As Exception
+            Return False
         End Try
         Return True
     End Function
@@ -376,7 +382,8 @@ Public Class pgVortexVoteWizard
 
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
         Dim Message As String = ""
-        If e.Result Then
+        WriteSucceeded = e.Error Is Nothing AndAlso CBool(e.Result)
+        If WriteSucceeded Then
             Message = "Completed"
         Else
             Message = "Failed"
@@ -385,7 +392,7 @@ Public Class pgVortexVoteWizard
         ' Removes the tiles. voteCanvas.Init in bgwInit_RunWorkerCompleted rebuilds them.
         voteCanvas.Controls.Clear()
 
-        Progress.SetResult(Message, e.Result)
+        Progress.SetResult(Message, WriteSucceeded)
     End Sub
 
     Private Sub btnAddDetector_Click(sender As Object, e As EventArgs) Handles btnAddDetector.Click
