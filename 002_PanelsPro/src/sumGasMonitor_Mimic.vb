@@ -13,6 +13,9 @@ Public Class sumGasMonitor_Mimic
 
         ' Clearing stops a repeated Init from adding a second set. The sweep and refresh expect
         ' exactly sixteen cards in channel order.
+        For i = tlpGasmon.Controls.Count - 1 To 0 Step -1
+            tlpGasmon.Controls(i).Dispose()
+        Next
         tlpGasmon.Controls.Clear() ' Ensure all previous controls are deleted
         For Chan = 1 To 16
             Dim GasCard As IGasMonitorCardControl = Nothing
@@ -54,6 +57,7 @@ Public Class sumGasMonitor_Mimic
     End Sub
 
     Private Sub bgwRefresh_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwRefresh.RunWorkerCompleted
+        If e.Error IsNot Nothing Then Return
         For Each card As IGasMonitorCardControl In tlpGasmon.Controls
             card.UpdateValues()
         Next
