@@ -274,6 +274,7 @@ Partial Public Class sumVortex
         MyBase.Deinit()
 
         tmrRefresh.Stop()
+        tmrFlash.Stop()
 
     End Sub
 
