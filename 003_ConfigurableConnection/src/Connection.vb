@@ -142,14 +142,14 @@ Public NotInheritable Class Connection
         ' The Value extension on a sequence reads the first element and yields Nothing when
         ' there is none, which String.Format writes as empty. With the defaults the result is
         ' "Data Source='dbserver.example\Production';Initial Catalog='CommonSeviceRepair';User
-        ' ID='temp';Password='';". Each value is wrapped in single quotes, so stored values
-        ' must not contain one.
+        ' ID='temp';Password='';". Each value is wrapped in single quotes, and any single
+        ' quote inside a value is doubled.
         Return String.Format(
             "Data Source='{0}';Initial Catalog='{1}';User ID='{2}';Password='{3}';",
-            ConString.Elements("DataSource").Value,
-            ConString.Elements("InitialCatalog").Value,
-            ConString.Elements("UserID").Value,
-            ConString.Elements("Password").Value)
+            QuoteValue(ConString.Elements("DataSource").Value),
+            QuoteValue(ConString.Elements("InitialCatalog").Value),
+            QuoteValue(ConString.Elements("UserID").Value),
+            QuoteValue(ConString.Elements("Password").Value))
 
     End Function
 
@@ -167,10 +167,10 @@ Public NotInheritable Class Connection
 
         Return String.Format(
             "Data Source='{0}';Initial Catalog='{1}';User ID='{2}';Password='{3}';",
-            ConString.Elements("DataSource").Value,
-            ConString.Elements("InitialCatalog").Value,
-            ConString.Elements("UserID").Value,
-            ConString.Elements("Password").Value)
+            QuoteValue(ConString.Elements("DataSource").Value),
+            QuoteValue(ConString.Elements("InitialCatalog").Value),
+            QuoteValue(ConString.Elements("UserID").Value),
+            QuoteValue(ConString.Elements("Password").Value))
 
     End Function
 
@@ -188,10 +188,10 @@ Public NotInheritable Class Connection
 
         Return String.Format(
             "Data Source='{0}';Initial Catalog='{1}';User ID='{2}';Password='{3}';",
-            ConString.Elements("DataSource").Value,
-            ConString.Elements("InitialCatalog").Value,
-            ConString.Elements("UserID").Value,
-            ConString.Elements("Password").Value)
+            QuoteValue(ConString.Elements("DataSource").Value),
+            QuoteValue(ConString.Elements("InitialCatalog").Value),
+            QuoteValue(ConString.Elements("UserID").Value),
+            QuoteValue(ConString.Elements("Password").Value))
 
     End Function
 
@@ -209,10 +209,10 @@ Public NotInheritable Class Connection
 
         Return String.Format(
             "Data Source='{0}';Initial Catalog='{1}';User ID='{2}';Password='{3}';",
-            ConString.Elements("DataSource").Value,
-            ConString.Elements("InitialCatalog").Value,
-            ConString.Elements("UserID").Value,
-            ConString.Elements("Password").Value)
+            QuoteValue(ConString.Elements("DataSource").Value),
+            QuoteValue(ConString.Elements("InitialCatalog").Value),
+            QuoteValue(ConString.Elements("UserID").Value),
+            QuoteValue(ConString.Elements("Password").Value))
 
     End Function
 
@@ -230,10 +230,10 @@ Public NotInheritable Class Connection
 
         Return String.Format(
             "Data Source='{0}';Initial Catalog='{1}';User ID='{2}';Password='{3}';",
-            ConString.Elements("DataSource").Value,
-            ConString.Elements("InitialCatalog").Value,
-            ConString.Elements("UserID").Value,
-            ConString.Elements("Password").Value)
+            QuoteValue(ConString.Elements("DataSource").Value),
+            QuoteValue(ConString.Elements("InitialCatalog").Value),
+            QuoteValue(ConString.Elements("UserID").Value),
+            QuoteValue(ConString.Elements("Password").Value))
 
     End Function
 
@@ -327,4 +327,9 @@ Public NotInheritable Class Connection
         doc.Elements("Connections").Elements("ConnectionStrings").Elements("EFACS").Elements("Password").Value() = Pass
         doc.Save(dir & "\Settings.XAML")
     End Sub
+
+    Private Shared Function QuoteValue(ByVal value As String) As String
+        If value Is Nothing Then Return Nothing
+        Return value.Replace("'", "''")
+    End Function
 End Class
