@@ -149,7 +149,7 @@ Public Class pgGasMonitorConfiguration
 
     Private Sub bgwTime_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwTime.RunWorkerCompleted
         ' A failed clock write ends the run here, and no configuration section is written.
-        If e.Result Then
+        If e.Error Is Nothing AndAlso CBool(e.Result) Then
             If bgwWrite.IsBusy <> True Then
                 ' Start the asynchronous operation.
                 bgwWrite.RunWorkerAsync()
@@ -180,7 +180,8 @@ Public Class pgGasMonitorConfiguration
 
     Private Sub bgwWrite_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwWrite.RunWorkerCompleted
         Dim ResultString As String = ""
-        If e.Result Then
+        Dim ok As Boolean = e.Error Is Nothing AndAlso CBool(e.Result)
+        If ok Then
             ResultString = "Completed"
         Else
             Select Case Device.Configuration.SaveResult
@@ -203,7 +204,7 @@ Public Class pgGasMonitorConfiguration
             End Select
 
         End If
-        Progress.SetResult(ResultString, e.Result)
+        Progress.SetResult(ResultString, ok)
     End Sub
 
     Private Sub WriteComplete(configResult As Boolean)
