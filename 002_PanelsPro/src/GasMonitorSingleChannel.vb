@@ -87,7 +87,7 @@ Public Class GasMonitorSingleChannel
 
         ' add the empty point
         chrtGas.Series(0).Points.Add(dp)
-        chrtRaw.Series(0).Points.Add(dp)
+        chrtRaw.Series(0).Points.Add(New DataPoint With {.IsEmpty = True, .XValue = xDate})
     End Sub
 
     Public Sub SetInfo(info As GasMonitor.OperationalData.ChannelInfo)

@@ -160,8 +160,8 @@ Public Class VortexAllChannels
             p.XValue = d
 
             chrtGas.Series(i).Points.Add(p)
-            chrtRaw.Series(i).Points.Add(p)
-            chrtmA.Series(i).Points.Add(p)
+            chrtRaw.Series(i).Points.Add(New DataPoint With {.IsEmpty = True, .XValue = d})
+            chrtmA.Series(i).Points.Add(New DataPoint With {.IsEmpty = True, .XValue = d})
         Next
 
     End Sub
