@@ -104,6 +104,13 @@ Public Class VortexAllChannels
         chrtRaw.ChartAreas(0).AxisX.Maximum = xMax
         chrtmA.ChartAreas(0).AxisX.Minimum = xMin
         chrtmA.ChartAreas(0).AxisX.Maximum = xMax
+
+        ' drop points older than the history window, keeping one so the line still enters from the left edge
+        For Each s In chrtGas.Series.Concat(chrtRaw.Series).Concat(chrtmA.Series)
+            While s.Points.Count > 1 AndAlso s.Points(1).XValue < xMin
+                s.Points.RemoveAt(0)
+            End While
+        Next
     End Sub
     ''' <summary>
     ''' i is the 1-based detector number. It indexes DetectorData directly, while series use i - 1.
