@@ -30,8 +30,8 @@ Public Class VortexSim
 	Private Serial As String = "VX0001"
 	Private SystemName As String = "Vortex"
 	Private ReadOnly SoftwareRevisions As String() = {"V15.02", "Boot V1.04"}
-	Private ReadOnly HardwareRevisions As String() = {"Main PCB A", "Display A", "Power A", "Input 1 A", "Input 2 A", "Input 3 A",
-		"Output 1 A", "Output 2 A", "Output 3 A", "Output 4 A", "Personality A"}
+	Private ReadOnly HardwareRevisions As String() = {"Main PCB A", "Display A", "Bus A", "Power A", "Input 1 A", "Input 2 A",
+		"Input 3 A", "Output 1 A", "Output 2 A", "Output 3 A", "Output 4 A"}
 	''' <summary> Register 38: address, detectors, relays, alarm jump, disable buttons, personality, sounder disabled, power monitor </summary>
 	Private ReadOnly Settings As UShort()
 	Private ReadOnly Detectors(11)() As UShort
