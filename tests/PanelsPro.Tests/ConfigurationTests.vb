@@ -59,6 +59,10 @@ Public Class ConfigurationTests
     <Fact>
     Public Sub VortexDetectorWrittenReadsBackAndThePageShowsIt()
         Using panel As New SimulatedPanel("vortex 5")
+            ' Detector 1 measures in no unit, which the page keeps when it writes the detectors.
+            Dim vx = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600)
+            vx.VortexConfiguration.DetectorData(1).Unit = VortexEnums.VortexUnitType.None
+            Assert.True(vx.Configuration.WriteToDevice(New List(Of Integer) From {Vortex.ConfigurationData.SectionID.Detectors}))
             Dim page = Open(Of PanelsPro.pgVortexConfiguration)(panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600))
             Dim alarm = Find(Of Windows.Forms.NumericUpDown)(Module1(page), "nudAlarmOne1")
             Find(Of Windows.Forms.TextBox)(Module1(page), "txtName1").Text = "Kitchen"
@@ -70,6 +74,7 @@ Public Class ConfigurationTests
             Dim again = panel.Factory().GetDevice(Of Vortex)(panel.Port, 5, 9600).VortexConfiguration.DetectorData(1)
             Assert.Equal("Kitchen", again.Identity)
             Assert.Equal(25.0F, again.Alarm1LevelF)
+            Assert.Equal(VortexEnums.VortexUnitType.None, again.Unit)
         End Using
     End Sub
 

@@ -185,6 +185,7 @@ Public Class SetupTests
                    End Function)
         Assert.Contains("Detector configuration for Channel 1", text)
         Assert.Matches("Name\s+Boiler", text)
+        Assert.Contains(setup.VortexConfiguration.NumberOfInputModules & " Quad Channel Modules", text)
     End Sub
 
     <Fact>

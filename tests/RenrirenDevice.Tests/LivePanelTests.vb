@@ -72,7 +72,7 @@ Public Class LivePanelTests
             UserDatabaseComms.UserDatabasePath = IO.Path.Combine(dir, "user.sqlite")
             Using panel As New SimulatedPanel("gasmonitor 12.5")
                 Dim gm = panel.Factory().GetDevice(Of GasMonitor)(panel.Port, 0, 9600)
-                gm.Logging.ReadFromDevice()
+                Assert.True(gm.Logging.ReadFromDevice())
 
                 Dim db As New UserDatabaseComms()
                 Assert.Equal(DatabaseComms.DatabaseResult.Success, db.GetValuesFromTable("Logs", CInt(DeviceType.GasMonitor), "DeviceType"))
