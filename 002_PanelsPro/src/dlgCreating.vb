@@ -89,7 +89,7 @@ Public Class dlgCreating
     Private Sub bgwCreate_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwCreate.RunWorkerCompleted
         If e.Error IsNot Nothing Then
             Outcome = False
-            System.Windows.Forms.MessageBox.Show(Me, e.Error.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            MessageBox.Show(Me, e.Error.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         Me.Close()
     End Sub

@@ -241,7 +241,7 @@ Public Class pgGasMonitorLogging
 
         LockUI(False)
         If e.Error IsNot Nothing Then
-            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Reading")
+            MessageBox.Show(e.Error.Message, "Reading")
         End If
         Logging.RefreshDatabaseList()
     End Sub
@@ -254,9 +254,9 @@ Public Class pgGasMonitorLogging
     Private Sub bgwClear_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwClear.RunWorkerCompleted
         LockUI(False)
         If e.Error IsNot Nothing Then
-            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Clearing")
+            MessageBox.Show(e.Error.Message, "Clearing")
         ElseIf TypeOf e.Result Is Boolean AndAlso Not CBool(e.Result) Then
-            System.Windows.Forms.MessageBox.Show("The device log could not be cleared.", "Clearing")
+            MessageBox.Show("The device log could not be cleared.", "Clearing")
         End If
     End Sub
 

@@ -369,7 +369,7 @@ Partial Public Class pgGasmasterLogging
         LockUI(False)
         If e.Error IsNot Nothing Then
             lblState.Text = "Read failed"
-            System.Windows.Forms.MessageBox.Show(e.Error.Message, "Read failed", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+            MessageBox.Show(e.Error.Message, "Read failed", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
         Logging.RefreshDatabaseList()
     End Sub
