@@ -374,14 +374,14 @@ Partial Public Class GasMonitor
                         logEntries.Add(data)
                     Next
 
-                    DBComms.WriteMultiValuesToTable("LogData", logEntries)
+                    If DBComms.WriteMultiValuesToTable("LogData", logEntries) <> DatabaseComms.DatabaseResult.Success Then Return False
 
                     ' The check value covers all entries joined with no separator, as ASCII.
                     Dim crc() As Byte = System.Text.Encoding.ASCII.GetBytes(allLogText.ToString())
                     Dim fields As New List(Of DatabaseComms.ReadWriteObject)
                     fields.Add(New DatabaseComms.ReadWriteObject("Verify", GetCRC(crc), DatabaseComms.ReadWriteObject.FieldType.NumField))
                     fields.Add(New DatabaseComms.ReadWriteObject("FirstLog", CalcSecs(section.Earliest), DatabaseComms.ReadWriteObject.FieldType.NumField))
-                    DBComms.WriteValuesToTable("Logs", fields, DBKey, False, "ID")
+                    If DBComms.WriteValuesToTable("Logs", fields, DBKey, False, "ID") <> DatabaseComms.DatabaseResult.Success Then Return False
                 End If
 
             Next section
