@@ -5,7 +5,7 @@
 #   /dev/ttyUSB2  Gasmaster II, Modbus address 1 (when the Gasmaster simulator is part of PanelSim)
 # Channel levels come from GASMONITOR_LEVELS, VORTEX_LEVELS and GASMASTER_LEVELS (space separated).
 # With a command, runs it with the serial shim preloaded and stops the stand-ins when it ends:
-#   stubs/start-panels.sh mono 002_PanelsPro/src/bin/Debug/net48/PanelsPro.exe
+#   stubs/start-panels.sh mono PanelsPro/src/bin/Debug/net48/PanelsPro.exe
 # Without one, keeps them up until interrupted. It builds nothing: build stubs/PanelSim and
 # stubs/libttyshim.so first. /dev/ttyS0 is never touched.
 here="$(cd "$(dirname "$0")" && pwd)"

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Stand-in for a Gasmaster II or III panel (four channels, common relays, display language, event
 ''' log): a Modbus RTU slave serving the register map written at the top of
-''' 001_RenrirenDevice/src/Gasmaster.vb. The two marks differ only in their identifier. Channel
+''' Renriren.Device/src/Gasmaster.vb. The two marks differ only in their identifier. Channel
 ''' readings come from the gas levels given at start; alarms, faults, warnings and the event log
 ''' follow from them, from the configuration written and from the commands received (inhibit,
 ''' accept/reset, output trim, service date).
