@@ -46,8 +46,8 @@ Public Class GasMonMaster
     ' Overload which allows retries
     Public Function SendCommand(ByVal command As IMessage.Command, Optional data() As Byte = Nothing, Optional retries As Integer = 1) As Byte()
         Dim ret() As Byte = Nothing
-        Dim success As Integer = 0
-        Dim retry As Boolean = False
+        Dim attempts As Integer = 0
+        Dim done As Boolean = False
 
         ' Only the TimeSet and ConfigSet locks are enforced here; LogRead is not checked at this
         ' level.
@@ -65,13 +65,13 @@ Public Class GasMonMaster
         ' Only TimeoutException is retried, and retries counts total attempts. With retries = 3
         ' there are three attempts and the last timeout is thrown. Any other exception propagates
         ' at once.
-        While Not retry
+        While Not done
             Try
                 ret = SendCommand(command, data)
-                retry = True
+                done = True
             Catch ex As TimeoutException
-                success += 1
-                If success >= retries Then Throw ex
+                attempts += 1
+                If attempts >= retries Then Throw ex
             End Try
         End While
 

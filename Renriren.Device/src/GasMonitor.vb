@@ -256,17 +256,17 @@ Partial Public Class GasMonitor
                 If GMComms.Command(CType(65, IMessage.Command), ModbusAddress) = False Then
                     Return False
                 Else
-                    Dim instr(15) As Byte     ' buffer must be a minimum of 16 bytes long
+                    Dim cmdData(15) As Byte     ' buffer must be a minimum of 16 bytes long
                     Dim ch As Byte() = GMIntegerToString(channel)
                     ' Sent as the channel bytes, a space and the value with two decimals, so 12.5
                     ' becomes " 12.50". The buffer is then cut to that length so padding bytes are
                     ' not sent.
-                    Dim zro As String = " " & CSng(val).ToString("F")
-                    ch.CopyTo(instr, 0)
-                    GMAddStringToArray(instr, ch.Length, zro)
+                    Dim valueText As String = " " & CSng(val).ToString("F")
+                    ch.CopyTo(cmdData, 0)
+                    GMAddStringToArray(cmdData, ch.Length, valueText)
 
-                    instr = CropArray(instr, 0, ch.Length + zro.Length)
-                    If GMComms.Command(CType(67, IMessage.Command), instr, 1) Then
+                    cmdData = CropArray(cmdData, 0, ch.Length + valueText.Length)
+                    If GMComms.Command(CType(67, IMessage.Command), cmdData, 1) Then
                         Return GMComms.Response.FunctionSuccess()
                     End If
                 End If

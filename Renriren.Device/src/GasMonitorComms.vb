@@ -22,35 +22,35 @@ Public Class GasMonitorComms
     ''' </summary>
     Private LastMessageTime As Date = Now.AddSeconds(-1)
 
-    Public Sub New(_rate As Integer, _com As String, Optional factory As IConnectionFactory = Nothing)
+    Public Sub New(rate As Integer, portName As String, Optional factory As IConnectionFactory = Nothing)
         If factory Is Nothing Then
             Me.Factory = New GasMonMasterFactory
         Else
             Me.Factory = factory
         End If
-        Init(_rate, _com)
+        Init(rate, portName)
     End Sub
 
-    Private Sub Init(_rate As Integer, _com As String)
-        InitBaud(_rate)
+    Private Sub Init(rate As Integer, portName As String)
+        InitBaud(rate)
         MyBase.HandShake()
         ' The port must be present on the machine right now, or BadCOMPortException is thrown.
-        If Not Factory.GetCOMPortList().Contains(_com) Then Throw New BadCOMPortException()
+        If Not Factory.GetCOMPortList().Contains(portName) Then Throw New BadCOMPortException()
         ' One SerialPort per port name is shared through AppGlobals.COMPorts, so instances on the
         ' same port reuse it.
-        If AppGlobals.COMPorts.ContainsKey(_com) Then
-            COMPort = AppGlobals.COMPorts(_com)
+        If AppGlobals.COMPorts.ContainsKey(portName) Then
+            COMPort = AppGlobals.COMPorts(portName)
         Else
-            COMPort = Factory.GetCOMPort(_com)
-            AppGlobals.COMPorts.TryAdd(_com, COMPort)
+            COMPort = Factory.GetCOMPort(portName)
+            AppGlobals.COMPorts.TryAdd(portName, COMPort)
         End If
     End Sub
 
     ''' <summary>
     ''' 9600 is the only rate accepted; any other rate throws BadBaudRateException.
     ''' </summary>
-    Protected Overrides Sub InitBaud(_rate As Integer)
-        Select Case _rate
+    Protected Overrides Sub InitBaud(rate As Integer)
+        Select Case rate
             Case 9600
                 BaudRate = 9600
                 Timeout = 500

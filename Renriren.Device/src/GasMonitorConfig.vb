@@ -411,8 +411,8 @@ Partial Public Class GasMonitor
             Dim bytes(Size - 1) As Byte
 
             For i As Integer = 0 To 15
-                Dim crrt() As Byte = ChannelData(i).ToBytes
-                crrt.CopyTo(bytes, idx)
+                Dim channelBytes() As Byte = ChannelData(i).ToBytes
+                channelBytes.CopyTo(bytes, idx)
                 idx += ChData.Size
             Next i
 
@@ -907,48 +907,48 @@ Partial Public Class GasMonitor
         ''' rather than 100. Relays are not reversed here, unlike in the byte layout.
         ''' </summary>
         Public Overrides Function ReadFromXML(ByVal path As String) As Boolean
-            Dim xomCfg As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
+            Dim doc As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
             Dim section As String
 
-            Data.SystemData.Address = xomCfg.GetSetting("System", "Address", 0)
-            Data.SystemData.CardType = xomCfg.GetSetting("System", "CardType", 0)
-            Data.SystemData.TifEcho = xomCfg.GetSetting("System", "Echo", 0)
-            Data.SystemData.LogPeriod = xomCfg.GetSetting("System", "LogPeriod", 0)
+            Data.SystemData.Address = doc.GetSetting("System", "Address", 0)
+            Data.SystemData.CardType = doc.GetSetting("System", "CardType", 0)
+            Data.SystemData.TifEcho = doc.GetSetting("System", "Echo", 0)
+            Data.SystemData.LogPeriod = doc.GetSetting("System", "LogPeriod", 0)
             For i As Integer = 0 To 4 - 1
-                Data.SystemData.Password(i) = xomCfg.GetSetting("System", "Password" & (i + 1).ToString(), 0)
-                Data.SystemData.DefaultRelayPolarity(i) = xomCfg.GetSetting("System", "DefaultRelayPolarity" & (i + 1).ToString(), 0)
+                Data.SystemData.Password(i) = doc.GetSetting("System", "Password" & (i + 1).ToString(), 0)
+                Data.SystemData.DefaultRelayPolarity(i) = doc.GetSetting("System", "DefaultRelayPolarity" & (i + 1).ToString(), 0)
             Next i
 
             For relay As Integer = 0 To Data.SystemData.Relay.Length - 1
                 section = "Relay_" & (relay + 1).ToString()
                 For i As Integer = 0 To 15
-                    Data.SystemData.Relay(relay).ChVote(i) = xomCfg.GetSetting(section, "ChVote" & (i + 1).ToString(), 0)
+                    Data.SystemData.Relay(relay).ChVote(i) = doc.GetSetting(section, "ChVote" & (i + 1).ToString(), 0)
                 Next i
-                Data.SystemData.Relay(relay).VoteNum = xomCfg.GetSetting(section, "VoteNum", 0)
-                Data.SystemData.Relay(relay).RelaySense = xomCfg.GetSetting(section, "RelaySense", 0)
+                Data.SystemData.Relay(relay).VoteNum = doc.GetSetting(section, "VoteNum", 0)
+                Data.SystemData.Relay(relay).RelaySense = doc.GetSetting(section, "RelaySense", 0)
 
             Next relay
 
             For channel As Integer = 0 To Data.ChannelData.Length - 1
                 section = "Channel_" & (channel + 1).ToString()
-                Data.ChannelData(channel).Flag = xomCfg.GetSetting(section, "Flag", 0)
-                Data.ChannelData(channel).FaultRelaySense = xomCfg.GetSetting(section, "FaultRelaySense", 0)
-                Data.ChannelData(channel).FullScale = xomCfg.GetSetting(section, "FullScale", 0)
-                Data.ChannelData(channel).IsOxygen = xomCfg.GetSetting(section, "Type", 0)
-                Data.ChannelData(channel).Name = xomCfg.GetSetting(section, "Name", "")
-                Data.ChannelData(channel).Span = xomCfg.GetSetting(section, "Span", 0)
-                Data.ChannelData(channel).Unit = xomCfg.GetSetting(section, "Unit", "")
-                Data.ChannelData(channel).ZeroValue = xomCfg.GetSetting(section, "ZeroValue", 0)
+                Data.ChannelData(channel).Flag = doc.GetSetting(section, "Flag", 0)
+                Data.ChannelData(channel).FaultRelaySense = doc.GetSetting(section, "FaultRelaySense", 0)
+                Data.ChannelData(channel).FullScale = doc.GetSetting(section, "FullScale", 0)
+                Data.ChannelData(channel).IsOxygen = doc.GetSetting(section, "Type", 0)
+                Data.ChannelData(channel).Name = doc.GetSetting(section, "Name", "")
+                Data.ChannelData(channel).Span = doc.GetSetting(section, "Span", 0)
+                Data.ChannelData(channel).Unit = doc.GetSetting(section, "Unit", "")
+                Data.ChannelData(channel).ZeroValue = doc.GetSetting(section, "ZeroValue", 0)
 
                 For i As Integer = 0 To 2
                     Dim almPrefix As String = "Alarm" & (i + 1).ToString()
                     ' XML keys are IsLatching, IsRising and RelayPolarity, while the database
                     ' columns are Latching, Rising and Relay. Each store's reader must match its
                     ' own writer.
-                    Data.ChannelData(channel).Alarms.Level(i).IsLatching = xomCfg.GetSetting(section, almPrefix & "IsLatching", 0)
-                    Data.ChannelData(channel).Alarms.Level(i).IsRising = xomCfg.GetSetting(section, almPrefix & "IsRising", 0)
-                    Data.ChannelData(channel).Alarms.Level(i).RelayPolarity = xomCfg.GetSetting(section, almPrefix & "RelayPolarity", 0)
-                    Data.ChannelData(channel).Alarms.Level(i).Threshold = xomCfg.GetSetting(section, almPrefix & "Threshold", 0)
+                    Data.ChannelData(channel).Alarms.Level(i).IsLatching = doc.GetSetting(section, almPrefix & "IsLatching", 0)
+                    Data.ChannelData(channel).Alarms.Level(i).IsRising = doc.GetSetting(section, almPrefix & "IsRising", 0)
+                    Data.ChannelData(channel).Alarms.Level(i).RelayPolarity = doc.GetSetting(section, almPrefix & "RelayPolarity", 0)
+                    Data.ChannelData(channel).Alarms.Level(i).Threshold = doc.GetSetting(section, almPrefix & "Threshold", 0)
                 Next i
             Next channel
 
@@ -957,44 +957,44 @@ Partial Public Class GasMonitor
         End Function
 
         Public Overrides Function WriteToXML(ByVal path As String) As Boolean
-            Dim xomCfg As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
+            Dim doc As New ConfigXmlDocument(path, DeviceTypeName(Parent.Type), False)
             Dim section As String
 
-            xomCfg.SaveSetting("System", "Address", Data.SystemData.Address)
-            xomCfg.SaveSetting("System", "CardType", Data.SystemData.CardType)
-            xomCfg.SaveSetting("System", "Echo", Data.SystemData.TifEcho)
-            xomCfg.SaveSetting("System", "LogPeriod", Data.SystemData.LogPeriod)
+            doc.SaveSetting("System", "Address", Data.SystemData.Address)
+            doc.SaveSetting("System", "CardType", Data.SystemData.CardType)
+            doc.SaveSetting("System", "Echo", Data.SystemData.TifEcho)
+            doc.SaveSetting("System", "LogPeriod", Data.SystemData.LogPeriod)
             For i As Integer = 0 To 4 - 1
-                xomCfg.SaveSetting("System", "Password" & (i + 1).ToString(), Data.SystemData.Password(i))
-                xomCfg.SaveSetting("System", "DefaultRelayPolarity" & (i + 1).ToString(), Data.SystemData.DefaultRelayPolarity(i))
+                doc.SaveSetting("System", "Password" & (i + 1).ToString(), Data.SystemData.Password(i))
+                doc.SaveSetting("System", "DefaultRelayPolarity" & (i + 1).ToString(), Data.SystemData.DefaultRelayPolarity(i))
             Next i
 
             For relay As Integer = 0 To Data.SystemData.Relay.Length - 1
                 section = "Relay_" & (relay + 1).ToString()
                 For i As Integer = 0 To 15
-                    xomCfg.SaveSetting(section, "ChVote" & (i + 1).ToString(), Data.SystemData.Relay(relay).ChVote(i))
+                    doc.SaveSetting(section, "ChVote" & (i + 1).ToString(), Data.SystemData.Relay(relay).ChVote(i))
                 Next i
-                xomCfg.SaveSetting(section, "VoteNum", Data.SystemData.Relay(relay).VoteNum)
-                xomCfg.SaveSetting(section, "RelaySense", Data.SystemData.Relay(relay).RelaySense)
+                doc.SaveSetting(section, "VoteNum", Data.SystemData.Relay(relay).VoteNum)
+                doc.SaveSetting(section, "RelaySense", Data.SystemData.Relay(relay).RelaySense)
             Next relay
 
             For channel As Integer = 0 To Data.ChannelData.Length - 1
                 section = "Channel_" & (channel + 1).ToString()
-                xomCfg.SaveSetting(section, "Flag", Data.ChannelData(channel).Flag)
-                xomCfg.SaveSetting(section, "FaultRelaySense", Data.ChannelData(channel).FaultRelaySense)
-                xomCfg.SaveSetting(section, "FullScale", Data.ChannelData(channel).FullScale)
-                xomCfg.SaveSetting(section, "Type", Data.ChannelData(channel).IsOxygen)
-                xomCfg.SaveSetting(section, "Name", Data.ChannelData(channel).Name)
-                xomCfg.SaveSetting(section, "Span", Data.ChannelData(channel).Span)
-                xomCfg.SaveSetting(section, "Unit", Data.ChannelData(channel).Unit)
-                xomCfg.SaveSetting(section, "ZeroValue", Data.ChannelData(channel).ZeroValue)
+                doc.SaveSetting(section, "Flag", Data.ChannelData(channel).Flag)
+                doc.SaveSetting(section, "FaultRelaySense", Data.ChannelData(channel).FaultRelaySense)
+                doc.SaveSetting(section, "FullScale", Data.ChannelData(channel).FullScale)
+                doc.SaveSetting(section, "Type", Data.ChannelData(channel).IsOxygen)
+                doc.SaveSetting(section, "Name", Data.ChannelData(channel).Name)
+                doc.SaveSetting(section, "Span", Data.ChannelData(channel).Span)
+                doc.SaveSetting(section, "Unit", Data.ChannelData(channel).Unit)
+                doc.SaveSetting(section, "ZeroValue", Data.ChannelData(channel).ZeroValue)
 
                 For i As Integer = 0 To 2
                     Dim almPrefix As String = "Alarm" & (i + 1).ToString()
-                    xomCfg.SaveSetting(section, almPrefix & "IsLatching", Data.ChannelData(channel).Alarms.Level(i).IsLatching)
-                    xomCfg.SaveSetting(section, almPrefix & "IsRising", Data.ChannelData(channel).Alarms.Level(i).IsRising)
-                    xomCfg.SaveSetting(section, almPrefix & "RelayPolarity", Data.ChannelData(channel).Alarms.Level(i).RelayPolarity)
-                    xomCfg.SaveSetting(section, almPrefix & "Threshold", Data.ChannelData(channel).Alarms.Level(i).Threshold)
+                    doc.SaveSetting(section, almPrefix & "IsLatching", Data.ChannelData(channel).Alarms.Level(i).IsLatching)
+                    doc.SaveSetting(section, almPrefix & "IsRising", Data.ChannelData(channel).Alarms.Level(i).IsRising)
+                    doc.SaveSetting(section, almPrefix & "RelayPolarity", Data.ChannelData(channel).Alarms.Level(i).RelayPolarity)
+                    doc.SaveSetting(section, almPrefix & "Threshold", Data.ChannelData(channel).Alarms.Level(i).Threshold)
                 Next i
             Next channel
 

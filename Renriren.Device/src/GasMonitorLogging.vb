@@ -249,11 +249,11 @@ Partial Public Class GasMonitor
         End Sub
 
         Public Overrides Function ReadFromDevice() As Boolean
-            Dim keepReading As Boolean = False
+            Dim readComplete As Boolean = False
             Dim readAttempts As Integer = 0
             Dim block As LogDataBlock
-            Dim byteCk As Integer = 0
-            Dim byteCount As Integer = 0
+            Dim sectionPacketCount As Integer = 0
+            Dim packetCount As Integer = 0
 
             AbortRead = False
             If GMComms.Command(CType(65, IMessage.Command), Parent.ModbusAddress) = False Then Return False
@@ -272,7 +272,7 @@ Partial Public Class GasMonitor
             If GMComms.Response.FunctionSuccess = False Then Return True
             Do
                 If AbortRead Then
-                    keepReading = True
+                    readComplete = True
                     Exit Do
                 End If
                 ''Send the command, get the response back
@@ -288,7 +288,7 @@ Partial Public Class GasMonitor
                             ' End of log stops the read at once. Packets after it in the block are
                             ' dropped and no further command is sent.
                             Case LogData.LogType.EOL
-                                keepReading = True
+                                readComplete = True
                                 Exit Do
                             ' The section-end packet stays in the closing section, and the next
                             ' section reuses the same header.
@@ -300,13 +300,13 @@ Partial Public Class GasMonitor
                                 ' start a new section
                                 WorkingSection = New GasMonLogSection(WorkingHeader)
                                 Sections.Add(WorkingSection)
-                                byteCk = 0
+                                sectionPacketCount = 0
                             Case LogData.LogType.ChannelData
 
                                 WorkingSection.RawLogs.Add(packet)
 
-                                byteCk += 1
-                                byteCount += 1
+                                sectionPacketCount += 1
+                                packetCount += 1
                         End Select
                     Next packet
                     ' Only consecutive bad blocks are counted.
@@ -315,7 +315,7 @@ Partial Public Class GasMonitor
                 Else
                     readAttempts += 1
                     ' On the third bad block in a row, command 81 is sent and the read ends with
-                    ' keepReading False.
+                    ' readComplete False.
                     If readAttempts >= 3 Then
                         ''Rather than throw an exception Im going to restart logging from the next entry to 
                         ''  avoid possibleInvalidOperationException caused by GMComms.Close
@@ -335,8 +335,8 @@ Partial Public Class GasMonitor
 
             CurrentThread?.ReportProgress(2, Nothing)
 
-            ' And rather than AndAlso, so logs are flushed even when keepReading is False.
-            Return FlushLogs() And keepReading
+            ' And rather than AndAlso, so logs are flushed even when readComplete is False.
+            Return FlushLogs() And readComplete
 
         End Function
 
@@ -377,9 +377,9 @@ Partial Public Class GasMonitor
                     If DBComms.WriteMultiValuesToTable("LogData", logEntries) <> DatabaseComms.DatabaseResult.Success Then Return False
 
                     ' The check value covers all entries joined with no separator, as ASCII.
-                    Dim crc() As Byte = System.Text.Encoding.ASCII.GetBytes(allLogText.ToString())
+                    Dim logTextBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(allLogText.ToString())
                     Dim fields As New List(Of DatabaseComms.ReadWriteObject)
-                    fields.Add(New DatabaseComms.ReadWriteObject("Verify", GetCRC(crc), DatabaseComms.ReadWriteObject.FieldType.NumField))
+                    fields.Add(New DatabaseComms.ReadWriteObject("Verify", GetCRC(logTextBytes), DatabaseComms.ReadWriteObject.FieldType.NumField))
                     fields.Add(New DatabaseComms.ReadWriteObject("FirstLog", CalcSecs(section.Earliest), DatabaseComms.ReadWriteObject.FieldType.NumField))
                     If DBComms.WriteValuesToTable("Logs", fields, DBKey, False, "ID") <> DatabaseComms.DatabaseResult.Success Then Return False
                 End If

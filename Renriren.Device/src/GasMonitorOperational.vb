@@ -63,11 +63,11 @@ Partial Public Class GasMonitor
         ''' <param name="array">BitArray to reverse</param>
         ''' <remarks></remarks>
         Private Sub BitArrayReverse(ByRef array As BitArray)
-            Dim bi As Integer = array.Length
-            For i As Integer = 0 To (bi \ 2) - 1
+            Dim length As Integer = array.Length
+            For i As Integer = 0 To (length \ 2) - 1
                 Dim cp As Boolean = array(i)
-                array(i) = array(bi - i - 1)
-                array(bi - i - 1) = cp
+                array(i) = array(length - i - 1)
+                array(length - i - 1) = cp
             Next i
         End Sub
 

@@ -48,61 +48,61 @@ Public Class Request
 
 			' The whole frame must fit in 2048 bytes. nRequestLength counts the bytes written
 			' before the terminator.
-			Dim strRequest(2047) As Byte
+			Dim frame(2047) As Byte
 			Dim nRequestLength As Integer = 0
 
 			' 32 is a space placed between command and data, and it also turns on the CR
 			' terminator. 0 turns both off.
-			Dim blnWantPrependChar As Byte = 32
+			Dim separator As Byte = 32
 			Select Case FunctionCode
 				Case IMessage.Command.SpecialDefault
 					' This frame has no header byte: "DLFE" then CR, 5 bytes in all.
-					AddStringToArray(strRequest, 0, "DLFE", False)
+					AddStringToArray(frame, 0, "DLFE", False)
 					nRequestLength = 4
 				Case IMessage.Command.SpecialRead
 					' Sent as "ERDA", a space, the data, then CR, so 3 data bytes give a
 					' 9-byte frame.
-					AddStringToArray(strRequest, 0, "ERDA", False)
+					AddStringToArray(frame, 0, "ERDA", False)
 					nRequestLength = 4
 				Case IMessage.Command.LogAcknowledge,
 					 IMessage.Command.LogChecksumFail
-					strRequest(0) = IMessage.Header.Request
-					strRequest(1) = FunctionCode
+					frame(0) = IMessage.Header.Request
+					frame(1) = FunctionCode
 					' This is set to 1, not 2, so the final crop keeps only the header and
 					' code: 2 bytes with no CR.
 					nRequestLength = 1
-					blnWantPrependChar = 0
+					separator = 0
 				Case IMessage.Command.SpecialCalData,
 					 IMessage.Command.SpecialConfigData,
 					 IMessage.Command.SpecialTimeData
 					' The data is sent raw, with no header or terminator. A
-					' blnWantPrependChar of 0 keeps the block from being appended again below.
-					Data.CopyTo(strRequest, 0)
+					' separator of 0 keeps the block from being appended again below.
+					Data.CopyTo(frame, 0)
 					' This is Length - 1 because the crop adds one, so 7 time bytes give a
 					' 7-byte frame.
 					nRequestLength = Data.Length - 1
-					blnWantPrependChar = 0
+					separator = 0
 				Case Else
-					strRequest(0) = IMessage.Header.Request
-					strRequest(1) = FunctionCode
+					frame(0) = IMessage.Header.Request
+					frame(1) = FunctionCode
 					' For example, Echo with one byte gives "!E", a space, the byte and CR, 5
 					' bytes. TimeGet with no data gives "!T" and CR, 3 bytes.
 					nRequestLength = 2
 			End Select
 
-			If Me.Data IsNot Nothing AndAlso blnWantPrependChar <> 0 Then
-				AddByteToArray(strRequest, nRequestLength, blnWantPrependChar)
-				Me.Data.CopyTo(strRequest, nRequestLength + 1)
+			If Me.Data IsNot Nothing AndAlso separator <> 0 Then
+				AddByteToArray(frame, nRequestLength, separator)
+				Me.Data.CopyTo(frame, nRequestLength + 1)
 				nRequestLength += 1 + Me.Data.Length
 			End If
 
-			If blnWantPrependChar = 32 Then
-				AddByteToArray(strRequest, nRequestLength, CByte(13))
+			If separator = 32 Then
+				AddByteToArray(frame, nRequestLength, CByte(13))
 			End If
 
 			' The length is nRequestLength + 1 so it takes in the CR or, where there is none,
 			' the last byte.
-			Return CropArray(strRequest, 0, nRequestLength + 1, False)
+			Return CropArray(frame, 0, nRequestLength + 1, False)
 		End Get
 	End Property
 

@@ -703,8 +703,8 @@ Public Class Vortex
         Public ReadOnly Property AssignedCount As Integer
             Get
                 Dim ctr As Integer = 0
-                For Each noty As VortexEnums.VortexAlarmNotify In Me.AlarmNotify
-                    If noty <> 0 Then
+                For Each notify As VortexEnums.VortexAlarmNotify In Me.AlarmNotify
+                    If notify <> 0 Then
                         ctr += 1
                     End If
                 Next
@@ -1457,7 +1457,7 @@ Public Class Vortex
             End Get
         End Property
 
-        Private Property TempAddress As Integer = 0
+        Private Property AddressAsRead As Integer = 0
 
         Public Property ConfiguredSerial As String = ""
         Public Property SystemName As String = ""
@@ -1627,7 +1627,7 @@ Public Class Vortex
                 Me._RelayData(i - 1) = New Vortex.RelayData(Parent, i, bytes)
             Next
 
-            TempAddress = ModbusAddress    ' Record this so we can detect an address change in the Write function
+            AddressAsRead = ModbusAddress    ' Record this so we can detect an address change in the Write function
             Return True
         End Function
         Public Function ReadArrayData() As Boolean
@@ -1668,24 +1668,24 @@ Public Class Vortex
             ' every DetectorVotes list must each hold at least eight entries, or Item throws
             ' ArgumentOutOfRangeException.
             For i As Integer = 1 To 8
-                Dim nVoteBlock As VortexEnums.VortexVoteBlock = FaultVotes.VoteBlock(i - 1)
-                Dim nSounderBlock As VortexEnums.VortexVoteBlock = SounderVotes.VoteBlock(i - 1)
+                Dim faultBlock As VortexEnums.VortexVoteBlock = FaultVotes.VoteBlock(i - 1)
+                Dim sounderBlock As VortexEnums.VortexVoteBlock = SounderVotes.VoteBlock(i - 1)
 
                 ' Only values from 128 up to 254 refer to groups. Any other value in a slot is not
                 ' followed.
-                If (nVoteBlock >= 128 And nVoteBlock < 255) AndAlso Not groupInitList.ContainsKey(nVoteBlock) Then
-                    groupInitList.Add(nVoteBlock, False)
+                If (faultBlock >= 128 And faultBlock < 255) AndAlso Not groupInitList.ContainsKey(faultBlock) Then
+                    groupInitList.Add(faultBlock, False)
                 End If
 
-                If (nSounderBlock >= 128 And nSounderBlock < 255) AndAlso Not groupInitList.ContainsKey(nSounderBlock) Then
-                    groupInitList.Add(nSounderBlock, False)
+                If (sounderBlock >= 128 And sounderBlock < 255) AndAlso Not groupInitList.ContainsKey(sounderBlock) Then
+                    groupInitList.Add(sounderBlock, False)
                 End If
 
                 For j As Integer = 1 To Me.NumberOfDetectors
-                    Dim nVoteBlock2 As VortexEnums.VortexVoteBlock = DetectorVotes(j).VoteBlock.Item(i - 1)
+                    Dim detectorBlock As VortexEnums.VortexVoteBlock = DetectorVotes(j).VoteBlock.Item(i - 1)
 
-                    If (nVoteBlock2 >= 128 And nVoteBlock2 < 255) AndAlso Not groupInitList.ContainsKey(nVoteBlock2) Then
-                        groupInitList.Add(nVoteBlock2, False)
+                    If (detectorBlock >= 128 And detectorBlock < 255) AndAlso Not groupInitList.ContainsKey(detectorBlock) Then
+                        groupInitList.Add(detectorBlock, False)
                     End If
                 Next
             Next
@@ -1863,10 +1863,10 @@ Public Class Vortex
                 If not Me.Write(32, 2, ModbusComms.IntegerType.Int16) Then ret = False
                 ' When the address has changed, the method returns True straight after the
                 ' end-of-update write. It skips WaitForStatus and the detector and relay sections,
-                ' and the progress text asks for a restart. TempAddress stays 0 until
+                ' and the progress text asks for a restart. AddressAsRead stays 0 until
                 ' ReadNonArrayData runs, so a configuration never read from the panel takes this
                 ' path whenever ModbusAddress is not 0.
-                If Me.ModbusAddress <> Me.TempAddress Then
+                If Me.ModbusAddress <> Me.AddressAsRead Then
                     OnProgress("MODBUS|The MODBUS address has changed. Please close the software and restart")
                     Return True
                 End If
@@ -2136,10 +2136,10 @@ Public Class Vortex
                 End If
 
                 For ctr As Integer = 1 to 8
-                    Dim nVB As VortexEnums.VortexVoteBlock = _GroupVotes(idx).VoteBlock(ctr - 1)
-                    If nVB <> VortexEnums.VortexVoteBlock.NullBlock Then used = True
+                    Dim block As VortexEnums.VortexVoteBlock = _GroupVotes(idx).VoteBlock(ctr - 1)
+                    If block <> VortexEnums.VortexVoteBlock.NullBlock Then used = True
 
-                    Me.AddToDBList(data, "VoteBlock" & ctr.ToString, CInt(nVB), DatabaseComms.ReadWriteObject.FieldType.Unknown)
+                    Me.AddToDBList(data, "VoteBlock" & ctr.ToString, CInt(block), DatabaseComms.ReadWriteObject.FieldType.Unknown)
                 Next
 
 
@@ -2662,7 +2662,7 @@ Public Class Vortex
         ''' </summary>
         Public Overrides Function ReadFromDevice() As Boolean
             Dim ret As Boolean = False
-            Dim sendEOL As Boolean = False
+            Dim reachedEOL As Boolean = False
             Dim newLog As Boolean = True
             Dim bytes() As Byte
             Events.Clear()
@@ -2689,9 +2689,9 @@ Public Class Vortex
                 End If
 
                 Dim evt As New VortexEvent(bytes, If(newLog, CalcDate(0), BaseTime))
-                sendEOL = evt.EOL
+                reachedEOL = evt.EOL
 
-                If Not sendEOL Then
+                If Not reachedEOL Then
                     Events.Add(evt)
                     ' ReportProgress throws InvalidOperationException unless the worker has
                     ' WorkerReportsProgress set.
@@ -2701,7 +2701,7 @@ Public Class Vortex
                     ret = FlushLogs()
                 End If
 
-            Loop While Not (sendEOL Or AbortRead)
+            Loop While Not (reachedEOL Or AbortRead)
 
             Return ret
         End Function
