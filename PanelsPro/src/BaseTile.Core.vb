@@ -428,7 +428,7 @@ Partial Public MustInherit Class BaseTile
 
 #Region "Key Press Handling"
 
-    Private Sub LinkTile_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
+    Private Sub BaseTile_KeyUp(sender As Object, e As KeyEventArgs) Handles MyBase.KeyUp
         KeyPressed(e.KeyCode)
     End Sub
 

@@ -96,15 +96,15 @@ Public Class GasMonitorAllChannels
     End Sub
 
     ''' <summary>
-    ''' yMin ends as the highest reading and yMax as the lowest. Only non-empty points inside
+    ''' highest ends as the highest reading and lowest as the lowest. Only non-empty points inside
     ''' xMin..xMax count, so SetMinMax must run first. With nothing in range the axis is left as is
     ''' unless force is set, which gives -10 to 20.
     ''' </summary>
     Public Sub ResizeAxes(Optional force As Boolean = False)
 
         Dim plotted As Boolean = False
-        Dim yMax As Double = -5
-        Dim yMin As Double = 10
+        Dim lowest As Double = -5
+        Dim highest As Double = 10
 
         For Each series As Series In chrtGas.Series
             For Each point As DataVisualization.Charting.DataPoint In series.Points
@@ -114,12 +114,12 @@ Public Class GasMonitorAllChannels
 
                     Dim pointValue As Double = point.YValues(0)
 
-                    If pointValue > yMin Then
-                        yMin = pointValue
+                    If pointValue > highest Then
+                        highest = pointValue
                     End If
 
-                    If pointValue < yMax Then
-                        yMax = pointValue
+                    If pointValue < lowest Then
+                        lowest = pointValue
                     End If
 
                 End If
@@ -127,27 +127,27 @@ Public Class GasMonitorAllChannels
             Next
         Next
 
-        If yMax = 65535 Then
-            yMax = 0
+        If lowest = 65535 Then
+            lowest = 0
         End If
 
-        If yMin = 0 Then
-            yMin = 0
+        If highest = 0 Then
+            highest = 0
         End If
 
         ' The top is rounded up to the next multiple of 10, always adding headroom: 23 gives 30,
         ' and 20 gives 30.
-        Dim _yMax As Double = yMin Mod 10
-        yMin += 10 - _yMax
+        Dim highestRemainder As Double = highest Mod 10
+        highest += 10 - highestRemainder
 
         ' VB Mod keeps the sign of the dividend, so -7 Mod 5 is -2 and the bottom becomes -10.
-        Dim _yMin As Double = yMax Mod 5
-        yMax -= 5 + _yMin
+        Dim lowestRemainder As Double = lowest Mod 5
+        lowest -= 5 + lowestRemainder
 
         If plotted = True Or force = True Then
             Try
-                chrtGas.ChartAreas(0).AxisY.Maximum = yMin
-                chrtGas.ChartAreas(0).AxisY.Minimum = yMax
+                chrtGas.ChartAreas(0).AxisY.Maximum = highest
+                chrtGas.ChartAreas(0).AxisY.Minimum = lowest
             Catch ex As Exception
                 Console.WriteLine(ex.Message)
             End Try

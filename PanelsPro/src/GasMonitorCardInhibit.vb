@@ -50,12 +50,12 @@ Public Class GasMonitorCardInhibit
            
         End Using
 
-        Using NewFont As New SolidBrush(GasMonitorScreenControl.GasMonitorGrey)
-            Dim Size As SizeF = e.Graphics.MeasureString("Inhibit", Me.Font)
+        Using textBrush As New SolidBrush(GasMonitorScreenControl.GasMonitorGrey)
+            Dim textSize As SizeF = e.Graphics.MeasureString("Inhibit", Me.Font)
             ' The text is centred across, with its middle at three quarters of the height, over
             ' the lower body.
-            Dim P As New Point(CInt(Me.Width / 2 - Size.Width / 2 + 2), CInt(3 * (Me.Height / 4) - Size.Height / 2 + 1))
-            e.Graphics.DrawString("Inhibit", Me.Font, NewFont, P)
+            Dim P As New Point(CInt(Me.Width / 2 - textSize.Width / 2 + 2), CInt(3 * (Me.Height / 4) - textSize.Height / 2 + 1))
+            e.Graphics.DrawString("Inhibit", Me.Font, textBrush, P)
         End Using
 
         Dim MustardColor As Color = Color.Orange

@@ -44,12 +44,12 @@ Public Class GasMonitorCardName
         End Using
 
         'Label text
-        Using NewFont As New SolidBrush(GasMonitorScreenControl.GasMonitorGrey)
-            Dim Size As SizeF = e.Graphics.MeasureString(Text, Me.Font)
+        Using textBrush As New SolidBrush(GasMonitorScreenControl.GasMonitorGrey)
+            Dim textSize As SizeF = e.Graphics.MeasureString(Text, Me.Font)
             ' The text is centred both ways. Text wider than the control spills evenly past both
             ' edges and is clipped there.
-            Dim P As New Point(CInt(Me.Width / 2 - Size.Width / 2), CInt(Me.Height / 2 - Size.Height / 2))
-            e.Graphics.DrawString(Text, Me.Font, NewFont, P)
+            Dim P As New Point(CInt(Me.Width / 2 - textSize.Width / 2), CInt(Me.Height / 2 - textSize.Height / 2))
+            e.Graphics.DrawString(Text, Me.Font, textBrush, P)
         End Using
     End Sub
 End Class

@@ -9,9 +9,9 @@ Public Class GasMonitorConfigReportGenerator
     ''' calibration blocks.
     ''' </summary>
     Protected Overrides Sub Generate(type As DeviceType)
-        Dim GasMonitor As Renriren.Device.GasMonitor = ActiveDevice
-        Dim dataConfig As GasMonitor.GMData = GasMonitor.GasMonitorConfiguration.Data
-        Dim calConfig As GasMonitor.CalData = GasMonitor.GasMonitorConfiguration.Cal
+        Dim gasMonitorDevice As Renriren.Device.GasMonitor = ActiveDevice
+        Dim dataConfig As GasMonitor.GMData = gasMonitorDevice.GasMonitorConfiguration.Data
+        Dim calConfig As GasMonitor.CalData = gasMonitorDevice.GasMonitorConfiguration.Cal
 
         Dim configSection As New ConfigReportSection("Configuration")
         Dim relaysSection As New ConfigReportSection("Relays")

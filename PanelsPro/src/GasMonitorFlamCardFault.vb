@@ -84,11 +84,11 @@ Partial Public Class GasMonitorFlamCardFault
             End Using
 
             Dim rec As Rectangle = Me.DisplayRectangle
-            Dim colorStart As Color = GasMonitorScreenControl.GasMonitorBackground
-            Dim colorEnd As Color = Renriren.Controls.AppGlobalsModule.Brighten(GasMonitorScreenControl.GasMonitorBackground, 1.5)
+            Dim colorEnd As Color = GasMonitorScreenControl.GasMonitorBackground
+            Dim colorStart As Color = Renriren.Controls.AppGlobalsModule.Brighten(GasMonitorScreenControl.GasMonitorBackground, 1.5)
 
             Dim cb As New ColorBlend
-            cb.Colors = New Color() {colorEnd, colorStart}
+            cb.Colors = New Color() {colorStart, colorEnd}
             cb.Positions = New Single() {0.0F, 1.0F}
 
             ' One brush over the DisplayRectangle keeps the circle and the mask in one continuous

@@ -39,9 +39,9 @@ Partial Public Class GasMonitorRelayClassic
         For Each c In ctrl.Controls
             AddRadioHandler(c)
         Next
-        Dim chk As RadioButton = TryCast(ctrl, RadioButton)
-        If chk IsNot Nothing Then
-            AddHandler chk.CheckedChanged, AddressOf rad_CheckedChanged
+        Dim radio As RadioButton = TryCast(ctrl, RadioButton)
+        If radio IsNot Nothing Then
+            AddHandler radio.CheckedChanged, AddressOf rad_CheckedChanged
         End If
     End Sub
     ''' <summary>
@@ -74,12 +74,12 @@ Partial Public Class GasMonitorRelayClassic
         ' nothing, so loading doesn't write back into Relays.
         IsInit = True
         ' Take the settings from system relay if they exist.
-        Dim m = Device.GasMonitorConfiguration.Data.SystemData.Relay(Index - 1)
+        Dim storedRelay = Device.GasMonitorConfiguration.Data.SystemData.Relay(Index - 1)
         Dim chn As Integer
         Dim lvl As Integer
 
-        chkOn.InitValue(m.RelaySense, False)
-        nudNum.InitValue(m.VoteNum, 0)
+        chkOn.InitValue(storedRelay.RelaySense, False)
+        nudNum.InitValue(storedRelay.VoteNum, 0)
         For chn = 1 To 16
             For lvl = 0 To 3
                 ' Clearing IsChanged on all four levels, before and after checking the device's
@@ -88,8 +88,8 @@ Partial Public Class GasMonitorRelayClassic
             Next
             ' ChVote must hold 0 to 3. Any other value makes radBtn return Nothing, and this line
             ' throws.
-            Me.radBtn(chn, m.ChVote(chn - 1)).Checked = True
-            radBtn(chn, m.ChVote(chn - 1)).IsChanged = False
+            Me.radBtn(chn, storedRelay.ChVote(chn - 1)).Checked = True
+            radBtn(chn, storedRelay.ChVote(chn - 1)).IsChanged = False
         Next
         'Load default values from relay datastructure
         For chn = 1 To 16
@@ -119,11 +119,11 @@ Partial Public Class GasMonitorRelayClassic
         CopyRelay = New RelayData
         For chn As Integer = 1 To 16
             ' Level 0 is the fallback when none of levels 1 to 3 is checked.
-            Dim a As Integer = 0
-            If Me.radBtn(chn, 1).Checked Then a = 1
-            If Me.radBtn(chn, 2).Checked Then a = 2
-            If Me.radBtn(chn, 3).Checked Then a = 3
-            CopyRelay.ChVote(chn - 1) = a
+            Dim voteLevel As Integer = 0
+            If Me.radBtn(chn, 1).Checked Then voteLevel = 1
+            If Me.radBtn(chn, 2).Checked Then voteLevel = 2
+            If Me.radBtn(chn, 3).Checked Then voteLevel = 3
+            CopyRelay.ChVote(chn - 1) = voteLevel
 
         Next
         ' Sense is stored as 1 for checked and 0 for unchecked, matching chkOn_CheckedChanged.

@@ -8,11 +8,11 @@ Partial Public Class GasMonitorRelayClassic
         Dim r As Renriren.Controls.RadioButton = sender
         ' Tag is "channel.vote", so "3.2" sets channel 3 to vote 2.
         Dim ch As Integer = CInt(CStr(r.Tag).Split(".").First)
-        Dim on_type As Integer = CInt(CStr(r.Tag).Split(".").Last)
+        Dim vote As Integer = CInt(CStr(r.Tag).Split(".").Last)
         ' Unchecking the previous radio also raises this event, so only the checked one writes.
         If r.Checked Then
             ' Index and channel are one-based.
-            Me.Relays(Me.Index - 1).ChVote(ch - 1) = CByte(on_type)
+            Me.Relays(Me.Index - 1).ChVote(ch - 1) = CByte(vote)
         End If
     End Sub
 

@@ -156,22 +156,22 @@ Public Class GasMonitorRelayOverview
 
             ' Compared against the stored configuration; a differing value is shown in Chocolate,
             ' a matching one in black.
-            Dim displayRelayData As GasMonitor.RelayData = Device.GasMonitorConfiguration.Data.SystemData.Relay(e.ColumnIndex)
-            Dim cc As Color = Color.Black
+            Dim storedRelay As GasMonitor.RelayData = Device.GasMonitorConfiguration.Data.SystemData.Relay(e.ColumnIndex)
+            Dim textColour As Color = Color.Black
 
             Select Case e.RowIndex
                 Case Is < 16
                     RelayList(e.ColumnIndex).ChVote(e.RowIndex) = Integer.Parse(cell.Value)
-                    If RelayList(e.ColumnIndex).ChVote(e.RowIndex) <> displayRelayData.ChVote(e.RowIndex) Then cc = Color.Chocolate
+                    If RelayList(e.ColumnIndex).ChVote(e.RowIndex) <> storedRelay.ChVote(e.RowIndex) Then textColour = Color.Chocolate
                 Case 16 'relay sense
                     RelayList(e.ColumnIndex).RelaySense = If(cell.Value = "Y", 1, 0)
-                    If RelayList(e.ColumnIndex).RelaySense <> displayRelayData.RelaySense Then cc = Color.Chocolate
+                    If RelayList(e.ColumnIndex).RelaySense <> storedRelay.RelaySense Then textColour = Color.Chocolate
                 Case 17 'vote num
                     RelayList(e.ColumnIndex).VoteNum = Integer.Parse(cell.Value)
-                    If RelayList(e.ColumnIndex).VoteNum <> displayRelayData.VoteNum Then cc = Color.Chocolate
+                    If RelayList(e.ColumnIndex).VoteNum <> storedRelay.VoteNum Then textColour = Color.Chocolate
             End Select
 
-            cell.Style.ForeColor = cc
+            cell.Style.ForeColor = textColour
         End If
 
     End Sub

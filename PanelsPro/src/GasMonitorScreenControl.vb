@@ -37,19 +37,19 @@ Public Class GasMonitorScreenControl
     ''' </summary>
     Public Event ButtonPressed As EventHandler(Of ButtonPressedEventArgs)
 
-    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         RaiseEvent ButtonPressed(Me, New ButtonPressedEventArgs(2))
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         RaiseEvent ButtonPressed(Me, New ButtonPressedEventArgs(1))
     End Sub
 
-    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         RaiseEvent ButtonPressed(Me, New ButtonPressedEventArgs(4))
     End Sub
 
-    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         RaiseEvent ButtonPressed(Me, New ButtonPressedEventArgs(8))
     End Sub
 

@@ -127,7 +127,7 @@ Public Class GasMonitorSingleChannel
             Dim scrMin As Double
             Dim scrMax As Double
 
-            Dim _vis As Boolean = False
+            Dim anyPointInWindow As Boolean = False
 
             Select Case i
                 Case 1
@@ -147,7 +147,7 @@ Public Class GasMonitorSingleChannel
                 For Each pt In series.Points
                     ' ignore those out of date (already displayed)
                     If Not (pt.XValue < xMin OrElse pt.XValue > xMax OrElse pt.IsEmpty) Then
-                        _vis = True
+                        anyPointInWindow = True
                         ' ignore when the point is part of the static 0 for the empty point
                         Dim ptVal = pt.YValues(0)
                         ' check if it's higher
@@ -179,7 +179,7 @@ Public Class GasMonitorSingleChannel
                     scrMin -= (10 + divModMin)
             End Select
             ' Without force the axes keep their old range until a real point falls in the window.
-            If _vis Or force Then
+            If anyPointInWindow Or force Then
                 Try
                     Chart(i).ChartAreas(0).AxisY.Maximum = scrMax
                     Chart(i).ChartAreas(0).AxisY.Minimum = scrMin

@@ -29,7 +29,7 @@ Public Class GasmasterAllChannels
         Device = dev
 
         Dim foreColour As Color = ActiveColourTheme.ForeGround
-        Dim removeColour As Color = ActiveColourTheme.Border
+        Dim gridColour As Color = ActiveColourTheme.Border
         Dim chartBgColour = If(ActiveColourTheme.IsDark, Color.Black, Color.White)
 
         chrtGas.Titles(0).ForeColor = foreColour
@@ -45,9 +45,9 @@ Public Class GasmasterAllChannels
                 .LineColor = foreColour
                 .TitleForeColor = foreColour
                 .LabelStyle.ForeColor = foreColour
-                .MajorGrid.LineColor = removeColour
-                .MinorGrid.LineColor = Color.FromArgb(100, removeColour)
-                .MajorTickMark.LineColor = removeColour
+                .MajorGrid.LineColor = gridColour
+                .MinorGrid.LineColor = Color.FromArgb(100, gridColour)
+                .MajorTickMark.LineColor = gridColour
             End With
         Next
 
@@ -56,9 +56,9 @@ Public Class GasmasterAllChannels
                 .LineColor = foreColour
                 .TitleForeColor = foreColour
                 .LabelStyle.ForeColor = foreColour
-                .MajorGrid.LineColor = removeColour
-                .MinorGrid.LineColor = Color.FromArgb(100, removeColour)
-                .MajorTickMark.LineColor = removeColour
+                .MajorGrid.LineColor = gridColour
+                .MinorGrid.LineColor = Color.FromArgb(100, gridColour)
+                .MajorTickMark.LineColor = gridColour
             End With
         Next
 

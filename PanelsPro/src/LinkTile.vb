@@ -283,7 +283,7 @@ Public Class LinkTile
     ' Calling Form/User Control
 #Region "Minor Menu Class Stuff"
 
-    Private Sub mnuDetector_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles mnuLink.Opening
+    Private Sub mnuLink_Opening(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles mnuLink.Opening
         ' setup drop down
         SetupDropdown()
     End Sub

@@ -126,16 +126,16 @@ Public Class Main
     Private Sub GasMasterScan()
         ' PortScanner reads BaudRates as rates, so the family list is copied, swapped for 9600 for
         ' this scan, and restored after DoScan returns.
-        Dim Scanned As New List(Of String)
+        Dim savedFamilies As New List(Of String)
         For Each item In AppSettings.BaudRates
-            Scanned.Add(item)
+            savedFamilies.Add(item)
         Next
         AppSettings.BaudRates.Clear()
         AppSettings.BaudRates.Add("9600")
         Scanner = New PortScanner(Nothing, Nothing)
         DoScan(Scanner)
         AppSettings.BaudRates.Clear()
-        For Each Item In Scanned
+        For Each Item In savedFamilies
             AppSettings.BaudRates.Add(Item)
         Next
     End Sub

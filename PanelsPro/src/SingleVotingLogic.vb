@@ -158,36 +158,36 @@ Public Class SingleVotingLogic
         If Not Updating Then
             UpdateCount()
 
-            Dim mi As ModelItem = Nothing
-            Dim lnt = VortexAlarmNotify.None
+            Dim sourceItem As ModelItem = Nothing
+            Dim linkType = VortexAlarmNotify.None
 
             If sender Is chkFault Then
-                mi = WorkingModel.Fault
-                lnt = VortexAlarmNotify.SystemFault
+                sourceItem = WorkingModel.Fault
+                linkType = VortexAlarmNotify.SystemFault
             ElseIf sender Is chkSounder Then
-                mi = WorkingModel.Sounder
-                lnt = VortexAlarmNotify.SystemSounder
+                sourceItem = WorkingModel.Sounder
+                linkType = VortexAlarmNotify.SystemSounder
             Else
                 Dim LinkEvent As VotingChannel.LinkChangedEventArgs = e
-                mi = WorkingModel.Detectors(LinkEvent.ChannelIndex)
-                lnt = LinkEvent.LinkType
+                sourceItem = WorkingModel.Detectors(LinkEvent.ChannelIndex)
+                linkType = LinkEvent.LinkType
             End If
 
             If IsChecked Then
-                Dim lmdl As New LinkModel(mi, TargetModel, lnt)
-                WorkingModel.Links.Add(lmdl)
+                Dim link As New LinkModel(sourceItem, TargetModel, linkType)
+                WorkingModel.Links.Add(link)
             Else
-                Dim lmdl As LinkModel = Nothing
+                Dim link As LinkModel = Nothing
                 ' Only the first link matching source, target and type is removed.
                 For Each tmp In WorkingModel.Links
-                    If tmp.Source Is mi AndAlso tmp.Target Is TargetModel AndAlso tmp.Type = lnt Then
-                        lmdl = tmp
+                    If tmp.Source Is sourceItem AndAlso tmp.Target Is TargetModel AndAlso tmp.Type = linkType Then
+                        link = tmp
                         Exit For
                     End If
                 Next
 
-                If lmdl IsNot Nothing Then
-                    WorkingModel.Links.Remove(lmdl)
+                If link IsNot Nothing Then
+                    WorkingModel.Links.Remove(link)
                 End If
             End If
 

@@ -15,17 +15,17 @@ Public Class ToolPageGasmonProg
 
         MyBase.Init()
 
-        Dim NoChannels As Integer = 0
+        Dim selectedCount As Integer = 0
 
         For a As Integer = 1 To 16
             If Container.CalPage.ChannelSelected(a) Then
-                NoChannels += 1
+                selectedCount += 1
             End If
 
         Next
 
         ' One progress step per selected channel; must match the steps bgwRun_DoWork reports.
-        prgStatus.Max = NoChannels
+        prgStatus.Max = selectedCount
 
     End Sub
 

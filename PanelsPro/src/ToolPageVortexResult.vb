@@ -108,7 +108,7 @@ Public Class ToolPageVortexResult
     ''' <summary>
     ''' Finish closes the page through OnCancel.
     ''' </summary>
-    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnNext.Click
+    Private Sub btnNext_Click(sender As Object, e As EventArgs) Handles btnNext.Click
         Me.OnCancel()
     End Sub
 

@@ -202,12 +202,12 @@ Public Class VortexAllChannels
                 For Each p As DataPoint In serie.Points
                     If p.XValue >= xMin AndAlso p.XValue <= xMax AndAlso Not p.IsEmpty Then
                         BExistingData = True
-                        Dim p2 As Double = p.YValues(0)
-                        If p2 > max Then
-                            max = p2
+                        Dim y As Double = p.YValues(0)
+                        If y > max Then
+                            max = y
                         End If
-                        If p2 < min Then
-                            min = p2
+                        If y < min Then
+                            min = y
                         End If
 
                     End If
@@ -236,7 +236,7 @@ Public Class VortexAllChannels
         Next
 
     End Sub
-    Private IsInit As Boolean = False
+    Private IsSwitchingChart As Boolean = False
     Private Sub chkGas_Click(sender As Object, e As EventArgs) Handles chkGas.CheckedChanged
         SetChart(DirectCast(sender, Renriren.Controls.CheckButton))
     End Sub
@@ -249,14 +249,14 @@ Public Class VortexAllChannels
         SetChart(DirectCast(sender, Renriren.Controls.CheckButton))
     End Sub
     ''' <summary>
-    ''' Setting Checked below raises CheckedChanged again, so IsInit stops the nested calls from
+    ''' Setting Checked below raises CheckedChanged again, so IsSwitchingChart stops the nested calls from
     ''' re-running this. The chosen button is disabled so it cannot be clicked off, which leaves
     ''' exactly one chart visible.
     ''' </summary>
     Private Sub SetChart(sender As Renriren.Controls.CheckButton)
 
-        If Not IsInit Then
-            IsInit = True
+        If Not IsSwitchingChart Then
+            IsSwitchingChart = True
             chkmA.Enabled = sender IsNot chkmA
             chkADC.Enabled = sender IsNot chkADC
             chkGas.Enabled = sender IsNot chkGas
@@ -266,7 +266,7 @@ Public Class VortexAllChannels
             chrtmA.Visible = sender Is chkmA
             chrtRaw.Visible = sender Is chkADC
             chrtGas.Visible = sender Is chkGas
-            IsInit = False
+            IsSwitchingChart = False
 
         End If
     End Sub

@@ -35,13 +35,13 @@ Public Class VortexLED
         Dim LEDNorth As Color = Brighten(LEDFill, 0.5)
 
 
-        Dim lgBrush As New Drawing2D.ColorBlend With {
+        Dim blend As New Drawing2D.ColorBlend With {
             .Colors = {LEDFill, LEDNorth},
             .Positions = {0.0F, 1.0}
         }
         'fill the ellipse with the blended fill
         Using gradient As New Drawing2D.LinearGradientBrush(rEllipse, Color.Black, Color.Black, 70)
-            gradient.InterpolationColors = lgBrush
+            gradient.InterpolationColors = blend
             e.Graphics.FillEllipse(gradient, rEllipse)
         End Using
 

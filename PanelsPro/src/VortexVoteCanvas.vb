@@ -170,11 +170,11 @@ Partial Public Class VortexVoteCanvas
     End Sub
 
     ''' <summary>
-    ''' When b is True, both models are rebuilt from the device. When b is False, the current
+    ''' When reloadFromDevice is True, both models are rebuilt from the device. When reloadFromDevice is False, the current
     ''' WorkingModel is kept and only the tiles are recreated. Relays use keys 0 to N-1 and
     ''' detectors use 1 to N.
     ''' </summary>
-    Public Sub Init(ByVal b As Boolean)
+    Public Sub Init(ByVal reloadFromDevice As Boolean)
 
         FaultTile = Nothing
         SounderTile = Nothing
@@ -186,20 +186,20 @@ Partial Public Class VortexVoteCanvas
         GroupTiles.Clear()
 
         ' Initialise device model
-        If b Then
+        If reloadFromDevice Then
             DeviceModel = New VoteModel(Device)
             WorkingModel = New VoteModel(DeviceModel)
         End If
 
-        Dim p As RelayTile
+        Dim rt As RelayTile
         'Initialise Relay tiles
         For i = 0 To Device.VortexConfiguration.NumberOfRelays - 1
-            p = New RelayTile(i, Device)
-            p.ModelItem = WorkingModel.Relays(i)
-            WorkingModel.Relays(i).Tile = p
-            p.RequiredVotes = WorkingModel.Relays(i).RequiredVotes
-            AddHandlers(p)
-            RelayTiles.Add(i, p)
+            rt = New RelayTile(i, Device)
+            rt.ModelItem = WorkingModel.Relays(i)
+            WorkingModel.Relays(i).Tile = rt
+            rt.RequiredVotes = WorkingModel.Relays(i).RequiredVotes
+            AddHandlers(rt)
+            RelayTiles.Add(i, rt)
         Next
 
         'Initialise Detector Tiles
@@ -493,75 +493,75 @@ Partial Public Class VortexVoteCanvas
     ''' registered in the link lists, WorkingModel.Links, LinkTiles and ActiveModelLinks, and
     ''' every removal path undoes all four.
     ''' </summary>
-    Private Sub AddObject(ByVal type As TileType, Optional ByVal t As VortexEnums.VortexAlarmNotify = 0)
+    Private Sub AddObject(ByVal type As TileType, Optional ByVal linkType As VortexEnums.VortexAlarmNotify = 0)
 
-        Dim a As ModelItem = Nothing,
-            b As ModelItem = Nothing,
-            l As Boolean = SubjectIsSource
+        Dim source As ModelItem = Nothing,
+            target As ModelItem = Nothing,
+            fromSubject As Boolean = SubjectIsSource
 
         'Is the link a relay?
         If (type = TileType.Relay) Then
 
             'Make subject the source for the new link
-            l = True
-            a = Subject.ModelItem
+            fromSubject = True
+            source = Subject.ModelItem
 
             'If a relay is being linked from a group it should be a 'relay from group' link type
             If SubjectType = TileType.Group Then
-                t = VortexEnums.VortexAlarmNotify.Relay_FromGroup
+                linkType = VortexEnums.VortexAlarmNotify.Relay_FromGroup
             End If
 
             ' Check whether the subject is the Sounder or Fault tiles and set the link type accordingly
             Select Case True
                 Case Subject Is Me.SounderTile
-                    t = VortexEnums.VortexAlarmNotify.System_Sounder
+                    linkType = VortexEnums.VortexAlarmNotify.System_Sounder
                 Case Subject Is Me.FaultTile
-                    t = VortexEnums.VortexAlarmNotify.System_Fault
+                    linkType = VortexEnums.VortexAlarmNotify.System_Fault
             End Select
 
         Else
 
             'If the subject is the source then it is the first element of the new link
             If SubjectIsSource Then
-                a = Subject.ModelItem
+                source = Subject.ModelItem
 
                 ' Check whether the subject is the Sounder or Fault tiles and set the link type accordingly
                 Select Case True
                     Case Subject Is Me.SounderTile
-                        t = VortexEnums.VortexAlarmNotify.System_Sounder
+                        linkType = VortexEnums.VortexAlarmNotify.System_Sounder
                     Case Subject Is Me.FaultTile
-                        t = VortexEnums.VortexAlarmNotify.System_Fault
+                        linkType = VortexEnums.VortexAlarmNotify.System_Fault
                 End Select
 
             Else
                 'If the subject is the target then it is the second element of the new link
-                b = Subject.ModelItem
+                target = Subject.ModelItem
                 If type = TileType.Group Then
-                    t = VortexEnums.VortexAlarmNotify.Relay_FromGroup
+                    linkType = VortexEnums.VortexAlarmNotify.Relay_FromGroup
                 End If
                 'Add Sounder link
-                If t = VortexEnums.VortexAlarmNotify.System_Sounder Then
-                    a = WorkingModel.Sounder
-                ElseIf t = VortexEnums.VortexAlarmNotify.System_Fault Then
-                    a = WorkingModel.Fault
+                If linkType = VortexEnums.VortexAlarmNotify.System_Sounder Then
+                    source = WorkingModel.Sounder
+                ElseIf linkType = VortexEnums.VortexAlarmNotify.System_Fault Then
+                    source = WorkingModel.Fault
                 End If
             End If
 
         End If
 
         'Create a link
-        Dim e As New LinkModel(a, b, t)
-        Dim l2 As New LinkTile(WorkingModel, e, Device, type)
-        AddHandlers(l2)
-        l2.DisplayMode = If(l, LinkTile.DisplayModeType.Target, LinkTile.DisplayModeType.Source)
-        If (l) Then
-            LinksFromSubject.Add(l2)
+        Dim newLink As New LinkModel(source, target, linkType)
+        Dim newTile As New LinkTile(WorkingModel, newLink, Device, type)
+        AddHandlers(newTile)
+        newTile.DisplayMode = If(fromSubject, LinkTile.DisplayModeType.Target, LinkTile.DisplayModeType.Source)
+        If (fromSubject) Then
+            LinksFromSubject.Add(newTile)
         Else
-            LinksToSubject.Add(l2)
+            LinksToSubject.Add(newTile)
         End If
-        WorkingModel.Links.Add(e)
-        LinkTiles.Add(e, l2)
-        ActiveModelLinks.Add(l2, e)
+        WorkingModel.Links.Add(newLink)
+        LinkTiles.Add(newLink, newTile)
+        ActiveModelLinks.Add(newTile, newLink)
 
         ReArrange()
 
@@ -602,7 +602,7 @@ Partial Public Class VortexVoteCanvas
         Set(value As ViewMode)
             If _View <> value Then
                 _View = value
-                HighlightLinkTile = Nothing
+                HoveredTile = Nothing
                 ReArrange()
             End If
         End Set
@@ -621,7 +621,7 @@ Partial Public Class VortexVoteCanvas
                 _Mode = value
                 ' The marching-dash timer is stopped in Simulate mode only.
                 tmrAnts.Enabled = Not (_Mode = CanvasMode.Simulate)
-                HighlightLinkTile = Nothing
+                HoveredTile = Nothing
                 ReArrange()
             End If
         End Set
@@ -1174,28 +1174,28 @@ Partial Public Class VortexVoteCanvas
             ' less half the subject width.
             Case ViewMode.Wheel
 
-                Dim r As Integer = CType((Math.Min(Me.Width, Me.Height) / 2) - (Subject.Width * 0.5), Integer)
-                Dim s As Double = (360 / lc) * li
+                Dim radius As Integer = CType((Math.Min(Me.Width, Me.Height) / 2) - (Subject.Width * 0.5), Integer)
+                Dim theta As Double = (360 / lc) * li
 
-                Dim m As QuadrantType
-                Select Case s
+                Dim quad As QuadrantType
+                Select Case theta
                     Case < 90
-                        m = QuadrantType.SW
+                        quad = QuadrantType.SW
                     Case < 180
-                        s -= 90
-                        m = QuadrantType.SE
+                        theta -= 90
+                        quad = QuadrantType.SE
                     Case < 270
-                        s -= 180
-                        m = QuadrantType.NE
+                        theta -= 180
+                        quad = QuadrantType.NE
                     Case Else
-                        s -= 270
-                        m = QuadrantType.NW
+                        theta -= 270
+                        quad = QuadrantType.NW
                 End Select
 
-                Dim px As Integer = CType(Math.Sin(s * (Math.PI / 180)) * r, Integer)
-                Dim py As Integer = CType(Math.Sqrt(r * r - px * px), Integer)
+                Dim px As Integer = CType(Math.Sin(theta * (Math.PI / 180)) * radius, Integer)
+                Dim py As Integer = CType(Math.Sqrt(radius * radius - px * px), Integer)
 
-                Select Case m
+                Select Case quad
                     Case QuadrantType.NE
                         dy = Subject.TargetLocation.Y - px
                         dx = Subject.TargetLocation.X + py
@@ -1381,19 +1381,19 @@ Partial Public Class VortexVoteCanvas
     Private ivPen As New Pen(ActiveColourTheme.ErrorText, 2.0F) With {.DashStyle = Drawing2D.DashStyle.Dash}
     Private hlPen As New Pen(ActiveColourTheme.Primary, 2.0F) With {.DashStyle = Drawing2D.DashStyle.Dash}
 
-    Private HighlightLinkTile As BaseTile = Nothing
+    Private HoveredTile As BaseTile = Nothing
 
     ''' <summary>
     ''' Partner tiles are found from the pairs built during the last paint.
     ''' </summary>
     Private Sub HighlightTileEnter(ByVal sender As Object, ByVal e As EventArgs)
-        HighlightLinkTile = sender
+        HoveredTile = sender
         If (Mode = CanvasMode.Overview) Then
             For Each p As SourceTargetPair In Pairs
-                If (p.Source Is HighlightLinkTile) Then
+                If (p.Source Is HoveredTile) Then
                     p.Target.IsFriendMouseOver = True
                 End If
-                If (p.Target Is HighlightLinkTile) Then
+                If (p.Target Is HoveredTile) Then
                     p.Source.IsFriendMouseOver = True
                 End If
             Next
@@ -1406,7 +1406,7 @@ Partial Public Class VortexVoteCanvas
     ''' tile's partners.
     ''' </summary>
     Private Sub HighlightTileLeave(ByVal sender As Object, ByVal e As EventArgs)
-        HighlightLinkTile = Nothing
+        HoveredTile = Nothing
         For Each ctrl In Controls
             If ctrl.GetType.IsSubclassOf(GetType(BaseTile)) Then
                 CType(ctrl, BaseTile).IsFriendMouseOver = False
@@ -1536,18 +1536,18 @@ Partial Public Class VortexVoteCanvas
 
         If list.Count >= 2 Then
             For a As Integer = 0 To list.Count - 2
-                Dim b As SourceTargetPair = list.Item(a)
-                If Not b.Source.RxTile Is Nothing AndAlso Not b.Target.RxTile Is Nothing Then
-                    Dim b1 = b.Source.RxTile.ModelItem
-                    Dim b2 = b.Target.RxTile.ModelItem
+                Dim first As SourceTargetPair = list.Item(a)
+                If Not first.Source.RxTile Is Nothing AndAlso Not first.Target.RxTile Is Nothing Then
+                    Dim firstSource = first.Source.RxTile.ModelItem
+                    Dim firstTarget = first.Target.RxTile.ModelItem
                     For c As Integer = (a + 1) To (list.Count - 1)
-                        Dim d As SourceTargetPair = list.Item(c)
-                        If Not d.Source.RxTile Is Nothing AndAlso Not d.Target.RxTile Is Nothing Then
-                            Dim d1 = d.Source.RxTile.ModelItem
-                            Dim d2 = d.Target.RxTile.ModelItem
-                            If b1 Is d1 And b2 Is d2 And b.Type = d.Type And b.Type <> 0 Then
-                                b.Duplicate = True
-                                d.Duplicate = True
+                        Dim second As SourceTargetPair = list.Item(c)
+                        If Not second.Source.RxTile Is Nothing AndAlso Not second.Target.RxTile Is Nothing Then
+                            Dim secondSource = second.Source.RxTile.ModelItem
+                            Dim secondTarget = second.Target.RxTile.ModelItem
+                            If firstSource Is secondSource And firstTarget Is secondTarget And first.Type = second.Type And first.Type <> 0 Then
+                                first.Duplicate = True
+                                second.Duplicate = True
                             End If
                         End If
                     Next
@@ -1561,8 +1561,8 @@ Partial Public Class VortexVoteCanvas
 
             ' When a tile is hovered in the overview, its lines use the highlight pen and all
             ' other lines are drawn in the undefined style.
-            If Mode = CanvasMode.Overview And Not HighlightLinkTile Is Nothing Then
-                If (pr.Source Is HighlightLinkTile) Or (pr.Target Is HighlightLinkTile) Then
+            If Mode = CanvasMode.Overview And Not HoveredTile Is Nothing Then
+                If (pr.Source Is HoveredTile) Or (pr.Target Is HoveredTile) Then
                     g.DrawLine(hlPen, pr.SourcePoint, pr.TargetPoint)
                 Else
                     g.DrawLine(udPen, pr.SourcePoint, pr.TargetPoint)
@@ -1612,31 +1612,31 @@ Partial Public Class VortexVoteCanvas
     End Sub
 
     Private Sub bgwPositionUpdater_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwPositionUpdater.DoWork
-        Dim r As Boolean
+        Dim allArrived As Boolean
         ' Runs on the worker thread and repeats until every tile's WorkingLocation equals its
         ' TargetLocation. TargetLocation is read again on each pass, so targets changed by a
         ' later ReArrange are picked up without restarting the worker. Each pass reports
         ' progress so the UI thread can apply the positions, then waits 10 ms before the next
         ' pass.
         Do
-            r = True
+            allArrived = True
             For Each ctrl As Control In CType(Invoke(New Func(Of List(Of Control))(AddressOf SnapshotControls)), List(Of Control))
                 If (ctrl Is prcControl) Then Continue For
                 If ctrl.GetType.IsSubclassOf(GetType(BaseTile)) Then
-                    Dim b = CType(ctrl, BaseTile)
+                    Dim tile = CType(ctrl, BaseTile)
                     If AppSettings.DisableTransitions Then
-                        b.WorkingLocation = b.TargetLocation
+                        tile.WorkingLocation = tile.TargetLocation
                     Else
-                        Dim x As Integer = CalculateNewPosition(b.Location.X, b.SourceLocation.X, b.TargetLocation.X)
-                        Dim y As Integer = CalculateNewPosition(b.Location.Y, b.SourceLocation.Y, b.TargetLocation.Y)
-                        b.WorkingLocation = New Point(x, y)
+                        Dim x As Integer = CalculateNewPosition(tile.Location.X, tile.SourceLocation.X, tile.TargetLocation.X)
+                        Dim y As Integer = CalculateNewPosition(tile.Location.Y, tile.SourceLocation.Y, tile.TargetLocation.Y)
+                        tile.WorkingLocation = New Point(x, y)
                     End If
-                    If (Not b.WorkingLocation.Equals(b.TargetLocation)) Then r = False
+                    If (Not tile.WorkingLocation.Equals(tile.TargetLocation)) Then allArrived = False
                 End If
             Next
             bgwPositionUpdater.ReportProgress(0)
-            If (Not r) Then System.Threading.Thread.Sleep(10)
-        Loop Until r
+            If (Not allArrived) Then System.Threading.Thread.Sleep(10)
+        Loop Until allArrived
 
     End Sub
 

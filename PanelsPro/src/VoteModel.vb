@@ -88,14 +88,14 @@ Public Class VoteModel
         If Me.Links.Count <> mdl.Links.Count Then Return False
 
         For i = 0 To Links.Count - 1
-            Dim blk As LinkModel = Links(i)
-            Dim newBlk As LinkModel = mdl.Links(i)
+            Dim link As LinkModel = Links(i)
+            Dim otherLink As LinkModel = mdl.Links(i)
 
-            If blk.Source.GetType IsNot newBlk.Source.GetType Then Return False
-            If blk.Target.GetType IsNot newBlk.Target.GetType Then Return False
-            If blk.Source.Index <> newBlk.Source.Index Then Return False
-            If blk.Target.Index <> newBlk.Target.Index Then Return False
-            If blk.Type <> newBlk.Type Then Return False
+            If link.Source.GetType IsNot otherLink.Source.GetType Then Return False
+            If link.Target.GetType IsNot otherLink.Target.GetType Then Return False
+            If link.Source.Index <> otherLink.Source.Index Then Return False
+            If link.Target.Index <> otherLink.Target.Index Then Return False
+            If link.Type <> otherLink.Type Then Return False
         Next
 
         For i = 0 To Groups.Count - 1
@@ -682,26 +682,26 @@ Public Class VoteModel
         'write system links
         OnProgress("System link update")
 
-        Dim faultLinks(7) As VortexEnums.VortexAlarmNotify
-        Dim sndrLinks(7) As VortexEnums.VortexAlarmNotify
+        Dim faultTargetBlocks(7) As VortexEnums.VortexAlarmNotify
+        Dim sounderTargetBlocks(7) As VortexEnums.VortexAlarmNotify
 
         For i = 0 To 7
-            faultLinks(i) = CType(255, VortexEnums.VortexAlarmNotify)
+            faultTargetBlocks(i) = CType(255, VortexEnums.VortexAlarmNotify)
             ' Empty fault and sounder slots hold 255.
-            sndrLinks(i) = CType(255, VortexEnums.VortexAlarmNotify)
+            sounderTargetBlocks(i) = CType(255, VortexEnums.VortexAlarmNotify)
         Next
 
-        Dim faultBlocks As List(Of LinkModel) = Me.GetLinks(Me.Fault)
-        Dim sndrBlocks As List(Of LinkModel) = Me.GetLinks(Me.Sounder)
-        If faultBlocks.Count > 0 Then
-            For i = 0 To faultBlocks.Count - 1
-                faultLinks(i) = CType(faultBlocks(i).Target.Index, VortexEnums.VortexAlarmNotify)
+        Dim faultLinkList As List(Of LinkModel) = Me.GetLinks(Me.Fault)
+        Dim sounderLinkList As List(Of LinkModel) = Me.GetLinks(Me.Sounder)
+        If faultLinkList.Count > 0 Then
+            For i = 0 To faultLinkList.Count - 1
+                faultTargetBlocks(i) = CType(faultLinkList(i).Target.Index, VortexEnums.VortexAlarmNotify)
             Next
         End If
 
-        If sndrBlocks.Count > 0 Then
-            For i = 0 To sndrBlocks.Count - 1
-                sndrLinks(i) = CType(sndrBlocks(i).Target.Index, VortexEnums.VortexAlarmNotify)
+        If sounderLinkList.Count > 0 Then
+            For i = 0 To sounderLinkList.Count - 1
+                sounderTargetBlocks(i) = CType(sounderLinkList(i).Target.Index, VortexEnums.VortexAlarmNotify)
             Next
         End If
 
@@ -712,12 +712,12 @@ Public Class VoteModel
         OnProgress("Write system link data")
         For i = 0 To 7
             AppGlobals.AddInt16ToArray(data2, 0, CType(i + 1, Short))
-            AppGlobals.AddInt16ToArray(data2, 2, CType(faultLinks(i), Short))
+            AppGlobals.AddInt16ToArray(data2, 2, CType(faultTargetBlocks(i), Short))
             ' Fault slots go to 6911 and sounder slots go to 6914, each as a slot number 1 to 8
             ' followed by a block.
             If Not Device.Write(6911, data2) Then retval = False
             AppGlobals.AddInt16ToArray(data2, 0, CType(i + 1, Short))
-            AppGlobals.AddInt16ToArray(data2, 2, CType(sndrLinks(i), Short))
+            AppGlobals.AddInt16ToArray(data2, 2, CType(sounderTargetBlocks(i), Short))
             If Not Device.Write(6914, data2) Then retval = False
         Next i
 
@@ -964,9 +964,9 @@ Public Class VoteModel
 
         For Each rly In Me.Relays.Values
             Dim relayIndex As Integer = rly.Index + 1
-            Dim group As Xml.XmlElement = CreateElement("Relay_" & relayIndex.ToString)
-            root.AppendChild(group)
-            group.AppendChild(CreateElement("VotesRequired", rly.RequiredVotes))
+            Dim relayElement As Xml.XmlElement = CreateElement("Relay_" & relayIndex.ToString)
+            root.AppendChild(relayElement)
+            relayElement.AppendChild(CreateElement("VotesRequired", rly.RequiredVotes))
         Next
 
         For i = 0 To 1

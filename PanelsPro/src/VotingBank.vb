@@ -43,11 +43,11 @@ Public Class VotingBank
         End Get
     End Property
 
-    Public Sub SetLinkLimit(index As Integer, b As Boolean)
+    Public Sub SetLinkLimit(index As Integer, limitReached As Boolean)
         ' Maps a bank-wide channel number onto this bank's slots 1 to 4, e.g. 6 becomes 2. Index
         ' must be 1 or more: Mod keeps the sign, so 0 gives slot 0 and no channel.
         index = (index - 1) Mod 4 + 1
-        chanVote(index).SetLinkLimit(b)
+        chanVote(index).SetLinkLimit(limitReached)
     End Sub
 
     Public Sub Clear()

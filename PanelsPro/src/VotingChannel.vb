@@ -89,9 +89,9 @@ Public Class VotingChannel
         Me(vote).InitValue(True, False)
     End Sub
 
-    Public Sub SetLinkLimit(b As Boolean)
+    Public Sub SetLinkLimit(limitReached As Boolean)
         For n = VortexEnums.VortexAlarmNotify.Alarm1 To VortexEnums.VortexAlarmNotify.LoInfo
-            Me(n).Enabled = Me(n).Checked OrElse Not b
+            Me(n).Enabled = Me(n).Checked OrElse Not limitReached
         Next
     End Sub
 

@@ -18,7 +18,7 @@ Public Class confGasMonitorPassword
                 ' Code gets its own byte values here, so each button press changes only this copy
                 ' until ToDataStructure runs.
                 Code(n) = .GasMonitorConfiguration.Data.SystemData.Password(n)
-                s += ChrToStr(Code(n)) + " "
+                s += ButtonCodeToText(Code(n)) + " "
             Next
             lblPassword.Text = s
 
@@ -44,7 +44,7 @@ Public Class confGasMonitorPassword
             MyBase.IsChanged = value
         End Set
     End Property
-    Private Function ChrToStr(i As Integer) As String
+    Private Function ButtonCodeToText(i As Integer) As String
         Dim s As String = ""
         Select Case i
             Case 1 : s = "1"
@@ -69,7 +69,7 @@ Public Class confGasMonitorPassword
         Dim s As String = ""
         For n As Integer = 0 To 3
             If n < Index Then
-                s += ChrToStr(Code(n)) + " "
+                s += ButtonCodeToText(Code(n)) + " "
             Else
                 s += "X "
             End If

@@ -50,10 +50,10 @@ Partial Public Class confGasmasterChannel
         If sender Is cmbType3 Then idx = 3
         If sender Is cmbType4 Then idx = 4
         'Is master
-        Dim Master = (GM.GasmasterConfiguration.SystemType = GasmasterEnums.GasmasterSystemType.Master)
+        Dim isMaster = (GM.GasmasterConfiguration.SystemType = GasmasterEnums.GasmasterSystemType.Master)
         ' On a Master system only channel 1 is shown. Otherwise every channel is shown.
-        Dim Visible = (idx = 1) Or Not Master
-        SetChannelVisible(idx, Visible, DirectCast(sender, ComboBox).SelectedIndex)
+        Dim showTypeSelector = (idx = 1) Or Not isMaster
+        SetChannelVisible(idx, showTypeSelector, DirectCast(sender, ComboBox).SelectedIndex)
         Page.ResumeDrawing()
     End Sub
 

@@ -265,7 +265,7 @@ Partial Public Class confGasmasterChannel
         If Device Is Nothing Then Return
 
         ' A GSQ4 system leaves the type selectors of channels 2 to 4 hidden.
-        Dim showBlank As Boolean = GM.GasmasterConfiguration.SystemType = GasmasterSystemType.GSQ4
+        Dim isGSQ4 As Boolean = GM.GasmasterConfiguration.SystemType = GasmasterSystemType.GSQ4
 
         ' Held true across all four channels, including the range and unit writes made inside
         ' SetChannelVisible.
@@ -303,7 +303,7 @@ Partial Public Class confGasmasterChannel
 
             ' On a GSQ4 system only channel 1 offers a type selector; on other systems all four
             ' do.
-            SetChannelVisible(i, i = 1 Or Not showBlank, c.Type)
+            SetChannelVisible(i, i = 1 Or Not isGSQ4, c.Type)
         Next
 
         IsInit = False
@@ -311,22 +311,22 @@ Partial Public Class confGasmasterChannel
 
     End Sub
 
-    Private Sub SetChannelVisible(i As Integer, b As Boolean, t As GasmasterChannelType)
+    Private Sub SetChannelVisible(i As Integer, showTypeSelector As Boolean, channelType As GasmasterChannelType)
 
 
         ' The numbers tested here are positions in the type list built by InitCombos. 0 is
         ' Disabled, 3 to 5 are the fire types, 6 is ESU sink and 7 is the pellistor.
-        Dim enable As Boolean = Not t = (0)
-        Dim pelVisible As Boolean = t = 7
-        Dim convFire As Boolean = t = 5
+        Dim enable As Boolean = Not channelType = (0)
+        Dim pelVisible As Boolean = channelType = 7
+        Dim convFire As Boolean = channelType = 5
         ' Conventional fire, 5, also counts as fire, so it gets every fire restriction as well as
         ' the reset time that only it shows.
-        Dim isFire As Boolean = t = 5 Or t = 4 Or t = 3
-        Dim isESU As Boolean = t = 6
+        Dim isFire As Boolean = channelType = 5 Or channelType = 4 Or channelType = 3
+        Dim isESU As Boolean = channelType = 6
 
-        ' b only governs the type selector; every other field follows the channel type even when
+        ' showTypeSelector only governs the type selector; every other field follows the channel type even when
         ' the selector is hidden.
-        cmbType(i).Visible = b
+        cmbType(i).Visible = showTypeSelector
 
         txtName(i).Visible = enable
         txtLoc(i).Visible = enable

@@ -72,14 +72,14 @@ Public Class dlgCreating
                 Outcome = True
 
             Case DialogAction.SaveCopyVote
-                Dim tmp As Vortex = devFctr.GetDevice(Of Vortex)(DevName, Device)
+                Dim renamedCopy As Vortex = devFctr.GetDevice(Of Vortex)(DevName, Device)
                 ' Keep the canvas's own device so it can be put back after the write.
-                Dim tpm As Vortex = Canvas.WorkingModel.Device
+                Dim originalDevice As Vortex = Canvas.WorkingModel.Device
                 ' Swap in the renamed copy so the database write stores the copy, not the device
                 ' being edited.
-                Canvas.WorkingModel.Device = tmp
+                Canvas.WorkingModel.Device = renamedCopy
                 Outcome = Canvas.WorkingModel.WriteToDatabase(False)
-                Canvas.WorkingModel.Device = tpm
+                Canvas.WorkingModel.Device = originalDevice
             Case DialogAction.SaveCopyVoteXML
                 ' The working model is written as it is, with DevName passed as the XML target.
                 Outcome = Canvas.WorkingModel.WriteToXML(DevName)

@@ -23,7 +23,7 @@ Public Class dlgGasmasterService
 
     End Sub
 
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnApply.Click
+    Private Sub btnApply_Click(sender As Object, e As EventArgs) Handles btnApply.Click
         ' Stays disabled until the worker completes, so Apply cannot start it twice.
         Me.Enabled = False
         ' Subtracting the uptime in seconds gives the moment the device's uptime count started.
@@ -37,11 +37,11 @@ Public Class dlgGasmasterService
         bgwService.RunWorkerAsync()
     End Sub
 
-    Private Sub bgwSerial_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwService.DoWork
+    Private Sub bgwService_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwService.DoWork
         e.Result = Device.GasmasterConfiguration.SetServiceDue(SetLastDate)
     End Sub
 
-    Private Sub bgwSerial_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
+    Private Sub bgwService_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
         If e.Error Is Nothing AndAlso e.Result Then
             Me.Close()
         Else

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 
 Public Class dlgScan
 
-    Private Sub dlgCreating_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub dlgScan_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         nudMBStart.Value = AppSettings.MinModbusAddress
         nudMBEnd.Value = AppSettings.MaxModbusAddress

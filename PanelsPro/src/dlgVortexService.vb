@@ -24,7 +24,7 @@ Public Class dlgVortexService
     End Sub
 
     Private LastDate As Date
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnApply.Click
+    Private Sub btnApply_Click(sender As Object, e As EventArgs) Handles btnApply.Click
         ' The form stays disabled while the worker runs, so Apply cannot start a second
         ' RunWorkerAsync, which throws while the worker is busy.
         Enabled = False
@@ -33,10 +33,10 @@ Public Class dlgVortexService
         LastDate = dtpLast.Value
         bgwService.RunWorkerAsync()
     End Sub
-    Private Sub bgwSerial_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwService.DoWork
+    Private Sub bgwService_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwService.DoWork
         e.Result = Logging.Clear(LastDate)
     End Sub
-    Private Sub bgwSerial_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
+    Private Sub bgwService_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgwService.RunWorkerCompleted
         If e.Error Is Nothing AndAlso e.Result Then
             Close()
         Else

@@ -395,12 +395,12 @@ Partial Public Class pgCalibrate
         For idx As Integer = 1 To vtx.VortexConfiguration.NumberOfDetectors
             With config.DetectorData(idx)
                 ' Calculate range info appropriately
-                Dim RangeToSingle As Single = Vortex.RangeToSingle(.Range)
-                Dim RangeToDP As Integer = Vortex.RangeToDP(.Range)
+                Dim range As Single = Vortex.RangeToSingle(.Range)
+                Dim rangeDp As Integer = Vortex.RangeToDP(.Range)
 
                 ' Get gas value
-                Dim value As Single = RangeToSingle / 1000.0F * oper.Value(idx)
-                msg = value.ToString("N" & RangeToDP.ToString) & " " & vtx.VortexConfiguration.DetectorData(idx).Unit.ToString
+                Dim value As Single = range / 1000.0F * oper.Value(idx)
+                msg = value.ToString("N" & rangeDp.ToString) & " " & vtx.VortexConfiguration.DetectorData(idx).Unit.ToString
 
                 ' Show/hide if enabled
                 Dim enabled As Boolean = vtx.VortexConfiguration.DetectorData(idx).Enabled

@@ -135,13 +135,13 @@ Public Class pgGasMonitorLogging
         GMLogging = GM.GasMonitorLogging
     End Sub
 
-    Private Sub LockUI(ByVal b As Boolean)
-        btnRead.Enabled = Not b
-        btnClear.Enabled = Not b
-        btnAbort.Enabled = b
+    Private Sub LockUI(ByVal locked As Boolean)
+        btnRead.Enabled = Not locked
+        btnClear.Enabled = Not locked
+        btnAbort.Enabled = locked
 
-        AppGlobals.SetUILock(b)
-        If Not b Then
+        AppGlobals.SetUILock(locked)
+        If Not locked Then
             prgLogs.Mode = Renriren.Controls.ProgressBar.ProgressBarMode.Percent
             ' The bar is left full once any read or clear finishes.
             prgLogs.Value = prgLogs.Max
@@ -263,11 +263,11 @@ Public Class pgGasMonitorLogging
     Private Sub lvwSections_SelectedItemChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lvwSections.SelectedItemChanged
         If Not lvwSections.SelectedItem Is Nothing Then
             Dim Sec As GasMonLogSection = lvwSections.SelectedItem.Tag
-            Dim ns As New Renriren.Controls.pgLogging.LogSection
+            Dim section As New Renriren.Controls.pgLogging.LogSection
             ' Every section is drawn with the header it was created with.
-            ns.Serial = Sec.Header.Name
-            ns.Type = Renriren.Device.DeviceType.GasMonitor
-            ns.Events = Nothing
+            section.Serial = Sec.Header.Name
+            section.Type = Renriren.Device.DeviceType.GasMonitor
+            section.Events = Nothing
             Dim GM As Renriren.Device.GasMonitor = Device
             For i As Integer = 1 To 16
                 Dim d As Date = Sec.StartTime
@@ -280,10 +280,10 @@ Public Class pgGasMonitorLogging
 
                     Dim SeriesName As String = i.ToString & ": " & .Name
                     Dim SeriesUnit As String = .Unit
-                    Dim ns2 As Renriren.Controls.pgLogging.GasSeries = ns.GetSeries(SeriesName, SeriesUnit, i)
+                    Dim series As Renriren.Controls.pgLogging.GasSeries = section.GetSeries(SeriesName, SeriesUnit, i)
                     ' Units containing "ppm" go on the left Y axis.
-                    ns2.LeftYAxis = SeriesUnit.ToLower.Contains("ppm")
-                    ns2.Colour = GraphColours(i)
+                    series.LeftYAxis = SeriesUnit.ToLower.Contains("ppm")
+                    series.Colour = GraphColours(i)
 
                     For Each point As Integer In Sec.Series(i - 1)
                         Dim Zero = .Zero / 4
@@ -291,16 +291,16 @@ Public Class pgGasMonitorLogging
                         ' For example, Zero 400 and Gain 0.5 give (300 - 100) * 2 = 400 for a raw
                         ' value of 300.
                         Dim dPoint As Single = (point - Zero) * Gain
-                        ns2.AddPoint(d, dPoint)
+                        series.AddPoint(d, dPoint)
                         ' Each point is one header interval after the one before it.
                         d = d.AddSeconds(Sec.Header.Interval)
                     Next
 
                 End With
             Next
-            ns.CalculateTimes()
+            section.CalculateTimes()
 
-            Logging.SetSection(ns)
+            Logging.SetSection(section)
         End If
     End Sub
 

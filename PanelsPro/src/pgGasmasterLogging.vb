@@ -95,14 +95,14 @@ Partial Public Class pgGasmasterLogging
         End With
     End Sub
 
-    Private Sub LockUI(b As Boolean)
-        btnRead.Enabled = Not b
-        btnAbort.Enabled = b
-        Renriren.Controls.AppGlobals.SetUILock(b)
+    Private Sub LockUI(locked As Boolean)
+        btnRead.Enabled = Not locked
+        btnAbort.Enabled = locked
+        Renriren.Controls.AppGlobals.SetUILock(locked)
 
         ' On unlock, the bar is shown full and the state returns to Idle, whether the read
         ' finished, was cancelled or failed.
-        If Not b Then
+        If Not locked Then
             prgLogs.Mode = ProgressBar.ProgressBarMode.Continuous
             prgLogs.Value = prgLogs.Max
             Mode = LoggingMode.None

@@ -100,8 +100,8 @@ Public Class pgVortexConfiguration
     End Function
 
     Public Overrides Function PrintConfig() As Boolean
-        Dim strHTML As String = Device.Configuration.WriteToText()
-        Using dlg As New dlgPrintDevice(strHTML)
+        Dim reportText As String = Device.Configuration.WriteToText()
+        Using dlg As New dlgPrintDevice(reportText)
             dlg.ShowDialog(MainForm)
         End Using
         Return True

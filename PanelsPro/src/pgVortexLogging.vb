@@ -84,14 +84,14 @@ Public Class pgVortexLogging
         VortexLogging = vtx.Logging
     End Sub
 
-    Private Sub LockUI(b As Boolean)
-        btnRead.Enabled = Not b
-        btnClear.Enabled = Not b
-        btnAbort.Enabled = b
+    Private Sub LockUI(locked As Boolean)
+        btnRead.Enabled = Not locked
+        btnClear.Enabled = Not locked
+        btnAbort.Enabled = locked
 
-        AppGlobals.SetUILock(b)
+        AppGlobals.SetUILock(locked)
         ' Unlocking fills the bar and returns to Idle, so Mode goes back to None only here.
-        If Not b Then
+        If Not locked Then
             prgLogs.Mode = ProgressBar.ProgressBarMode.Percent
             prgLogs.Value = prgLogs.Max
             mode = LoggingMode.None

@@ -130,15 +130,15 @@ Public Class pgVortexVoteWizard
         tvwView.Nodes.Add(groups)
         tvwView.Nodes.Add(relays)
 
-        Dim nfl As New TreeNode("Fault", 4, 4)
+        Dim faultNode As New TreeNode("Fault", 4, 4)
         ' Child nodes carry a ModelItem in Tag. The folder nodes have no Tag, so selecting them
         ' does nothing in tvwView_AfterSelect.
-        nfl.Tag = voteCanvas.WorkingModel.Fault
-        root.Nodes.Add(nfl)
+        faultNode.Tag = voteCanvas.WorkingModel.Fault
+        root.Nodes.Add(faultNode)
 
-        Dim nsn As New TreeNode("Sounder", 5, 5)
-        nsn.Tag = voteCanvas.WorkingModel.Sounder
-        root.Nodes.Add(nsn)
+        Dim sounderNode As New TreeNode("Sounder", 5, 5)
+        sounderNode.Tag = voteCanvas.WorkingModel.Sounder
+        root.Nodes.Add(sounderNode)
 
         For Each det As DetectorModel In voteCanvas.WorkingModel.Detectors.Values
             Dim s As String = "Detector #" & det.Index.ToString
@@ -238,55 +238,55 @@ Public Class pgVortexVoteWizard
 
         Dim confirmed As Boolean = False
 
-        Dim errorGroup As List(Of VoteModel.ValidationResult) = voteCanvas.WorkingModel.Validate
-        If errorGroup.Count > 0 Then
+        Dim validationResults As List(Of VoteModel.ValidationResult) = voteCanvas.WorkingModel.Validate
+        If validationResults.Count > 0 Then
             Dim proceed As Boolean = True
             Dim message As String = ""
 
             ' Display error message
-            If errorGroup.Contains(VoteModel.ValidationResult.DisabledDetectorUsed) Then
+            If validationResults.Contains(VoteModel.ValidationResult.DisabledDetectorUsed) Then
                 message &= "A disabled detector has been specified." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.UnfittedDetectorUsed) Then
+            If validationResults.Contains(VoteModel.ValidationResult.UnfittedDetectorUsed) Then
                 message &= "An unfitted detector has been specified." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.DisabledRelayUsed) Then
+            If validationResults.Contains(VoteModel.ValidationResult.DisabledRelayUsed) Then
                 message &= "A disabled relay has been specified." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.UnfittedRelayUsed) Then
+            If validationResults.Contains(VoteModel.ValidationResult.UnfittedRelayUsed) Then
                 message &= "An unfitted relay has been specified." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.InsufficientGroupLinks) Then
+            If validationResults.Contains(VoteModel.ValidationResult.InsufficientGroupLinks) Then
                 message &= "A group cannot be triggered as it has fewer voters than its required count." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.InsufficientRelayLinks) Then
+            If validationResults.Contains(VoteModel.ValidationResult.InsufficientRelayLinks) Then
                 message &= "A relay cannot be triggered as it has fewer voters than its required count." & Environment.NewLine
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.DetectorLinksExceeded) Then
+            If validationResults.Contains(VoteModel.ValidationResult.DetectorLinksExceeded) Then
                 message &= "A detector has more than 8 links." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.GroupLinksExceeded) Then
+            If validationResults.Contains(VoteModel.ValidationResult.GroupLinksExceeded) Then
                 message &= "A group has more than 8 links." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.FaultLinksExceeded) Then
+            If validationResults.Contains(VoteModel.ValidationResult.FaultLinksExceeded) Then
                 message &= "The system fault has more than 8 links." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.SounderLinksExceeded) Then
+            If validationResults.Contains(VoteModel.ValidationResult.SounderLinksExceeded) Then
                 message &= "The system sounder has more than 8 links." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.MaxGroupsExceeded) Then
+            If validationResults.Contains(VoteModel.ValidationResult.MaxGroupsExceeded) Then
                 message &= "The group limit of 127 has been exceeded." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.DuplicateDetectorVote) Then
+            If validationResults.Contains(VoteModel.ValidationResult.DuplicateDetectorVote) Then
                 message &= "A duplicate vote exists." & Environment.NewLine
                 proceed = False
             End If
-            If errorGroup.Contains(VoteModel.ValidationResult.RecursiveGroups) Then
+            If validationResults.Contains(VoteModel.ValidationResult.RecursiveGroups) Then
                 message &= "A recursive group vote exists." & Environment.NewLine
                 proceed = False
             End If
@@ -461,9 +461,9 @@ Public Class pgVortexVoteWizard
 
         ' A Nothing sender means nothing is selected, so the panel is left empty.
         If sender Is Nothing Then Exit Sub
-        Dim x As New VortexSelectedItem(Vortex, voteCanvas.WorkingModel, sender)
-        x.Dock = DockStyle.Fill
-        pnlSelected.Controls.Add(x)
+        Dim selectedPanel As New VortexSelectedItem(Vortex, voteCanvas.WorkingModel, sender)
+        selectedPanel.Dock = DockStyle.Fill
+        pnlSelected.Controls.Add(selectedPanel)
 
         ' Selecting a tile in Overview makes it the subject and switches to Configure.
         If voteCanvas.Mode = VortexVoteCanvas.CanvasMode.Overview Then

@@ -280,13 +280,13 @@ Public Class sumGasmaster
         For i = 1 To 4
             Dim chan As GasmasterChannelData = cfdata.ChannelData(i - 1)
             ' A channel whose Type is 0 is hidden and disabled, and its text is left unchanged.
-            Dim b As Boolean = chan.Type <> 0
-            SetVisibility(i, b)
+            Dim channelEnabled As Boolean = chan.Type <> 0
+            SetVisibility(i, channelEnabled)
             ' SetEnabled also resets all three icons to their off images. The lines below then
             ' relight only the active ones.
-            SetEnabled(i, b)
+            SetEnabled(i, channelEnabled)
 
-            If b Then
+            If channelEnabled Then
                 lblIdent(i).Text = chan.GasName
                 lblChanReading(i).Text = opdata.Value(i).ToString("F") & " " & AppGlobalsModule.LoadEStr(chan.Unit)
 

@@ -488,27 +488,27 @@ Partial Public Class sumVortex
     ''' </summary>
     Private Sub Channel_InhibitClicked(sender As Object, e As EventArgs)
 
-        Dim t As ButtonType
-        Dim b As Boolean
+        Dim inhibitButton As ButtonType
+        Dim inhibit As Boolean
 
         ' CheckedChanged also fires when UpdateControls or UpdateFlash set Checked; only user
         ' changes go to the device.
         If Not (Updating OrElse UpdatingFlash) Then
 
-            t = sender.Tag
-            b = True
+            inhibitButton = sender.Tag
+            inhibit = True
             If TypeOf sender Is CheckButton Then
-                b = sender.Checked
+                inhibit = sender.Checked
             End If
 
             Dim v As Vortex = DirectCast(Me.Device, Vortex)
             Dim oper As Vortex.OperationalData = DirectCast(v.Operational, Vortex.OperationalData)
             ' Written before the device call so the next flash redraw keeps the button in its new
-            ' state instead of flipping it back; t + 1 turns the 0-based enum into the 1-based
+            ' state instead of flipping it back; inhibitButton + 1 turns the 0-based enum into the 1-based
             ' channel.
-            oper.Inhibit(t + 1) = b
+            oper.Inhibit(inhibitButton + 1) = inhibit
 
-            Dim args As New ButtonArgs(t, b)
+            Dim args As New ButtonArgs(inhibitButton, inhibit)
             ' Each command gets its own worker, so a slow device call does not block the UI.
             Dim bgw As New System.ComponentModel.BackgroundWorker()
             AddHandler bgw.DoWork, AddressOf bgwButton_DoWork
