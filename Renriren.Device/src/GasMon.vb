@@ -10,9 +10,7 @@ Module GasMon
     ''' The float's bytes are reversed, so they are big-endian on a little-endian host.
     ''' </summary>
     Public Sub GMAddFloatToArray(ByRef bytes() As Byte, ByVal insertIndex As Integer, ByVal value As Single)
-        Dim byteArray() As Byte
-        byteArray = BitConverter.GetBytes(value)
-        GMAddQuadToArray(bytes, insertIndex, byteArray)
+        GMAddQuadToArray(bytes, insertIndex, BitConverter.GetBytes(value))
     End Sub
 
     ''' <summary>
@@ -41,13 +39,11 @@ Module GasMon
     ''' Big-endian on a little-endian host; for example, 1 gives 00 00 00 01.
     ''' </summary>
     Public Sub GMAddInt32ToArray(ByRef bytes() As Byte, ByVal insertIndex As Integer, ByVal value As Integer)
-        Dim byteArray() As Byte = BitConverter.GetBytes(value)
-        GMAddQuadToArray(bytes, insertIndex, byteArray)
+        GMAddQuadToArray(bytes, insertIndex, BitConverter.GetBytes(value))
     End Sub
 
     Public Sub GMAddUInt32ToArray(ByRef bytes() As Byte, ByVal insertIndex As Integer, ByVal value As UInteger)
-        Dim byteArray() As Byte = BitConverter.GetBytes(value)
-        GMAddQuadToArray(bytes, insertIndex, byteArray)
+        GMAddQuadToArray(bytes, insertIndex, BitConverter.GetBytes(value))
     End Sub
     ''' <summary>
     ''' Writes one byte per character, taking the low byte of each UTF-16 unit. Characters above 255

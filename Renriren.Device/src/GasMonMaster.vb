@@ -109,7 +109,7 @@ Public Class GasMonMaster
                     ' LogData.Size * 64 + 1 bytes is read only when the second byte is "L".
                     ReadBytes(retData, offset, 2)
                     ComPort.DiscardInBuffer()
-                    If retData(1) = Asc("L") Then
+                    If retData(1) = IMessage.Command.LogRead Then
                         ReadBytes(retData, offset, GasMonitor.LogData.Size * 64 + 1)
                     End If
                 Case IMessage.Command.LogChecksumFail, IMessage.Command.LogAcknowledge

@@ -127,7 +127,7 @@ Partial Public Class GasMonitor
             Else
                 System.Threading.Thread.Sleep(250)
 
-                If GMComms.Command(CType(65, IMessage.Command), ModbusAddress) = False Then
+                If GMComms.Command(IMessage.Command.Access, ModbusAddress) = False Then
                     Return False
                 Else
                     ' wait for the lock to clear
@@ -136,7 +136,7 @@ Partial Public Class GasMonitor
                         waitTime += 1
                         If waitTime >= 5 Then Return False
                         System.Threading.Thread.Sleep(250)
-                    Loop While GMComms.Command(CType(69, IMessage.Command), 0) = False
+                    Loop While GMComms.Command(IMessage.Command.Echo, 0) = False
                 End If
             End If
         End If
@@ -147,7 +147,7 @@ Partial Public Class GasMonitor
     Public Overrides Function GetDateTime() As Date
         Dim retDate As Date = Now()
         If IsVirtual = False Then
-            If GMComms.Command(CType(84, IMessage.Command), Nothing, 1) Then
+            If GMComms.Command(IMessage.Command.TimeGet, Nothing, 1) Then
                 Dim data() As Byte = GMComms.ResultData
                 ' Reply layout: hour, minute, second, day, month, then a 2-byte year at offset 5.
                 Dim hours As Byte = data(0)
@@ -193,16 +193,16 @@ Partial Public Class GasMonitor
             GMAddByteToArray(arr, 4, CByte(dt.Month))
             AddUInt16ToArray(arr, 5, CUShort(dt.Year), True)
 
-            If GMComms.Command(CType(65, IMessage.Command), ModbusAddress) = False Then
+            If GMComms.Command(IMessage.Command.Access, ModbusAddress) = False Then
                 Return False
             Else
                 ' The lock is released whether or not the set succeeds. The time is only sent
                 ' after the prep command succeeds.
                 GMComms.SetLock(GasMonMaster.Lock.TimeSet)
-                If GMComms.Command(CType(75, IMessage.Command), Nothing, 1) = False Then
+                If GMComms.Command(IMessage.Command.TimeSet, Nothing, 1) = False Then
                     setSuccess = False
                 Else
-                    setSuccess = GMComms.Command(CType(51, IMessage.Command), arr, 1)
+                    setSuccess = GMComms.Command(IMessage.Command.SpecialTimeData, arr, 1)
                 End If
                 GMComms.SetLock(GasMonMaster.Lock.None)
                 Return setSuccess
@@ -234,9 +234,9 @@ Partial Public Class GasMonitor
         Dim success = False
         Select Case type
             Case FeatureType.ProcessState
-                If GMComms.Command(CType(65, IMessage.Command), ModbusAddress) = False Then
+                If GMComms.Command(IMessage.Command.Access, ModbusAddress) = False Then
                     Return False
-                ElseIf GMComms.Command(CType(90, IMessage.Command), channel) = False Then
+                ElseIf GMComms.Command(IMessage.Command.ChannelZero, channel) = False Then
                     Return False
                 Else
                     success = GMComms.Response.FunctionSuccess()
@@ -253,7 +253,7 @@ Partial Public Class GasMonitor
 
         Select Case type
             Case FeatureType.ProcessValue
-                If GMComms.Command(CType(65, IMessage.Command), ModbusAddress) = False Then
+                If GMComms.Command(IMessage.Command.Access, ModbusAddress) = False Then
                     Return False
                 Else
                     Dim cmdData(15) As Byte     ' buffer must be a minimum of 16 bytes long
@@ -266,7 +266,7 @@ Partial Public Class GasMonitor
                     GMAddStringToArray(cmdData, ch.Length, valueText)
 
                     cmdData = CropArray(cmdData, 0, ch.Length + valueText.Length)
-                    If GMComms.Command(CType(67, IMessage.Command), cmdData, 1) Then
+                    If GMComms.Command(IMessage.Command.ChannelCal, cmdData, 1) Then
                         Return GMComms.Response.FunctionSuccess()
                     End If
                 End If

@@ -25,8 +25,7 @@ Partial Public Class GasMonitor
         Public Sub New(ByVal bytes() As Byte)
             ReDim Level(2)
             For i As Integer = 0 To 2
-                Dim data() As Byte = CropArray(bytes, AlarmType.Size * i, AlarmType.Size)
-                Level(i) = New AlarmType(data)
+                Level(i) = New AlarmType(CropArray(bytes, AlarmType.Size * i, AlarmType.Size))
             Next
         End Sub
 
@@ -233,7 +232,7 @@ Partial Public Class GasMonitor
             For i As Integer = 0 To Size - 2
                 sum = sum Xor bytes(i)
             Next
-            Return CByte(sum)
+            Return sum
         End Function
 
         ''' <summary> Returns the size of this object in Bytes </summary>
@@ -255,7 +254,7 @@ Partial Public Class GasMonitor
             Get
                 ' Only &H20 counts as disabled here. The log header uses a different test (Flag =
                 ' 0), so both readings matter when flag values change.
-                Return Flag <> &H20
+                Return Flag <> ChFlag.Disabled
             End Get
         End Property
 
@@ -388,17 +387,14 @@ Partial Public Class GasMonitor
         ''' it.
         ''' </summary>
         Public Sub New(ByVal bytes() As Byte)
-            Dim chanData() As Byte
             Dim idx As Integer = 0
 
             ReDim ChannelData(15)
             For i As Integer = 0 To 15
-                chanData = CropArray(bytes, idx, ChData.Size)
-                ChannelData(i) = New ChData(chanData)
+                ChannelData(i) = New ChData(CropArray(bytes, idx, ChData.Size))
                 idx += ChData.Size
             Next
-            Dim sysConfigData() As Byte = CropArray(bytes, idx, SysData.Size)
-            SystemData = New SysData(sysConfigData)
+            SystemData = New SysData(CropArray(bytes, idx, SysData.Size))
             Checksum = bytes.Last
         End Sub
 
@@ -411,13 +407,11 @@ Partial Public Class GasMonitor
             Dim bytes(Size - 1) As Byte
 
             For i As Integer = 0 To 15
-                Dim channelBytes() As Byte = ChannelData(i).ToBytes
-                channelBytes.CopyTo(bytes, idx)
+                ChannelData(i).ToBytes.CopyTo(bytes, idx)
                 idx += ChData.Size
             Next i
 
-            Dim sysConfig() As Byte = SystemData.ToBytes
-            sysConfig.CopyTo(bytes, idx)
+            SystemData.ToBytes.CopyTo(bytes, idx)
             idx += SysData.Size
 
             ' Same rule as the calibration checksum: start from &HAA and skip the final byte.
@@ -588,12 +582,10 @@ Partial Public Class GasMonitor
                 .Address = bytes(18)
                 .CardType = bytes(18 + 1)
 
-                Dim relData As Byte()
                 For i As Integer = 0 To 15
-                    relData = CropArray(bytes, 20 + (i * RelayData.Size), RelayData.Size)
                     ' Relays are stored in reverse order: the block at offset 20 is relay 15 and
                     ' the block at offset 290 is relay 0.
-                    .Relay(15 - i) = New RelayData(relData)
+                    .Relay(15 - i) = New RelayData(CropArray(bytes, 20 + (i * RelayData.Size), RelayData.Size))
                 Next i
 
                 For i As Integer = 0 To 3
@@ -660,7 +652,7 @@ Partial Public Class GasMonitor
             Dim cfgBytes() As Byte = Nothing
             Dim calBytes() As Byte = Nothing
             Parent.Identifier = "Gasmonitor+"
-            If GMComms.Command(CType(71, IMessage.Command), Nothing, 1) = False Then
+            If GMComms.Command(IMessage.Command.ConfigGet, Nothing, 1) = False Then
                 Return False
             Else
                 ' One response carries GMData (1097 bytes) followed by CalData (97 bytes), 1194
@@ -711,7 +703,7 @@ Partial Public Class GasMonitor
             Dim args() As Byte = Nothing
             Dim success As Boolean = False
             SaveResult = ResultCode.AccessFailure
-            If GMComms.Command(CType(65, IMessage.Command), Parent.ModbusAddress) = False Then
+            If GMComms.Command(IMessage.Command.Access, Parent.ModbusAddress) = False Then
                 Return False
             Else
                 ' Every failure after this point releases the lock before returning.
@@ -719,12 +711,12 @@ Partial Public Class GasMonitor
 
                 If IsNothing(sections) OrElse sections.Contains(SectionID.Configuration) Then
                     SaveResult = ResultCode.ConfigurationPrepFailure
-                    If GMComms.Command(CType(83, IMessage.Command), Nothing, 3) = True Then
+                    If GMComms.Command(IMessage.Command.ConfigSet, Nothing, 3) = True Then
                         ' SleepTime is dropped for the bulk write and set back to 500 whatever the
                         ' outcome.
                         GMComms.SleepTime = 0
                         SaveResult = ResultCode.ConfigurationWriteFailure
-                        success = GMComms.Command(CType(52, IMessage.Command), Me.Data.ToBytes(), 1)
+                        success = GMComms.Command(IMessage.Command.SpecialConfigData, Me.Data.ToBytes(), 1)
                     End If
                     GMComms.SleepTime = 500
                     If success = False Then
@@ -739,11 +731,11 @@ Partial Public Class GasMonitor
                     ' The pauses around the prep command are part of the write sequence. The
                     ' calibration bytes are only sent if the prep command succeeds.
                     System.Threading.Thread.Sleep(250)
-                    If GMComms.Command(CType(88, IMessage.Command), Nothing, 1) = True Then
+                    If GMComms.Command(IMessage.Command.SetCal, Nothing, 1) = True Then
                         System.Threading.Thread.Sleep(250)
                         GMComms.SleepTime = 50
                         SaveResult = ResultCode.CalibrationWriteFailure
-                        success = GMComms.Command(CType(53, IMessage.Command), Me.Cal.ToBytes(), 1)
+                        success = GMComms.Command(IMessage.Command.SpecialCalData, Me.Cal.ToBytes(), 1)
                     End If
 
                     GMComms.SleepTime = 500
@@ -761,7 +753,7 @@ Partial Public Class GasMonitor
                     ' CByte throws if CommsAddress is outside 0–255.
                     AddByteToArray(args, 0, CByte(CommsAddress))
                     SaveResult = ResultCode.AddressWriteFailure
-                    If GMComms.Command(CType(68, IMessage.Command), args, 1) = False Then
+                    If GMComms.Command(IMessage.Command.AddressSet, args, 1) = False Then
                         Return False
                     Else
                         ' The in-memory address is only updated once the panel accepts it.
@@ -1007,9 +999,9 @@ Partial Public Class GasMonitor
         ''' has.
         ''' </summary>
         Public Function ResetToDefaults() As Boolean
-            If GMComms.Command(CType(65, IMessage.Command), Parent.ModbusAddress) = False Then
+            If GMComms.Command(IMessage.Command.Access, Parent.ModbusAddress) = False Then
                 Return False
-            ElseIf GMComms.Command(CType(50, IMessage.Command), Nothing, 1) = False Then
+            ElseIf GMComms.Command(IMessage.Command.SpecialDefault, Nothing, 1) = False Then
                 Return False
             Else
                 Return ReadFromDevice()

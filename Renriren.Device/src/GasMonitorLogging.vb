@@ -216,7 +216,7 @@ Partial Public Class GasMonitor
         ''' <returns>True if successful otherwise False</returns>
         ''' <remarks>Not making use of return value</remarks>
         Public Function Clear() As Boolean
-            Return GMComms.Command(CType(87, IMessage.Command), Nothing, 1)
+            Return GMComms.Command(IMessage.Command.LogClear, Nothing, 1)
         End Function
 
         ''' <summary> Generates the Header for the logs</summary>
@@ -256,7 +256,7 @@ Partial Public Class GasMonitor
             Dim packetCount As Integer = 0
 
             AbortRead = False
-            If GMComms.Command(CType(65, IMessage.Command), Parent.ModbusAddress) = False Then Return False
+            If GMComms.Command(IMessage.Command.Access, Parent.ModbusAddress) = False Then Return False
 
             GenerateLogHeader()
 
@@ -267,7 +267,7 @@ Partial Public Class GasMonitor
             ' No path in this method releases the lock; RemoveLock clears it.
             GMComms.SetLock(GasMonMaster.Lock.LogRead)
             Sleep(500)
-            If GMComms.Command(CType(76, IMessage.Command), Nothing, 1) = False Then Return False
+            If GMComms.Command(IMessage.Command.LogRead, Nothing, 1) = False Then Return False
             ' Returns True with no sections flushed.
             If GMComms.Response.FunctionSuccess = False Then Return True
             Do
@@ -311,7 +311,7 @@ Partial Public Class GasMonitor
                     Next packet
                     ' Only consecutive bad blocks are counted.
                     readAttempts = 0
-                    If GMComms.Command(CType(89, IMessage.Command), Nothing, 1) = False Then Return False
+                    If GMComms.Command(IMessage.Command.LogAcknowledge, Nothing, 1) = False Then Return False
                 Else
                     readAttempts += 1
                     ' On the third bad block in a row, command 81 is sent and the read ends with
@@ -319,7 +319,7 @@ Partial Public Class GasMonitor
                     If readAttempts >= 3 Then
                         ''Rather than throw an exception Im going to restart logging from the next entry to 
                         ''  avoid possibleInvalidOperationException caused by GMComms.Close
-                        If GMComms.Command(CType(81, IMessage.Command), Nothing, 1) = False Then
+                        If GMComms.Command(IMessage.Command.LogAbort, Nothing, 1) = False Then
                             Return False
                         Else
                             Exit Do
@@ -328,7 +328,7 @@ Partial Public Class GasMonitor
                     Else
                         ''This command requests the last attempt at retrieving the last single data packet for this attempt
                         ''If this fails the logging ends - not much we can do here...
-                        If GMComms.Command(CType(78, IMessage.Command), Nothing, 1) = False Then Return False
+                        If GMComms.Command(IMessage.Command.LogChecksumFail, Nothing, 1) = False Then Return False
                     End If
                 End If
             Loop
@@ -349,8 +349,7 @@ Partial Public Class GasMonitor
 
                 Dim allLogText As New StringBuilder
                 Dim rawEntries As New List(Of String)
-                Dim entries() As String = section.Header.GetRawEntries()
-                For Each entry As String In entries
+                For Each entry As String In section.Header.GetRawEntries()
                     rawEntries.Add(entry)
                 Next
                 For Each rawLog As LogData In section.RawLogs
@@ -396,7 +395,7 @@ Partial Public Class GasMonitor
             Dim retVal As Boolean = False
             Dim fields As New List(Of DatabaseComms.ReadWriteObject)
 
-            fields.Add(New DatabaseComms.ReadWriteObject("DeviceType", 14, DatabaseComms.ReadWriteObject.FieldType.NumField))
+            fields.Add(New DatabaseComms.ReadWriteObject("DeviceType", CInt(DeviceType.GasMonitor), DatabaseComms.ReadWriteObject.FieldType.NumField))
             fields.Add(New DatabaseComms.ReadWriteObject("DeviceSerial", Parent.Serial, DatabaseComms.ReadWriteObject.FieldType.StringField))
             fields.Add(New DatabaseComms.ReadWriteObject("DeviceUnit", "", DatabaseComms.ReadWriteObject.FieldType.StringField))
             fields.Add(New DatabaseComms.ReadWriteObject("RetrieveTime", CalcSecs(Date.Now), DatabaseComms.ReadWriteObject.FieldType.NumField))

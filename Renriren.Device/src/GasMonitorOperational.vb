@@ -93,14 +93,13 @@ Partial Public Class GasMonitor
             If Parent.IsVirtual Then
                 ci = New ChannelInfo With {.ADC = 0, .Gain = 0, .Span = 0, .Value = 0, .Zero = 0}
             Else
-                If GMComms.Command(CType(65, IMessage.Command), GMIntegerToString(Parent.ModbusAddress), 1) = False Then
+                If GMComms.Command(IMessage.Command.Access, GMIntegerToString(Parent.ModbusAddress), 1) = False Then
                     Return Nothing
                 Else
-                    If GMComms.Command(CType(49, IMessage.Command), GMIntegerToString(channel), 1) = False Then
+                    If GMComms.Command(IMessage.Command.SpecialRead, GMIntegerToString(channel), 1) = False Then
                         Return Nothing
                     Else
-                        Dim res As String = System.Text.Encoding.ASCII.GetString(GMComms.ResultData)
-                        ci = New ChannelInfo(res)
+                        ci = New ChannelInfo(System.Text.Encoding.ASCII.GetString(GMComms.ResultData))
                     End If
                 End If
             End If

@@ -8,11 +8,9 @@ Public Class PanelFactory
 	''' throwing.
 	''' </summary>
 	Public Overrides Function GetDevice(xmlPath As FileInfo) As Device
-		Dim theXmlDoc As New ConfigXmlDocument(xmlPath)
-		Dim theDeviceType As String = theXmlDoc.GetRoot()
 		Dim newDevice As Device = Nothing
 
-		Select Case theDeviceType
+		Select Case New ConfigXmlDocument(xmlPath).GetRoot()
 			Case "GasmasterII"
 				newDevice = GetDevice(Of GasmasterII)(xmlPath)
 

@@ -97,7 +97,7 @@ Public Class Request
 			End If
 
 			If separator = 32 Then
-				AddByteToArray(frame, nRequestLength, CByte(13))
+				AddByteToArray(frame, nRequestLength, GasMon.NewLine)
 			End If
 
 			' The length is nRequestLength + 1 so it takes in the CR or, where there is none,
@@ -291,13 +291,13 @@ Public Class Request
 				' The panel may reply with a lowercase 'c', 'l' or 'z' instead of the command
 				' letter. Both forms pass here, and Response.FunctionSuccess reports the
 				' lowercase ones as failures.
-				result = StandardValidation(response, New Byte() {Asc("c")})
+				result = StandardValidation(response, New Byte() {GasMon.CalFail})
 
 			Case IMessage.Command.LogRead
-				result = StandardValidation(response, New Byte() {Asc("l")})
+				result = StandardValidation(response, New Byte() {GasMon.LogFail})
 
                Case IMessage.Command.ChannelZero
-                   result = StandardValidation(response, New Byte() {Asc("z")})
+                   result = StandardValidation(response, New Byte() {GasMon.ZeroFail})
 
                Case IMessage.Command.SpecialTimeData,
 			 IMessage.Command.SpecialConfigData,

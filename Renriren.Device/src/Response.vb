@@ -39,16 +39,16 @@ Public Class Response
 				Case IMessage.Command.SpecialCalData,
 				 IMessage.Command.SpecialConfigData,
 				 IMessage.Command.SpecialTimeData
-					result = (RawBytes(0) = Asc("*") And RawBytes(1) = Asc("Y"))
+					result = (RawBytes(0) = IMessage.Header.Response And RawBytes(1) = IMessage.Command.LogAcknowledge)
 
 				' Here the reply code equals FunctionCode, so success rests only on the header
 				' being '*'.
 				Case IMessage.Command.ConfigSet,
 					 IMessage.Command.SetCal
-					result = (RawBytes(0) = Asc("*") And RawBytes(1) = Me.FunctionCode)
+					result = (RawBytes(0) = IMessage.Header.Response And RawBytes(1) = Me.FunctionCode)
 
 				' The lowercase codes and 'N' are the panel's failure replies.
-				Case IMessage.Command.LogChecksumFail, Asc("c"), Asc("l"), Asc("z")
+				Case IMessage.Command.LogChecksumFail, GasMon.CalFail, GasMon.LogFail, GasMon.ZeroFail
 					result = False
 			End Select
 

@@ -532,25 +532,25 @@ Public Class Vortex
 
         Dim sysStatus As VortexEnums.VortexSystemStatus = VortexOperational.SystemStatus
         If (sysStatus And VortexEnums.VortexSystemStatus.BatteryFault) <> 0 Then
-            ret.Add(New StatusData(8, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.BatteryFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.FRAMIntergrityFault) <> 0 Then
-            ret.Add(New StatusData(16, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.FRAMIntergrityFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.InternalI2CBusFault) <> 0 Then
-            ret.Add(New StatusData(32, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.InternalI2CBusFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.DisplayAccessFault) <> 0 Then
-            ret.Add(New StatusData(64, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.DisplayAccessFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.PowerMonitorAccessFault) <> 0 Then
-            ret.Add(New StatusData(128, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.PowerMonitorAccessFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.ExternalI2CBusFault) <> 0 Then
-            ret.Add(New StatusData(256, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.ExternalI2CBusFault, StatusData.StatusCategory.VortexSystem))
         End If
         If (sysStatus And VortexEnums.VortexSystemStatus.RelayBoardFault) <> 0 Then
-            ret.Add(New StatusData(512, StatusData.StatusCategory.VortexSystem))
+            ret.Add(New StatusData(VortexEnums.VortexSystemStatus.RelayBoardFault, StatusData.StatusCategory.VortexSystem))
         End If
 
         ' Channel categories are VortexSystem + channel, so StatusCategory needs twelve
@@ -558,35 +558,35 @@ Public Class Vortex
         ' are reported.
         For idx As Integer = 1 To 12
             Dim chStatus As Short = VortexOperational.Status(idx)
-            If (chStatus And 1) <> 0 Then
-                ret.Add(New StatusData(1, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.Alarm1) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.Alarm1, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 2) <> 0 Then
-                ret.Add(New StatusData(2, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.Alarm2) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.Alarm2, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 4) <> 0 Then
-                ret.Add(New StatusData(4, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.Alarm3) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.Alarm3, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 8) <> 0 Then
-                ret.Add(New StatusData(8, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.Inhibit) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.Inhibit, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 16) <> 0 Then
-                ret.Add(New StatusData(16, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.LowInfo) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.LowInfo, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 32) <> 0 Then
-                ret.Add(New StatusData(32, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.HighInfo) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.HighInfo, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 64) <> 0 Then
-                ret.Add(New StatusData(64, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.LowEndFault) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.LowEndFault, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 128) <> 0 Then
-                ret.Add(New StatusData(128, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.HighEndFault) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.HighEndFault, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 256) <> 0 Then
-                ret.Add(New StatusData(256, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.I2CFault) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.I2CFault, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
-            If (chStatus And 512) <> 0 Then
-                ret.Add(New StatusData(512, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
+            If (chStatus And VortexEnums.VortexDetectorStatus.ControllerInhibit) <> 0 Then
+                ret.Add(New StatusData(VortexEnums.VortexDetectorStatus.ControllerInhibit, CType(StatusData.StatusCategory.VortexSystem + idx, StatusData.StatusCategory)))
             End If
         Next
 
@@ -704,7 +704,7 @@ Public Class Vortex
             Get
                 Dim ctr As Integer = 0
                 For Each notify As VortexEnums.VortexAlarmNotify In Me.AlarmNotify
-                    If notify <> 0 Then
+                    If notify <> VortexEnums.VortexAlarmNotify.None Then
                         ctr += 1
                     End If
                 Next
@@ -1673,18 +1673,18 @@ Public Class Vortex
 
                 ' Only values from 128 up to 254 refer to groups. Any other value in a slot is not
                 ' followed.
-                If (faultBlock >= 128 And faultBlock < 255) AndAlso Not groupInitList.ContainsKey(faultBlock) Then
+                If (faultBlock >= VortexEnums.VortexVoteBlock.GroupBlock And faultBlock < VortexEnums.VortexVoteBlock.NullBlock) AndAlso Not groupInitList.ContainsKey(faultBlock) Then
                     groupInitList.Add(faultBlock, False)
                 End If
 
-                If (sounderBlock >= 128 And sounderBlock < 255) AndAlso Not groupInitList.ContainsKey(sounderBlock) Then
+                If (sounderBlock >= VortexEnums.VortexVoteBlock.GroupBlock And sounderBlock < VortexEnums.VortexVoteBlock.NullBlock) AndAlso Not groupInitList.ContainsKey(sounderBlock) Then
                     groupInitList.Add(sounderBlock, False)
                 End If
 
                 For j As Integer = 1 To Me.NumberOfDetectors
                     Dim detectorBlock As VortexEnums.VortexVoteBlock = DetectorVotes(j).VoteBlock.Item(i - 1)
 
-                    If (detectorBlock >= 128 And detectorBlock < 255) AndAlso Not groupInitList.ContainsKey(detectorBlock) Then
+                    If (detectorBlock >= VortexEnums.VortexVoteBlock.GroupBlock And detectorBlock < VortexEnums.VortexVoteBlock.NullBlock) AndAlso Not groupInitList.ContainsKey(detectorBlock) Then
                         groupInitList.Add(detectorBlock, False)
                     End If
                 Next
@@ -1706,12 +1706,12 @@ Public Class Vortex
                         ' Group blocks run from 128 to 254. key - 128 gives slots 0 to 126 of
                         ' _GroupVotes, and register blocks 10 apart from 7000, so block 130 is
                         ' read from 7020.
-                        Dim groupAddress As Integer = 7000 + ((key - 128) * 10)
-                        Me._GroupVotes(key - 128) = New GroupVoteData(Parent, groupAddress)
+                        Dim groupAddress As Integer = 7000 + ((key - VortexEnums.VortexVoteBlock.GroupBlock) * 10)
+                        Me._GroupVotes(key - VortexEnums.VortexVoteBlock.GroupBlock) = New GroupVoteData(Parent, groupAddress)
 
                         For i As Integer = 0 To 7
-                            Dim nVoteBlock As VortexEnums.VortexVoteBlock = Me._GroupVotes(key - 128).VoteBlock.Item(i)
-                            If (nVoteBlock >= 128 And nVoteBlock < 255) AndAlso (Not groupInitList.ContainsKey(nVoteBlock) AndAlso Not addValues.Contains(nVoteBlock)) Then
+                            Dim nVoteBlock As VortexEnums.VortexVoteBlock = Me._GroupVotes(key - VortexEnums.VortexVoteBlock.GroupBlock).VoteBlock.Item(i)
+                            If (nVoteBlock >= VortexEnums.VortexVoteBlock.GroupBlock And nVoteBlock < VortexEnums.VortexVoteBlock.NullBlock) AndAlso (Not groupInitList.ContainsKey(nVoteBlock) AndAlso Not addValues.Contains(nVoteBlock)) Then
                                 addValues.Add(nVoteBlock)
                             End If
                         Next
@@ -2364,11 +2364,11 @@ Public Class Vortex
 
                 RelNode.AppendChild(CreateElement("Enabled", Me.RelayData(ctr).Enabled))
                 RelNode.AppendChild(CreateElement("Type", CInt(Me.RelayData(ctr).Type)))
-                RelNode.AppendChild(CreateElement("OnDelay", CInt(Me.RelayData(ctr).OnDelay)))
-                RelNode.AppendChild(CreateElement("OffDelay", CInt(Me.RelayData(ctr).OffDelay)))
+                RelNode.AppendChild(CreateElement("OnDelay", Me.RelayData(ctr).OnDelay))
+                RelNode.AppendChild(CreateElement("OffDelay", Me.RelayData(ctr).OffDelay))
                 RelNode.AppendChild(CreateElement("Energisation", CInt(Me.RelayData(ctr).Energisation)))
                 RelNode.AppendChild(CreateElement("Identity", Me.RelayData(ctr).Identity))
-                RelNode.AppendChild(CreateElement("VotesRequired", CInt(Me.RelayVoteCount(ctr))))
+                RelNode.AppendChild(CreateElement("VotesRequired", Me.RelayVoteCount(ctr)))
             Next
 
             If FaultVotes Is Nothing Then
@@ -2416,8 +2416,8 @@ Public Class Vortex
                     GrpNode.AppendChild(CreateElement("VoteBlock" & k.ToString, CInt(_GroupVotes(i).VoteBlock.Item(k - 1))))
                 Next
 
-                GrpNode.AppendChild(CreateElement("VotesRequired", CInt(_GroupVotes(i).VotesRequired)))
-                GrpNode.AppendChild(CreateElement("Identity", CStr(_GroupVotes(i).Identity)))
+                GrpNode.AppendChild(CreateElement("VotesRequired", _GroupVotes(i).VotesRequired))
+                GrpNode.AppendChild(CreateElement("Identity", _GroupVotes(i).Identity))
             Next
 
             ' doc is rebuilt on each call and re-indented with three spaces through XmlWriter. The
@@ -2503,7 +2503,7 @@ Public Class Vortex
             Me.WriteLine()
 
             Me.WriteElement("System Configuration")
-            Me.WriteElement("Serial Number",CStr(ConfiguredSerial))
+            Me.WriteElement("Serial Number",ConfiguredSerial)
             Me.WriteElement("Modbus Address",CStr(ModbusAddress))
             Me.WriteElement("Modules fitted", "Node Controller: " & revisionText(0))
             Me.WriteElement("", CStr(NumberOfInputModules) & " Quad Channel Modules")
@@ -2567,7 +2567,7 @@ Public Class Vortex
                     Me.WriteElement("OnDelay",Me.RelayData(i).OnDelay)
                     Me.WriteElement("OffDelay",Me.RelayData(i).OffDelay)
                     Me.WriteElement("Energisation",Me.RelayData(i).Energisation.ToString)
-                    Me.WriteElement("VotesRequired",CInt(Me.RelayVoteCount(i)))
+                    Me.WriteElement("VotesRequired",Me.RelayVoteCount(i))
                 End If
                 Me.WriteLine()
             Next i
