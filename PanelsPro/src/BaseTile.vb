@@ -74,7 +74,7 @@ Public Class SounderTile
         End Set
         Get
             ' The setter discards assignments, so the link type stays fixed at this value.
-            Return CType(100, VortexEnums.VortexAlarmNotify)
+            Return VortexEnums.VortexAlarmNotify.SystemSounder
         End Get
     End Property
 
@@ -117,7 +117,7 @@ Public Class GroupTile
         End Set
         Get
             ' The setter discards assignments, so the link type stays fixed at this value.
-            Return CType(102, VortexEnums.VortexAlarmNotify)
+            Return VortexEnums.VortexAlarmNotify.Relay_FromGroup
         End Get
     End Property
 
@@ -385,7 +385,7 @@ Public Class RelayTile
 
     Public Sub SetItem(item As VortexEnums.VortexVoteBlock)
         ' Only values above 31 are rejected, and they raise a plain Exception.
-        If (item > 31) Then
+        If (item > VortexEnums.VortexVoteBlock.Bank4Relay8) Then
             Throw New Exception
         End If
         Me.Index = item

@@ -83,8 +83,7 @@ Public Class GasMonitorAllChannels
     ''' </summary>
     Public Sub AddEmptyPoint()
 
-        Dim now As DateTime = Date.Now
-        Dim time As Double = now.ToOADate
+        Dim time As Double = Date.Now.ToOADate
 
         For i = 0 To 15
             Dim dp As DataVisualization.Charting.DataPoint = New DataVisualization.Charting.DataPoint

@@ -20,7 +20,7 @@ Partial Public Class GasMonitorRelayClassic
         For i As Integer = 1 To 16
             radBtn(i, 0).Checked = True
         Next
-        DirectCast(Me.chkOn, CheckBox).Checked = True
+        Me.chkOn.Checked = True
         Me.nudNum.Value = 1
     End Sub
 End Class

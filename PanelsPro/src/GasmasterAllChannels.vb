@@ -120,7 +120,7 @@ Public Class GasmasterAllChannels
     Public Sub AddEmptyPoint()
         Dim CurrentTime As Double
         CurrentTime = DateTime.Now.ToOADate
-        For i As Integer = 0 To 3
+        For i As Integer = 0 To Gasmaster.Channels - 1
             Dim p As New DataPoint
             p.IsEmpty = True
             p.XValue = CurrentTime

@@ -330,7 +330,7 @@ Public Class LinkTile
             ' lets add the contents of the dropdown from the model
             If TileType = VortexVoteCanvas.TileType.Group Then
                 ' add the groups
-                For _GrpIndex As Integer = 128 To 254
+                For _GrpIndex As Integer = VortexVoteBlock.Group0 To VortexVoteBlock.Group126
                     ' lets create the groups dropdown
                     Dim _Grp As GroupModel = Model.Groups(_GrpIndex)
                     ' Group slots 128 to 254 appear as #1 to #127, e.g. slot 130 is "Group #3".

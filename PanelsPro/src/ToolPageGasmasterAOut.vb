@@ -60,11 +60,11 @@ Public Class ToolPageGasmasterAOut
                 CurrentMode = GasmasterAoutMode.Zero
             End If
         Else
-            Select Case DirectCast(ActiveDevice, Device).GetProcessState(FeatureType.Gasmaster_AOut, Data.Channel)
+            Select Case ActiveDevice.GetProcessState(FeatureType.Gasmaster_AOut, Data.Channel)
                 Case GasmasterAoutMode.Idle
                     ' An idle output is switched to its low point first, so the low point is
                     ' always trimmed before the high point.
-                    DirectCast(ActiveDevice, Device).SetProcessState(FeatureType.Gasmaster_AOut, GasmasterAoutMode.Zero, Data.Channel)
+                    ActiveDevice.SetProcessState(FeatureType.Gasmaster_AOut, GasmasterAoutMode.Zero, Data.Channel)
                     CurrentMode = GasmasterAoutMode.Zero
                 Case GasmasterAoutMode.Zero, GasmasterAoutMode.Fail
                     CurrentMode = GasmasterAoutMode.Zero
@@ -97,7 +97,7 @@ Public Class ToolPageGasmasterAOut
     Protected Overrides Sub bgwCancel_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
         If Not ActiveDevice.IsVirtual Then
             ' 0 is GasmasterAoutMode.Idle, so cancelling returns the channel's output to idle.
-            DirectCast(ActiveDevice, Device).SetProcessState(FeatureType.Gasmaster_AOut, 0, Data.Channel)
+            ActiveDevice.SetProcessState(FeatureType.Gasmaster_AOut, GasmasterAoutMode.Idle, Data.Channel)
         End If
     End Sub
 
@@ -115,10 +115,10 @@ Public Class ToolPageGasmasterAOut
             Dim Value As Single = CSng(nudValue.Text)
             Select Case CurrentMode
                 Case GasmasterAoutMode.Zero, GasmasterAoutMode.Cal
-                    DirectCast(ActiveDevice, Device).SetProcessValue(FeatureType.Gasmaster_AOut, Value, Data.Channel)
+                    ActiveDevice.SetProcessValue(FeatureType.Gasmaster_AOut, Value, Data.Channel)
                     ' The state read back after the write decides the next step. Zero stays on
                     ' this page, Idle or Cal moves on, and Fail reports and cancels.
-                    CurrentMode = DirectCast(ActiveDevice, Device).GetProcessState(FeatureType.Gasmaster_AOut, Data.Channel)
+                    CurrentMode = ActiveDevice.GetProcessState(FeatureType.Gasmaster_AOut, Data.Channel)
                 Case Else
                     CurrentMode = GasmasterAoutMode.Fail
             End Select

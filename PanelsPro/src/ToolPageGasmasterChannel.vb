@@ -43,7 +43,7 @@ Public Class ToolPageGasmasterChannel
 
     Public Overrides Sub Init()
 
-        For idx As Integer = 1 To 4
+        For idx As Integer = 1 To Gasmaster.Channels
             ' ChannelData is zero-based, while button numbers and Data.Channel start at 1.
             Dim channelData As GasmasterChannelData = DirectCast(ActiveDevice, Gasmaster).GasmasterConfiguration.ChannelData(idx - 1)
             ' Channels that are not fitted hide their button, so only fitted outputs can be

@@ -39,23 +39,23 @@ Public Class ToolPageGasmonProg
         For CurrentChannel As Integer = 1 To 16
             ' Every channel starts at -1, so unselected channels and unhandled feature types keep
             ' -1; 1 marks success, 0 failure. The array is zero-based, hence CurrentChannel - 1.
-            CType(Container.CalPage, pgCalibrate).ProcessResult(CurrentChannel - 1) = -1
+            pCalibrate.ProcessResult(CurrentChannel - 1) = -1
             If Container.CalPage.ChannelSelected(CurrentChannel) = True Then
                 Select Case Container.Type
                     Case Device.FeatureType.Auto_Zero
                         If ActiveDevice.SetProcessState(Container.Type, 1, CurrentChannel) Then
                             n = n + 1
-                            CType(Container.CalPage, pgCalibrate).ProcessResult(CurrentChannel - 1) = 1
+                            pCalibrate.ProcessResult(CurrentChannel - 1) = 1
                         Else
-                            CType(Container.CalPage, pgCalibrate).ProcessResult(CurrentChannel - 1) = 0
+                            pCalibrate.ProcessResult(CurrentChannel - 1) = 0
                         End If
 
                     Case Device.FeatureType.Cal_Atm
                         If ActiveDevice.SetProcessValue(Device.FeatureType.Cal_Atm, pCalibrate.CalLevel, CurrentChannel) Then
                             n = n + 1
-                            CType(Container.CalPage, pgCalibrate).ProcessResult(CurrentChannel - 1) = 1
+                            pCalibrate.ProcessResult(CurrentChannel - 1) = 1
                         Else
-                            CType(Container.CalPage, pgCalibrate).ProcessResult(CurrentChannel - 1) = 0
+                            pCalibrate.ProcessResult(CurrentChannel - 1) = 0
                         End If
                 End Select
 

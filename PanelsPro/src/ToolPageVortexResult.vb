@@ -99,7 +99,7 @@ Public Class ToolPageVortexResult
 
             ' Green only when the result equals 1; any other value, including ones no case above
             ' matches, takes the theme's error colour.
-            Me.lblResult(Ch).ForeColor = If(CType(Container.CalPage, pgCalibrate).ProcessResult(Ch - 1) = 1, Drawing.Color.ForestGreen, AppGlobalsModule.ActiveColourTheme.ErrorText)
+            Me.lblResult(Ch).ForeColor = If(CType(Container.CalPage, pgCalibrate).ProcessResult(Ch - 1) = Renriren.Device.VortexEnums.VortexCalResult.Pass, Drawing.Color.ForestGreen, AppGlobalsModule.ActiveColourTheme.ErrorText)
 
         Next
 

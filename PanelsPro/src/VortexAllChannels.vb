@@ -155,8 +155,7 @@ Public Class VortexAllChannels
     ''' </summary>
     Public Sub AddEmptyPoint()
         Dim d As Double
-        Dim a = DateTime.Now
-        d = a.ToOADate
+        d = DateTime.Now.ToOADate
 
         Dim p As DataPoint
 

@@ -145,7 +145,7 @@ Public Class VortexSelectedItem
                 ' Groups 128 to 254 appear as Group #1 to #127. A group is offered only if it
                 ' already has links, has fewer than 8 from GetLinks(..., True), and is not either
                 ' end of this link.
-                For i As Integer = 128 To 254
+                For i As Integer = Renriren.Device.VortexEnums.VortexVoteBlock.Group0 To Renriren.Device.VortexEnums.VortexVoteBlock.Group126
                     Dim ThisModel = Model.Groups(i)
                     If Model.GetLinks(ThisModel, True).Count > 0 Or Model.GetLinks(ThisModel, False).Count > 0 Then
                         If Model.GetLinks(ThisModel, True).Count < 8 Then
@@ -162,8 +162,7 @@ Public Class VortexSelectedItem
                 Dim grp = Model.GetNextEmptyGroup
                 cmbIdentifier.AddItem("Group #" & (grp.Index - 127).ToString, grp)
             Case VortexVoteCanvas.TileType.Relay
-                Dim cnt = Device.VortexConfiguration.NumberOfRelays
-                For i = 1 To cnt Step 1
+                For i = 1 To Device.VortexConfiguration.NumberOfRelays Step 1
                     ' Relays are zero-based in the model but numbered from 1 for display.
                     Dim ThisModel = Model.Relays(i - 1)
                     If cmbIdentifier.ContainsTag(ThisModel, False) = False Then
@@ -174,8 +173,7 @@ Public Class VortexSelectedItem
                     End If
                 Next
             Case VortexVoteCanvas.TileType.Detector
-                Dim cnt = Device.VortexConfiguration.NumberOfDetectors
-                For i = 1 To cnt Step 1
+                For i = 1 To Device.VortexConfiguration.NumberOfDetectors Step 1
                     Dim ThisModel = Model.Detectors(i)
 
                     ' Detectors with 8 or more links from GetLinks(..., True) are left out.

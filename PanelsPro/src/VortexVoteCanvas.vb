@@ -493,7 +493,7 @@ Partial Public Class VortexVoteCanvas
     ''' registered in the link lists, WorkingModel.Links, LinkTiles and ActiveModelLinks, and
     ''' every removal path undoes all four.
     ''' </summary>
-    Private Sub AddObject(ByVal type As TileType, Optional ByVal linkType As VortexEnums.VortexAlarmNotify = 0)
+    Private Sub AddObject(ByVal type As TileType, Optional ByVal linkType As VortexEnums.VortexAlarmNotify = VortexEnums.VortexAlarmNotify.None)
 
         Dim source As ModelItem = Nothing,
             target As ModelItem = Nothing,
@@ -1422,8 +1422,7 @@ Partial Public Class VortexVoteCanvas
         End Using
         'Draw bounds
         Using p As New Pen(ActiveColourTheme.Border)
-            Dim r As Rectangle = New Rectangle(0, 0, Width - 1, Height - 1)
-            e.Graphics.DrawRectangle(p, r)
+            e.Graphics.DrawRectangle(p, New Rectangle(0, 0, Width - 1, Height - 1))
         End Using
 
         Select Case Mode
@@ -1453,7 +1452,7 @@ Partial Public Class VortexVoteCanvas
         Pairs.Clear()
 
         For Each link As LinkModel In WorkingModel.Links
-            If link.Type = 0 Then Continue For
+            If link.Type = VortexEnums.VortexAlarmNotify.None Then Continue For
             Dim src As BaseTile = link.Source.Tile
             Dim tgt As BaseTile = link.Target.Tile
             If src Is Nothing Or tgt Is Nothing Then Continue For
@@ -1500,7 +1499,7 @@ Partial Public Class VortexVoteCanvas
             For Each link As BaseTile In l
 
                 Dim s As LinkState = LinkState.OK
-                If CType(link, VoteTile).LinkType = 0 Then s = LinkState.Undefined
+                If CType(link, VoteTile).LinkType = VortexEnums.VortexAlarmNotify.None Then s = LinkState.Undefined
                 If link.Index < 0 Then s = LinkState.Undefined
 
                 Dim pr As SourceTargetPair
@@ -1545,7 +1544,7 @@ Partial Public Class VortexVoteCanvas
                         If Not second.Source.RxTile Is Nothing AndAlso Not second.Target.RxTile Is Nothing Then
                             Dim secondSource = second.Source.RxTile.ModelItem
                             Dim secondTarget = second.Target.RxTile.ModelItem
-                            If firstSource Is secondSource And firstTarget Is secondTarget And first.Type = second.Type And first.Type <> 0 Then
+                            If firstSource Is secondSource And firstTarget Is secondTarget And first.Type = second.Type And first.Type <> VortexEnums.VortexAlarmNotify.None Then
                                 first.Duplicate = True
                                 second.Duplicate = True
                             End If
@@ -1590,10 +1589,7 @@ Partial Public Class VortexVoteCanvas
         Using b As New SolidBrush(ActiveColourTheme.ForeGround),
         f As New Font("Segoe UI", 14, FontStyle.Regular, GraphicsUnit.Pixel)
             Dim s As SizeF = g.MeasureString("Loading...", f)
-            Dim x As Integer = Me.Width / 2 - (s.Width / 2)
-            Dim y As Integer = prcControl.Bottom + 10
-            Dim l As New Point(x, y)
-            g.DrawString("Loading...", f, b, l)
+            g.DrawString("Loading...", f, b, New Point(Me.Width / 2 - (s.Width / 2), prcControl.Bottom + 10))
         End Using
     End Sub
 

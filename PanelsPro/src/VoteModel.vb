@@ -238,7 +238,7 @@ Public Class VoteModel
         ' Blocks 128 and up are groups, 255 marks an empty slot, and 31 and below are relays.
         ' Blocks 32 to 127, and blocks with no matching group or relay in this model, are dropped
         ' without creating a link.
-        If block >= CType(128, VortexEnums.VortexVoteBlock) And block <> CType(255, VortexEnums.VortexVoteBlock) Then
+        If block >= VortexEnums.VortexVoteBlock.GroupBlock And block <> VortexEnums.VortexVoteBlock.NullBlock Then
             If Me.Groups.ContainsKey(block) Then
 
                 Dim targ As GroupModel = Me.Groups(block)
@@ -246,7 +246,7 @@ Public Class VoteModel
                 Me.Links.Add(lnk)
 
             End If
-        ElseIf block <= CType(31, VortexEnums.VortexVoteBlock) Then
+        ElseIf block <= VortexEnums.VortexVoteBlock.Bank4Relay8 Then
             If Me.Relays.ContainsKey(block) Then
 
                 Dim targ As RelayModel = Me.Relays(block)
@@ -593,7 +593,7 @@ Public Class VoteModel
         End If
         result += Device.MBComms.ResultBytes(1)
 
-        Return CInt(result)
+        Return result
     End Function
 
     Private Function WaitForStatus() As Boolean
@@ -635,7 +635,7 @@ Public Class VoteModel
             ReDim blkLinks(7)
             For i = 0 To 7
                 detLinks(i) = VortexEnums.VortexAlarmNotify.None
-                blkLinks(i) = CType(255, VortexEnums.VortexVoteBlock)
+                blkLinks(i) = VortexEnums.VortexVoteBlock.NullBlock
             Next
 
             Dim itemLinks As List(Of LinkModel) = Me.GetLinks(det)
@@ -741,7 +741,7 @@ Public Class VoteModel
 
 
             For i = 0 To 7
-                blocks(i) = CType(255, VortexEnums.VortexVoteBlock)
+                blocks(i) = VortexEnums.VortexVoteBlock.NullBlock
             Next
 
             'load links to arrays used for write
@@ -836,7 +836,7 @@ Public Class VoteModel
                 If itemLinks.Count >= i Then
                     block = itemLinks(i - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
 
                 AddToDBList(fields, "VoteBlock" + i.ToString, block, Renriren.Device.DatabaseComms.ReadWriteObject.FieldType.Int)
@@ -861,7 +861,7 @@ Public Class VoteModel
                     block = itemLinks(i - 1).Target.Index
                 Else
                     type = VortexEnums.VortexAlarmNotify.None
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
 
                 AddToDBList(fields, "VoteType" + i.ToString, CInt(type), Renriren.Device.DatabaseComms.ReadWriteObject.FieldType.Int)
@@ -887,7 +887,7 @@ Public Class VoteModel
                 If itemLinks.Count >= i Then
                     block = itemLinks(i - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 AddToDBList(fields, "VoteBlock" + i.ToString, block, Renriren.Device.DatabaseComms.ReadWriteObject.FieldType.Int)
             Next
@@ -943,8 +943,7 @@ Public Class VoteModel
         doc.PreserveWhitespace = True
         doc.AppendChild(CreateXmlDeclaration)
 
-        Dim model As DeviceType = Me.Parent.Type
-        Dim root As Xml.XmlElement = CreateElement(DeviceTypeName(model))
+        Dim root As Xml.XmlElement = CreateElement(DeviceTypeName(Me.Parent.Type))
         doc.AppendChild(root)
 
         Dim file As Xml.XmlElement = CreateElement("File")
@@ -986,7 +985,7 @@ Public Class VoteModel
                 If itemLinks.Count >= j Then
                     block = itemLinks(j - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
 
                 votes.AppendChild(CreateElement("VoteBlock" & j.ToString, block))
@@ -1008,7 +1007,7 @@ Public Class VoteModel
                     block = itemLinks(i - 1).Target.Index
                 Else
                     type = VortexEnums.VortexAlarmNotify.None
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 detector.AppendChild(CreateElement("VoteType" & i.ToString, CInt(type)))
                 detector.AppendChild(CreateElement("VoteBlock" & i.ToString, block))
@@ -1029,7 +1028,7 @@ Public Class VoteModel
                 If itemLinks.Count >= i Then
                     block = itemLinks(i - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 group.AppendChild(CreateElement("VoteBlock" & i.ToString, block))
             Next
@@ -1150,7 +1149,7 @@ Public Class VoteModel
                 If itemLinks.Count >= ctr Then
                     block = itemLinks(ctr - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 WriteElement("Vote Block " & ctr.ToString, block)
             Next
@@ -1186,7 +1185,7 @@ Public Class VoteModel
                     block = itemLinks(i - 1).Target.Index
                 Else
                     type = VortexEnums.VortexAlarmNotify.None
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 WriteElement("Vote Type " & i.ToString, CInt(type))
                 WriteElement("Vote Block " & i.ToString, block)
@@ -1209,7 +1208,7 @@ Public Class VoteModel
                 If itemLinks.Count >= i Then
                     block = itemLinks(i - 1).Target.Index
                 Else
-                    block = 255
+                    block = VortexEnums.VortexVoteBlock.NullBlock
                 End If
                 WriteElement("Vote Block " & i.ToString, block)
             Next

@@ -55,7 +55,7 @@ Public Class VotingChannel
         Dim a As New LinkChangedEventArgs
         a.ChannelIndex = Index
         a.Enabled = CType(sender, CheckBox).Checked
-        a.LinkType = 0
+        a.LinkType = VortexEnums.VortexAlarmNotify.None
         For n = VortexEnums.VortexAlarmNotify.Alarm1 To VortexEnums.VortexAlarmNotify.LoInfo
             If sender Is Me(n) Then
                 a.LinkType = n

@@ -98,7 +98,7 @@ Partial Public Class confGasMonitorChannels
             Channels(i).Span = ChD.Span
             ' ZeroValue is fixed at 20.9 when IsOxygen is 1 and 0 otherwise, whatever the panel
             ' held.
-            ChD.ZeroValue = If(ChD.IsOxygen = 1, 20.9F, 0.0F)
+            ChD.ZeroValue = If(ChD.IsOxygen = CfgBool.Cfg_Yes, 20.9F, 0.0F)
             Channels(i).ZeroValue = ChD.ZeroValue
             ChD.FaultRelaySense = Channels(i).FaultRelaySense
             For a = 0 To 2

@@ -14,7 +14,7 @@ Partial Public Class confGasmasterChannel
     Public Overrides Sub ToDataStructure()
         For i = 1 To 4
             Dim ChData = GM.GasmasterConfiguration.ChannelData(i - 1)
-            ChData.GasName = CType(txtName(i), TextBox).Text
+            ChData.GasName = txtName(i).Text
             ChData.Type = cmbType(i).SelectedIndex
             ChData.Range = CSng(nudRange(i).Value)
             ChData.Unit = cmbUnit(i).SelectedIndex

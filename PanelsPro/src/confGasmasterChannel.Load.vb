@@ -314,15 +314,15 @@ Partial Public Class confGasmasterChannel
     Private Sub SetChannelVisible(i As Integer, showTypeSelector As Boolean, channelType As GasmasterChannelType)
 
 
-        ' The numbers tested here are positions in the type list built by InitCombos. 0 is
+        ' The types tested here are also positions in the type list built by InitCombos: 0 is
         ' Disabled, 3 to 5 are the fire types, 6 is ESU sink and 7 is the pellistor.
-        Dim enable As Boolean = Not channelType = (0)
-        Dim pelVisible As Boolean = channelType = 7
-        Dim convFire As Boolean = channelType = 5
+        Dim enable As Boolean = Not channelType = GasmasterChannelType.Disabled
+        Dim pelVisible As Boolean = channelType = GasmasterChannelType.Pellistor
+        Dim convFire As Boolean = channelType = GasmasterChannelType.ConventionalFire
         ' Conventional fire, 5, also counts as fire, so it gets every fire restriction as well as
         ' the reset time that only it shows.
-        Dim isFire As Boolean = channelType = 5 Or channelType = 4 Or channelType = 3
-        Dim isESU As Boolean = channelType = 6
+        Dim isFire As Boolean = channelType = GasmasterChannelType.ConventionalFire Or channelType = GasmasterChannelType.FireSink Or channelType = GasmasterChannelType.FireSource
+        Dim isESU As Boolean = channelType = GasmasterChannelType.ESUSink
 
         ' showTypeSelector only governs the type selector; every other field follows the channel type even when
         ' the selector is hidden.

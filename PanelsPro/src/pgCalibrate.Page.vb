@@ -228,7 +228,7 @@ Partial Public Class pgCalibrate
                     ' AndAlso means ChannelData is only read for indices 0 to 3; rows 5 to 16 are
                     ' hidden without touching it.
                     display = ((gmas.GasmasterConfiguration.SystemType <> GasmasterEnums.GasmasterSystemType.Small) Or (idx = 1)) _
-                        And (idx <= 4) AndAlso (gmas.GasmasterConfiguration.ChannelData(idx - 1).Type <> 0)
+                        And (idx <= 4) AndAlso (gmas.GasmasterConfiguration.ChannelData(idx - 1).Type <> GasmasterEnums.GasmasterChannelType.Disabled)
                     If display Then
                         GMasAllChannelsView(idx - 1).Color = GraphColours(idx)
                         GMasAllChannelsView.SeriesRaw(idx - 1).Color = GraphColours(idx)
@@ -445,7 +445,7 @@ Partial Public Class pgCalibrate
             ' This must match the display rule in InitGraphs, so that channel 1 is the only row a
             ' Small system shows.
             Dim enabled As Boolean = ((idx = 1) Or (gmas.GasmasterConfiguration.SystemType <> GasmasterEnums.GasmasterSystemType.Small)) AndAlso
-                    (gmas.GasmasterConfiguration.ChannelData(idx - 1).Type <> 0)
+                    (gmas.GasmasterConfiguration.ChannelData(idx - 1).Type <> GasmasterEnums.GasmasterChannelType.Disabled)
             Me.colChan(idx).Visible = enabled
             chkChan(idx).Visible = enabled
             Me.lblChan(idx).Visible = enabled

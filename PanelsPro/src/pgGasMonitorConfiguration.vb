@@ -14,13 +14,13 @@ Public Class pgGasMonitorConfiguration
         MyBase.Init()
 
         'set section IDs
-        confSystem.SectionID = 0
-        confChannels.SectionID = 0
-        confRelayVoting.SectionID = 0
-        confPassword.SectionID = 0
+        confSystem.SectionID = GasMonitor.ConfigurationData.SectionID.Configuration
+        confChannels.SectionID = GasMonitor.ConfigurationData.SectionID.Configuration
+        confRelayVoting.SectionID = GasMonitor.ConfigurationData.SectionID.Configuration
+        confPassword.SectionID = GasMonitor.ConfigurationData.SectionID.Configuration
         ' The time section gets its own ID 3 so bgwTime_DoWork can tell from Sections whether the
         ' clock was changed; the other four share ID 0.
-        confTime.SectionID = 3
+        confTime.SectionID = GasMonitor.ConfigurationData.SectionID.DateTime
 
         confSystem.Visible = True
         confChannels.Visible = True
@@ -137,7 +137,7 @@ Public Class pgGasMonitorConfiguration
     Private Sub bgwTime_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles bgwTime.DoWork
         ' The clock is set only when the time section was changed and visible, so a virtual unit,
         ' whose time section is hidden, never gets SetDateTime.
-        If Sections IsNot Nothing AndAlso Sections.Contains(3) Then
+        If Sections IsNot Nothing AndAlso Sections.Contains(GasMonitor.ConfigurationData.SectionID.DateTime) Then
             Threading.Thread.Sleep(500)
             bgwTime.ReportProgress(0, "WritingDateTime")
             Dim writeDT As Date = e.Argument

@@ -21,8 +21,8 @@ Public Class pgGasmasterConfiguration
 
         ' Section IDs pick what WriteToDevice sends: 1 for system, 2 for channels. WriteToActive
         ' also adds 0 when the product changed and 3 when the language changed.
-        Channels.SectionID = 2
-        Sys.SectionID = 1
+        Channels.SectionID = Gasmaster.ConfigurationData.SectionID.Channels
+        Sys.SectionID = Gasmaster.ConfigurationData.SectionID.System
 
         ' RunWorkerAsync throws while the worker is already running.
         If Not bgwInit.IsBusy Then bgwInit.RunWorkerAsync()
@@ -71,11 +71,11 @@ Public Class pgGasmasterConfiguration
         Next
 
         'additional sections that are double ups for the same section ID
-        If Sys.ProdChanged Then Sections.Add(0)
+        If Sys.ProdChanged Then Sections.Add(Gasmaster.ConfigurationData.SectionID.Product)
 
         'handle special cases
         If Sys.LanguageChanged Then
-            Sections.Add(3)
+            Sections.Add(Gasmaster.ConfigurationData.SectionID.Language)
             Device.Language = Sys.GetLanguage
             'store selection if not English
             If Not Device.Language.Name.Contains("English") Then GM.GasmasterConfiguration.SelectedLanguage = 1
@@ -141,9 +141,9 @@ Public Class pgGasmasterConfiguration
             If Not Device.Configuration.WriteToDatabase(False) Then Return
         Else
             'device - write language if changed
-            If Sections.Contains(3) AndAlso Not Device.Language.WriteToDevice(Nothing, Nothing) Then Return
+            If Sections.Contains(Gasmaster.ConfigurationData.SectionID.Language) AndAlso Not Device.Language.WriteToDevice(Nothing, Nothing) Then Return
             ' The language is written before the configuration.
-            If Sections.Contains(4) AndAlso Not GM.OEMLanguage.WriteToDevice(Nothing, Nothing) Then Return
+            If Sections.Contains(Gasmaster.ConfigurationData.SectionID.OEM) AndAlso Not GM.OEMLanguage.WriteToDevice(Nothing, Nothing) Then Return
 
             If Not Device.Configuration.WriteToDevice(Sections, bgwWrite) Then Return
         End If

@@ -18,10 +18,10 @@ Public Class pgVortexConfiguration
         MyBase.Init()
         ' These IDs replace the designer's zeros. WriteToActive collects them into Sections, which
         ' is passed to WriteToDevice.
-        Me.confSystem.SectionID = 1
-        Me.confRelay.SectionID = 3
-        Me.confHardware.SectionID = 0
-        Me.confChannel.SectionID = 2
+        Me.confSystem.SectionID = Renriren.Device.Vortex.ConfigurationData.SectionID.System
+        Me.confRelay.SectionID = Renriren.Device.Vortex.ConfigurationData.SectionID.Relays
+        Me.confHardware.SectionID = Renriren.Device.Vortex.ConfigurationData.SectionID.Prod
+        Me.confChannel.SectionID = Renriren.Device.Vortex.ConfigurationData.SectionID.Detectors
         Me.confHardware.Visible = Not Device.IsVirtual
         If First Then
             ' On the first call the sections are filled from the Device as it stands, with no
@@ -84,8 +84,8 @@ Public Class pgVortexConfiguration
 
         ' A changed serial number must write section 0 even when the hardware section is unchanged
         ' or hidden.
-        If confSystem.SerialChanged And Not Sections.Contains(0) Then
-            Sections.Add(0)
+        If confSystem.SerialChanged And Not Sections.Contains(Renriren.Device.Vortex.ConfigurationData.SectionID.Prod) Then
+            Sections.Add(Renriren.Device.Vortex.ConfigurationData.SectionID.Prod)
         End If
 
         Progress.InitProgress(Sections.Count, LoadStr("WritingToDevice"))

@@ -242,8 +242,7 @@ Public Class sumGasmaster
 
 
         ' Formulate and set panel idnetification label
-        Dim dtNow As DateTime = DateTime.Now
-        Dim dtStart As DateTime = dtNow.AddSeconds(-opdata.UpTime)
+        Dim dtStart As DateTime = DateTime.Now.AddSeconds(-opdata.UpTime)
 
         lblGasmaster.Text = GetFriendlyName(g.Type)
         lblDeviceSerial.Text = g.Serial
@@ -280,7 +279,7 @@ Public Class sumGasmaster
         For i = 1 To 4
             Dim chan As GasmasterChannelData = cfdata.ChannelData(i - 1)
             ' A channel whose Type is 0 is hidden and disabled, and its text is left unchanged.
-            Dim channelEnabled As Boolean = chan.Type <> 0
+            Dim channelEnabled As Boolean = chan.Type <> GasmasterEnums.GasmasterChannelType.Disabled
             SetVisibility(i, channelEnabled)
             ' SetEnabled also resets all three icons to their off images. The lines below then
             ' relight only the active ones.

@@ -253,8 +253,8 @@ Partial Public Class sumVortex
 
     Private Sub InitIcons()
         btnService.Image = DarkImage(My.Resources.ic_edit_black_18dp)
-        CType(chkFaultInhibit, Button).Image = DarkImage(My.Resources.alarm_inhibit)
-        CType(chkSounderInhibit, Button).Image = DarkImage(My.Resources.ic_volume_off)
+        chkFaultInhibit.Image = DarkImage(My.Resources.alarm_inhibit)
+        chkSounderInhibit.Image = DarkImage(My.Resources.ic_volume_off)
         btnAccept.Image = DarkImage(My.Resources.ic_check)
         For i As Integer = 1 To 12
             imgA1(i).Image = My.Resources.ic_alarm1_off
@@ -262,11 +262,7 @@ Partial Public Class sumVortex
             imgA3(i).Image = My.Resources.ic_alarm3_off
             imgF(i).Image = My.Resources.ic_error_grey
 
-            ' The CheckButton is assigned to a Button variable so its Image can be set the same
-            ' way as on chkFaultInhibit and chkSounderInhibit.
-            Dim temp As Button
-            temp = chkInhibit(i)
-            temp.Image = DarkImage(My.Resources.alarm_inhibit)
+            chkInhibit(i).Image = DarkImage(My.Resources.alarm_inhibit)
         Next
     End Sub
 
@@ -417,19 +413,19 @@ Partial Public Class sumVortex
                 lblChanReading(i).Text = pcval.ToString("N" & rangeDp.ToString) & " " & det.Unit.ToString
                 ' bFlash converts to -1 when True and 0 when False, so ANDing it keeps the status
                 ' bit only in the lit phase; a set bit therefore blinks and a clear bit stays off.
-                imgA1(i).Image = If((((oper.Status(i) And &H1) And bFlash)) <> 0, My.Resources.ic_alarm1, My.Resources.ic_alarm1_off)
-                imgA2(i).Image = If((((oper.Status(i) And &H2) And bFlash)) <> 0, My.Resources.ic_alarm2, My.Resources.ic_alarm2_off)
-                imgA3(i).Image = If((((oper.Status(i) And &H4) And bFlash)) <> 0, My.Resources.ic_alarm3, My.Resources.ic_alarm3_off)
+                imgA1(i).Image = If((((oper.Status(i) And VortexEnums.VortexDetectorStatus.Alarm1) And bFlash)) <> 0, My.Resources.ic_alarm1, My.Resources.ic_alarm1_off)
+                imgA2(i).Image = If((((oper.Status(i) And VortexEnums.VortexDetectorStatus.Alarm2) And bFlash)) <> 0, My.Resources.ic_alarm2, My.Resources.ic_alarm2_off)
+                imgA3(i).Image = If((((oper.Status(i) And VortexEnums.VortexDetectorStatus.Alarm3) And bFlash)) <> 0, My.Resources.ic_alarm3, My.Resources.ic_alarm3_off)
                 Dim error_flash_on As Boolean = False
                 ' Bits &H80, &H100 and &H40 all drive the one fault icon; any of them makes it
                 ' flash red with bFlash.
-                If ((oper.Status(i) And &H80)) <> 0 Then
+                If ((oper.Status(i) And VortexEnums.VortexDetectorStatus.HighEndFault)) <> 0 Then
                     error_flash_on = True
                 End If
-                If ((oper.Status(i) And &H100)) <> 0 Then
+                If ((oper.Status(i) And VortexEnums.VortexDetectorStatus.I2CFault)) <> 0 Then
                     error_flash_on = True
                 End If
-                If ((oper.Status(i) And &H40)) <> 0 Then
+                If ((oper.Status(i) And VortexEnums.VortexDetectorStatus.LowEndFault)) <> 0 Then
                     error_flash_on = True
                 End If
                 If error_flash_on = True Then
