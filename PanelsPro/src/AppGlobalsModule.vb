@@ -451,4 +451,17 @@ Module AppGlobalsModule
 
         Return pos
     End Function
+
+    ''' <summary>
+    ''' Drops the points of each series that are older than oldest (an OLE Automation date), keeping
+    ''' one before it so the line still enters from the chart's left edge.
+    ''' </summary>
+    Public Sub DropPointsBefore(series As IEnumerable(Of DataVisualization.Charting.Series), oldest As Double)
+        For Each s In series
+            While s.Points.Count > 1 AndAlso s.Points(1).XValue < oldest
+                s.Points.RemoveAt(0)
+            End While
+        Next
+    End Sub
+
 End Module

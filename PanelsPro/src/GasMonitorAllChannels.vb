@@ -56,12 +56,7 @@ Public Class GasMonitorAllChannels
         chrtGas.ChartAreas(0).AxisX.Minimum = xMin
         chrtGas.ChartAreas(0).AxisX.Maximum = xMax
 
-        ' drop points older than the history window, keeping one so the line still enters from the left edge
-        For Each s In chrtGas.Series
-            While s.Points.Count > 1 AndAlso s.Points(1).XValue < xMin
-                s.Points.RemoveAt(0)
-            End While
-        Next
+        DropPointsBefore(chrtGas.Series, xMin)
 
     End Sub
 

@@ -99,14 +99,7 @@ Public Class GasMonitorSingleChannel
         ' add the new point, then reset the axis so the data show correctly
         chrtRaw.Series(0).Points.AddXY(xDate, CDbl(info.ADC))
 
-        ' drop points older than the history window, keeping one so the line still enters from the left edge
-        Dim cutoff = DateTime.Now.AddSeconds(-AppSettings.ChartHistory).ToOADate
-        For i = 1 To 2
-            Dim pts = Chart(i).Series(0).Points
-            While pts.Count > 1 AndAlso pts(1).XValue < cutoff
-                pts.RemoveAt(0)
-            End While
-        Next
+        DropPointsBefore({chrtGas.Series(0), chrtRaw.Series(0)}, DateTime.Now.AddSeconds(-AppSettings.ChartHistory).ToOADate)
 
         ' update the labels
         lblADC.Text = info.ADC.ToString

@@ -86,12 +86,7 @@ Public Class GasmasterAllChannels
         chrtRaw.ChartAreas(0).AxisX.Minimum = xMin
         chrtRaw.ChartAreas(0).AxisX.Maximum = xMax
 
-        ' drop points older than the history window, keeping one so the line still enters from the left edge
-        For Each s In chrtGas.Series.Concat(chrtRaw.Series)
-            While s.Points.Count > 1 AndAlso s.Points(1).XValue < xMin
-                s.Points.RemoveAt(0)
-            End While
-        Next
+        DropPointsBefore(chrtGas.Series.Concat(chrtRaw.Series), xMin)
     End Sub
 
     ''' <summary>

@@ -105,12 +105,7 @@ Public Class VortexAllChannels
         chrtmA.ChartAreas(0).AxisX.Minimum = xMin
         chrtmA.ChartAreas(0).AxisX.Maximum = xMax
 
-        ' drop points older than the history window, keeping one so the line still enters from the left edge
-        For Each s In chrtGas.Series.Concat(chrtRaw.Series).Concat(chrtmA.Series)
-            While s.Points.Count > 1 AndAlso s.Points(1).XValue < xMin
-                s.Points.RemoveAt(0)
-            End While
-        Next
+        DropPointsBefore(chrtGas.Series.Concat(chrtRaw.Series).Concat(chrtmA.Series), xMin)
     End Sub
     ''' <summary>
     ''' i is the 1-based detector number. It indexes DetectorData directly, while series use i - 1.
