@@ -75,8 +75,8 @@ Public Class Request
 				Case IMessage.Command.SpecialCalData,
 					 IMessage.Command.SpecialConfigData,
 					 IMessage.Command.SpecialTimeData
-					' The data is sent raw, with no header or terminator. A
-					' separator of 0 keeps the block from being appended again below.
+					' The data is sent raw, with no header or terminator. A separator of 0 keeps
+					' the block from being appended again below.
 					Data.CopyTo(frame, 0)
 					' This is Length - 1 because the crop adds one, so 7 time bytes give a
 					' 7-byte frame.
