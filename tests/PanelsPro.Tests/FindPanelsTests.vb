@@ -56,6 +56,10 @@ Public Class FindPanelsTests
             scanner = Window.FamilyScanner(If(family = "GasMonitor", "GasMonScanner", "VortexScanner"))
             scanner.Factory = factory
         End If
+        ' The scan's workers, and those of the pages a found panel opens, report back through this
+        ' thread's message loop, pumped by WaitFor. (Under the test framework's own context, a report
+        ' still queued when the test returns would be waited for, with no loop left to run it.)
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim found As New List(Of Device)
         AddHandler scanner.DeviceDetected, Sub(s, e) found.Add(e.Device)
         WithModals(Sub()
