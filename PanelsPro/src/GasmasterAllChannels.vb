@@ -120,10 +120,7 @@ Public Class GasmasterAllChannels
             p.IsEmpty = True
             p.XValue = CurrentTime
             chrtGas.Series(i).Points.Add(p)
-            Dim pRaw As New DataPoint
-            pRaw.IsEmpty = True
-            pRaw.XValue = CurrentTime
-            chrtRaw.Series(i).Points.Add(pRaw)
+            chrtRaw.Series(i).Points.Add(New DataPoint With {.IsEmpty = True, .XValue = CurrentTime})
         Next
     End Sub
 

@@ -571,13 +571,13 @@ Public Class LinkTile
                 Dim _Max As Integer = CType(ActiveDevice, Vortex).VortexConfiguration.NumberOfInputModules * 4
                 If Target > _Max Then Exit Sub
                 _Item = Model.Detectors(Target)
-                If Model.GetLinks(Model.Detectors(Target), True).Count >= 8 Then Exit Sub
+                If Model.GetLinks(_Item, True).Count >= 8 Then Exit Sub
 
             Case VortexVoteCanvas.TileType.Group
                 ' &H7F moves key numbers into group slots, so 1 gives slot 128, matching the -127
                 ' used for menu numbering.
                 _Item = Model.Groups(Target + &H7F)
-                If Model.GetLinks(Model.Groups(Target + &H7F), True).Count >= 8 Then Exit Sub
+                If Model.GetLinks(_Item, True).Count >= 8 Then Exit Sub
                 If (_Item Is SourceModelItem) OrElse (_Item Is TargetModelItem) Then Exit Sub
 
             Case VortexVoteCanvas.TileType.Relay
