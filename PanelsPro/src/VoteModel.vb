@@ -459,8 +459,8 @@ Public Class VoteModel
     End Function
 
     ''' <summary>
-    ''' list is passed ByRef and grows as groups are visited. Reaching a group already in it returns
-    ''' True.
+    ''' list is passed ByRef and holds the groups on the path from the first group. Reaching a group
+    ''' already on it returns True; a group reached again by another path is no loop.
     ''' </summary>
     Private Function CheckGroupForRecursion(ByVal grp As GroupModel, ByRef list As List(Of GroupModel)) As Boolean
 
@@ -476,6 +476,7 @@ Public Class VoteModel
 
         Next
 
+        list.Remove(grp)
         Return False
 
     End Function

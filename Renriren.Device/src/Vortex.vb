@@ -2657,8 +2657,8 @@ Public Class Vortex
         ''' Registers 7–8 give the seconds since power-up as a UInt32, and BaseTime is now minus
         ''' that. The first record is requested by writing 1 to 14000, later ones by writing 1 to
         ''' 14001, and each is read as 4 registers at 14002. A record whose time is all 0xFF ends
-        ''' the log and triggers FlushLogs. Setting AbortRead stops the loop without flushing, so
-        ''' the events read so far stay only in Events.
+        ''' the log and, after at least one record, triggers FlushLogs. Setting AbortRead stops the
+        ''' loop without flushing, so the events read so far stay only in Events.
         ''' </summary>
         Public Overrides Function ReadFromDevice() As Boolean
             Dim ret As Boolean = False
@@ -2698,7 +2698,7 @@ Public Class Vortex
                     CurrentThread?.ReportProgress(0, evt)
                     newLog = False
                 Else
-                    ret = FlushLogs()
+                    ret = Events.Count = 0 OrElse FlushLogs()
                 End If
 
             Loop While Not (reachedEOL Or AbortRead)

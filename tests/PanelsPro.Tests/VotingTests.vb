@@ -195,6 +195,19 @@ Public Class VotingTests
             Assert.Equal({If(n = 1, InsufficientRelayLinks, DuplicateDetectorVote)}, m.Validate().Distinct().ToArray())
         Next
 
+        ' A group voting into two groups that both vote into a fourth makes no loop.
+        m.Links.Clear()
+        Dim top = m.GetNextEmptyGroup()
+        m.Links.Add(New LinkModel(m.Detectors(2), top, Alarm1))
+        Dim left = m.GetNextEmptyGroup()
+        m.Links.Add(New LinkModel(top, left, GroupVote))
+        Dim right = m.GetNextEmptyGroup()
+        m.Links.Add(New LinkModel(top, right, GroupVote))
+        Dim bottom = m.GetNextEmptyGroup()
+        m.Links.Add(New LinkModel(left, bottom, GroupVote))
+        m.Links.Add(New LinkModel(right, bottom, GroupVote))
+        Assert.Empty(m.Validate())
+
         m.Links.Clear()
         Dim g1 = m.GetNextEmptyGroup()
         m.Links.Add(New LinkModel(m.Detectors(2), g1, Alarm1))
